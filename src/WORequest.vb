@@ -64,8 +64,6 @@ Partial Public Class WORequest
     ''' </summary>
     Dim CMD As NpgsqlCommand
     Dim lokasi_data As String
-    Dim kode_awal As String
-    Dim mulai As String
     Dim EGI As String
     ''' <summary>
     ''' An Instant Feedback source loads rows on a background thread. A grid bound to it can show
