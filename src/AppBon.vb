@@ -93,17 +93,17 @@ Public Class AppBon
                 ' Formats are chosen by the end of the lower-cased field name. For example,
                 ' purchase_requisition_date gets a date format and app_qty gets n2.
                 Dim fn = c.FieldName.ToLower()
-                If Right(fn, 4) = "date" Then
+                If Strings.Right(fn, 4) = "date" Then
                     c.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                     c.DisplayFormat.FormatString = "dd MMM yyyy"
                 End If
 
-                If Right(fn, 4) = "time" Then
+                If Strings.Right(fn, 4) = "time" Then
                     c.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                     c.DisplayFormat.FormatString = "HH:mm"
                 End If
 
-                If Right(fn, 3) = "qty" Then
+                If Strings.Right(fn, 3) = "qty" Then
                     c.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
                     c.DisplayFormat.FormatString = "n2"
                 End If
@@ -202,12 +202,12 @@ Public Class AppBon
                        End If
 
                        Dim fn = c.FieldName.ToLower()
-                       If Right(fn, 4) = "date" Then
+                       If Strings.Right(fn, 4) = "date" Then
                            c.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                            c.DisplayFormat.FormatString = "dd MMM yyyy"
                        End If
 
-                       If Right(fn, 4) = "time" Then
+                       If Strings.Right(fn, 4) = "time" Then
                            c.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                            c.DisplayFormat.FormatString = "HH:mm"
                        End If

@@ -142,7 +142,7 @@ Partial Public Class BonPermintaan
         ' KeyExpression must name a column that is unique per requisition, because instant
         ' feedback mode loads rows by this key.
         ifs.KeyExpression = "purchase_requisition_no"
-        AddHandler ifs.GetQueryable, AddressOf ifs_GetQueryable
+        AddHandler ifs.GetQueryable, AddressOf BonPermintaanQuery_GetQueryable
         D2.DataSource = ifs
         D2View.OptionsView.ColumnAutoWidth = False
         D2View.OptionsView.ShowAutoFilterRow = True

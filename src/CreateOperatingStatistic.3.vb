@@ -469,7 +469,7 @@ Partial Public Class CreateOperatingStatistic
         ifs = New LinqInstantFeedbackSource()
         ' Rows in D3 are keyed by id, which must stay unique.
         ifs.KeyExpression = "id"
-        AddHandler ifs.GetQueryable, AddressOf ad
+        AddHandler ifs.GetQueryable, AddressOf D3_ShowGetQueryable
         D3.DataSource = ifs
 
 

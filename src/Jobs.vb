@@ -394,7 +394,7 @@ Public Class Jobs
                     Dim counter_i As Integer = -1
                     For Each rowSTD_JOB1_EQ As DataRow In dtSTD_JOB1_EQ.Rows
                         counter_i += 1
-                        Dim numStr03 As String = Right("000" & counter_i.ToString, 3)
+                        Dim numStr03 As String = Strings.Right("000" & counter_i.ToString, 3)
                         ins += vbCrLf & "insert into wo1_eq (id, wo1, eq_type, satuan, qty, rate)
                         values(" & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString & numStr03) & "," & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_EQ("eq_type").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_EQ("satuan").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_EQ("qty").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_EQ("rate").ToString) & ");"
                     Next
@@ -408,7 +408,7 @@ Public Class Jobs
                     counter_i = -1
                     For Each rowSTD_JOB1_MT As DataRow In dtSTD_JOB1_MT.Rows
                         counter_i += 1
-                        Dim numStr03 As String = Right("000" & counter_i.ToString, 3)
+                        Dim numStr03 As String = Strings.Right("000" & counter_i.ToString, 3)
                         ins += vbCrLf & "insert into wo1_material (id, wo1, kode_barang, qty)
                         values(" & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString & numStr03) & "," & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_MT("kode_barang").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_MT("qty").ToString) & ");"
                     Next
@@ -422,7 +422,7 @@ Public Class Jobs
                     counter_i = -1
                     For Each rowSTD_JOB1_RC As DataRow In dtSTD_JOB1_RC.Rows
                         counter_i += 1
-                        Dim numStr03 As String = Right("000" & counter_i.ToString, 3)
+                        Dim numStr03 As String = Strings.Right("000" & counter_i.ToString, 3)
                         ins += vbCrLf & "insert into wo1_resource (id, wo1, resource_class, resource_type, hours, rate)
                         values(" & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString & numStr03) & "," & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_RC("resource_class").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_RC("resource_type").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_RC("hours").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_RC("rate").ToString) & ");"
                     Next
@@ -438,7 +438,7 @@ Public Class Jobs
                 Dim counter_i1 As Integer = -1
                 For Each rowJOB_CODE As DataRow In dtJOB_CODE.Rows
                     counter_i1 += 1
-                    Dim numStrX As String = Right("000" & counter_i1.ToString, 3)
+                    Dim numStrX As String = Strings.Right("000" & counter_i1.ToString, 3)
                     ins += vbCrLf & "insert into wo_job_code (id, wo, job_code, job_code1)
                     values(" & AddParam(insCmd, WO_ID & numStrX) & "," & AddParam(insCmd, WO_ID) & "," & AddParam(insCmd, rowJOB_CODE("job_code").ToString) & "," & AddParam(insCmd, rowJOB_CODE("job_code1").ToString) & ");"
                 Next

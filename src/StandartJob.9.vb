@@ -28,7 +28,7 @@ Partial Public Class StandartJob
                     ' digits. For example, a maximum of 7 gives " 8" from Str, "8" after Trim, and
                     ' "008" after Right. Past 999 the padding cuts it back to "000".
                     Dim d As Double = DR_1("urut") + 1
-                    Dim urutan As String = Right("000" & Trim(Str(d)), 3)
+                    Dim urutan As String = Strings.Right("000" & Trim(Str(d)), 3)
                     urut = urutan
                 End If
             End If
