@@ -66,8 +66,8 @@ Public Class AppBon
     End Sub
 
     Private Sub aturD2()
-        ' Each View Data click builds a new source and stores it in ifs, which both tabs share.
-        ' The action handlers call ifs.Refresh, so they reload the grid that was loaded last.
+        ' Each View Data click builds a new source. ifs is the approval grid's, which the action
+        ' handlers reload through ifs.Refresh; the history grid has a source of its own.
         ifs = New LinqInstantFeedbackSource()
         ' The key must be unique in the query result. The action handlers read the same "id" cell
         ' to find the request.
@@ -111,8 +111,8 @@ Public Class AppBon
                 ' This name does not end in "date", so the suffix check above misses it and it is
                 ' matched by its full name.
                 If fn = "estimated_date_of_use" Then
-                    c.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-                    c.DisplayFormat.FormatString = "n2"
+                    c.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+                    c.DisplayFormat.FormatString = "dd MMM yyyy"
                 End If
             Next
             vD2 = True
@@ -181,7 +181,7 @@ Public Class AppBon
             End Sub
     End Sub
     Private Sub aturD1()
-        ifs = New LinqInstantFeedbackSource()
+        Dim ifs = New LinqInstantFeedbackSource()
         ifs.KeyExpression = "id" ' Atur key expression ke kolom primary key atau unik
         AddHandler ifs.GetQueryable, AddressOf D1View_GetQueryable
 

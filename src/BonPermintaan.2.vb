@@ -114,9 +114,8 @@ Partial Public Class BonPermintaan
 
         Dim prefix = KODE_BON & hr
         ' The prefix is KODE_BON followed by the four-digit year, and it is matched against the
-        ' first six characters of no_bon. Numbering therefore restarts each year, and only matches
-        ' when KODE_BON is two characters long.
-        CMD = New NpgsqlCommand("select max(right(no_bon,7)) as NoUrut from bon_permintaan where left(no_bon,6) = @prefix", myConnection)
+        ' start of no_bon. Numbering therefore restarts each year.
+        CMD = New NpgsqlCommand("select max(right(no_bon,7)) as NoUrut from bon_permintaan where left(no_bon,length(@prefix)) = @prefix", myConnection)
         CMD.Parameters.AddWithValue("@prefix", prefix)
         Dim myReader As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
         If myReader.Read Then
@@ -135,6 +134,7 @@ Partial Public Class BonPermintaan
                 NO_BON = prefix & NomUm
             End If
         End If
+        myReader.Close()
     End Sub
 
     Private Sub aturD2()
@@ -149,7 +149,7 @@ Partial Public Class BonPermintaan
 
 
         ' View at level 1.
-        Dim viewItem As DevExpress.XtraGrid.Views.Grid.GridView = New DevExpress.XtraGrid.Views.Grid.GridView(D1)
+        Dim viewItem As DevExpress.XtraGrid.Views.Grid.GridView = New DevExpress.XtraGrid.Views.Grid.GridView(D2)
         viewItem.OptionsView.ShowGroupPanel = False
         viewItem.PopulateColumns()
         ' The node names here must equal the relation names returned by MasterRowGetRelationName.
@@ -158,7 +158,7 @@ Partial Public Class BonPermintaan
 
         ' View at level 1.
 
-        Dim viewHistory As DevExpress.XtraGrid.Views.Grid.GridView = New DevExpress.XtraGrid.Views.Grid.GridView(D1)
+        Dim viewHistory As DevExpress.XtraGrid.Views.Grid.GridView = New DevExpress.XtraGrid.Views.Grid.GridView(D2)
         viewHistory.OptionsView.ShowGroupPanel = False
         viewHistory.PopulateColumns()
         D2.LevelTree.Nodes.Add("History", viewHistory)

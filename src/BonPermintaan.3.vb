@@ -171,11 +171,11 @@ keluar:
             End If
 
             On Error GoTo keluar '====================================================jika gagal exit
+            ' The number is read from the focused row of D2 before the question, so the row
+            ' under the cursor decides what is cancelled.
+            KodeBon = D2View.GetFocusedRowCellValue("purchase_requisition_no").ToString
             If MsgBox("Do you want to cancel Requisition No : " & KodeBon & "?", vbOKCancel Or vbQuestion,
                       "Confirmation") = vbOK Then
-                ' The number is read from the focused row of D2 once the user confirms, so the row
-                ' under the cursor decides what is cancelled.
-                KodeBon = D2View.GetFocusedRowCellValue("purchase_requisition_no").ToString
                 Dim sql As String = ""
 
                 sql = "delete from bon_permintaan where no_bon = @no_bon;"

@@ -103,9 +103,8 @@ Partial Public Class BonPermintaan
                     last_print_nk = current_user
                 where no_bon = @no_bon;"
 
-                ' The history text is the same as in the reprint branch.
                 st_sql = st_sql & "insert into bon_permintaan_hist (no_bon, keterangan)
-                    values(@no_bon,'Reprint Purchase Requisition');"
+                    values(@no_bon,'Print Purchase Requisition');"
 
                 Call BukaKoneksi()
                 CMD = New NpgsqlCommand(st_sql, myConnection)

@@ -28,8 +28,9 @@ Partial Public Class CreateOperatingStatistic
     ''' <summary>
     ''' Runs koneksi first so that myConnection exists before anything calls BukaKoneksi.
     ''' </summary>
-    Private Sub CreateOperatingStatistic_Load(sender As Object, e As EventArgs)
+    Private Sub CreateOperatingStatistic_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         koneksi()
+        frm = System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "." & Me.Name
 
         ' Shows the value in the edit-mask pattern even when the editor is not focused, so display
         ' and entry look the same.

@@ -311,6 +311,7 @@ Partial Public Class CreateOperatingStatistic
             CMD.ExecuteNonQuery()
 
             MsgBox("Erase Data Successfully", , Nothing)
+            tombol_proses.Text = "Save"
             Call aturD1()
         End If
         Exit Sub
@@ -362,7 +363,7 @@ err1:
 
 
         Call BukaKoneksi()
-        Dim cleanQuery As New NpgsqlCommand(sqlText & ubah, myConnection)
+        Dim cleanQuery As New NpgsqlCommand(sqlText, myConnection)
         AddTextParameter(cleanQuery, "equipment_number", EQUIP.EditValue)
         AddTextParameter(cleanQuery, "statistic_type", STATISTIC_TYPE.EditValue)
         AddTextParameter(cleanQuery, "entry_date", Format(CDate(ENTRY_DATE.EditValue), "yyyy-MM-dd"))
@@ -417,7 +418,7 @@ err1:
 
 
         Call BukaKoneksi()
-        Dim cleanQuery As New NpgsqlCommand(sqlText & ubah, myConnection)
+        Dim cleanQuery As New NpgsqlCommand(sqlText, myConnection)
         AddTextParameter(cleanQuery, "equipment_number", EQUIP.EditValue)
         AddTextParameter(cleanQuery, "statistic_type", STATISTIC_TYPE.EditValue)
         AddTextParameter(cleanQuery, "entry_date", Format(CDate(ENTRY_DATE.EditValue), "yyyy-MM-dd"))

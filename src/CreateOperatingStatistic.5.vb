@@ -53,7 +53,7 @@ Partial Public Class CreateOperatingStatistic
 
         BukaKoneksi()
 
-        Dim comamnd2 As New NpgsqlCommand(str + ubah, myConnection)
+        Dim comamnd2 As New NpgsqlCommand(str, myConnection)
         comamnd2.Parameters.Add(ParameterTeks("@equipment_number", EQUIP.EditValue))
         comamnd2.Parameters.Add(ParameterTeks("@statistic_type", STATISTIC_TYPE.EditValue))
         ' The date goes as yyyy-MM-dd text so the server parses it the same way whatever the
@@ -96,6 +96,11 @@ Partial Public Class CreateOperatingStatistic
         aturD3()
 
         BukaKoneksi()
+        ' The days for the average are those of the chosen statistic type of the EGI.
+        CMD = New NpgsqlCommand("select days_for_average from egi_statistic where egi = @egi and statistic_type = @statistic_type", myConnection)
+        CMD.Parameters.AddWithValue("@egi", EGI1.Text)
+        CMD.Parameters.AddWithValue("@statistic_type", STATISTIC_TYPE1.EditValue.ToString)
+        DAYS_FOR_AVERAGE.Text = Val("" & CMD.ExecuteScalar()).ToString
         ' This divides the sum by the number of days, not by the row count, so days without rows
         ' count as zero. N days spans current_date minus N-1 through current_date inclusive. With
         ' 7, that is today plus the six days before. With no matching rows, coalesce returns 0.

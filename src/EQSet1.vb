@@ -29,6 +29,7 @@ Public Class EQSet1
     End Sub
 
     Private Sub user1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        KeyPreview = True
         ' This is the key stored in s_ja.kode2: the assembly name, a dot, then the form name.
         frm = Reflection.Assembly.GetExecutingAssembly.GetName.Name + "." + Me.Name
         Call koneksi()
@@ -176,8 +177,9 @@ Public Class EQSet1
             Dim sSQL As String
             ' Only the description changes; the row is matched by the code captured when editing
             ' began. KODE is disabled in that mode so the key cannot drift.
-            sSQL = "update " & TABLE_NAME.Text & " set keterangan = @ket where kode = @kode_awal;"
+            sSQL = "update " & TABLE_NAME.Text & " set keterangan = @ket where kode = @kode_awal and kode_eq_class = @kelas;"
             CMD = New NpgsqlCommand(sSQL, myConnection)
+            CMD.Parameters.AddWithValue("@kelas", Convert.ToString(EQ_CLASS1.EditValue))
             CMD.Parameters.AddWithValue("@ket", KETERANGAN.Text)
             CMD.Parameters.AddWithValue("@kode_awal", kode_awal)
             CMD.ExecuteNonQuery()
@@ -248,8 +250,9 @@ kesalahan:
             BukaKoneksi()
             Dim sSQL As String
             sSQL = "delete from " & TABLE_NAME.Text & " 
-                where kode = @kode;"
+                where kode = @kode and kode_eq_class = @kelas;"
             CMD = New NpgsqlCommand(sSQL, myConnection)
+            CMD.Parameters.AddWithValue("@kelas", Convert.ToString(EQ_CLASS1.EditValue))
             CMD.Parameters.AddWithValue("@kode", D1View.GetFocusedDataRow().Item("kode").ToString)
             CMD.ExecuteNonQuery()
             MsgBox("Erase Data Successfully")

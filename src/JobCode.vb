@@ -224,10 +224,11 @@ err:
             Call BukaKoneksi()
             Dim str As String
             str = "update job_code1 set kode = @kode,
-                keterangan = @keterangan where kode = @kode_awal;"
+                keterangan = @keterangan where kode = @kode_awal and job_code = @job_code;"
             CMD = New NpgsqlCommand(str, myConnection)
             CMD.Parameters.AddWithValue("@kode", KODE3.Text)
             CMD.Parameters.AddWithValue("@keterangan", KETERANGAN1.Text)
+            CMD.Parameters.AddWithValue("@job_code", KODE1.Text)
             CMD.Parameters.AddWithValue("@kode_awal", kode_awal)
             CMD.ExecuteNonQuery()
             MsgBox("Success")
@@ -357,9 +358,10 @@ err:
         If dr = vbYes Then
             Call BukaKoneksi()
             Dim str As String
-            str = "delete from job_code1 where kode = @kode;"
+            str = "delete from job_code1 where kode = @kode and job_code = @job_code;"
             CMD = New NpgsqlCommand(str, myConnection)
             CMD.Parameters.AddWithValue("@kode", D2View.GetFocusedDataRow()("kode").ToString())
+            CMD.Parameters.AddWithValue("@job_code", KODE1.Text)
             CMD.ExecuteNonQuery()
             MsgBox("Erase Data Successfully")
             aturD2()

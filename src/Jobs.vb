@@ -103,7 +103,7 @@ Public Class Jobs
 
         GanttControl1.BestFitColumns()
 
-        GanttControl1.TreeListMappings.KeyFieldName = "id"
+        GanttControl1.TreeListMappings.KeyFieldName = "reference"
         GanttControl1.TreeListMappings.ParentFieldName = ""
         GanttControl1.TreeListMappings.HierarchyFieldName = "description"
 
@@ -321,8 +321,7 @@ Public Class Jobs
             CMD.CommandText = "select * from wo 
                 where maintenance_shedule_task = " & AddParam(CMD, kunci) & "
                 and mst_statistic = " & AddParam(CMD, statistic_type) & "
-                and maintenance_shedule_task = " & AddParam(CMD, kunci) & "
-                and maintenance_shedule_task = " & AddParam(CMD, kunci)
+                and kunci_mst = " & AddParam(CMD, kunci_mst)
             Dim myDR As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
             Dim cek_bntk As Boolean = False
             Dim TEMP_kode As String = ""

@@ -23,7 +23,7 @@ Partial Public Class MST
         myConnection = New NpgsqlConnection(lokasi_data)
     End Sub
 
-    Private Sub MST_Load(sender As Object, e As EventArgs)
+    Private Sub MST_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The permission key is assembly name plus form name, matched against kode2 in s_ja, so
         ' renaming either changes which permission row applies.
         frm = Reflection.Assembly.GetExecutingAssembly.GetName.Name & "." & Me.Name

@@ -308,14 +308,14 @@ L0:
             Dim DR As NpgsqlDataReader
             DR = CMD.ExecuteReader(CommandBehavior.Default)
             If DR.Read Then
-                DESC_STANDART_JOB.Text = DR("keterangan")
-                WORK_GROUP_STANDART_JOB.Text = DR("work_group")
-                MAINTENANCE_TYPE.Text = DR("maintenance_type")
-                WORK_ORDER_TYPE.Text = DR("work_order_type")
-                ORIGINATOR_PRIORITY.Text = DR("originator_id")
-                COMPONENT_CODE.Text = DR("egi_component")
-                MODIFIER_CODE.Text = DR("egi_modifier")
-                DURATION_HOURS.Text = DR("estimated_duration_hour")
+                DESC_STANDART_JOB.Text = DR("keterangan").ToString
+                WORK_GROUP_STANDART_JOB.Text = DR("work_group").ToString
+                MAINTENANCE_TYPE.Text = DR("maintenance_type").ToString
+                WORK_ORDER_TYPE.Text = DR("work_order_type").ToString
+                ORIGINATOR_PRIORITY.Text = DR("originator_id").ToString
+                COMPONENT_CODE.Text = DR("egi_component").ToString
+                MODIFIER_CODE.Text = DR("egi_modifier").ToString
+                DURATION_HOURS.Text = DR("estimated_duration_hour").ToString
             End If
         End If
     End Sub
@@ -397,22 +397,22 @@ L0:
 
                         G1.Enabled = False
 
-                        EQUIPMENT_NUMBER.Text = reader("equipment_number")
-                        PLANT_NUMBER.Text = reader("plant_number")
-                        EGI.Text = reader("egi")
-                        DESC1.Text = reader("equipment_description1")
-                        DESC2.Text = reader("equipment_description2")
+                        EQUIPMENT_NUMBER.Text = reader("equipment_number").ToString
+                        PLANT_NUMBER.Text = reader("plant_number").ToString
+                        EGI.Text = reader("egi").ToString
+                        DESC1.Text = reader("equipment_description1").ToString
+                        DESC2.Text = reader("equipment_description2").ToString
 
-                        TASK_NUMBER.Text = reader("task_number")
-                        TASK_DESCRIPTION.Text = reader("task_description")
+                        TASK_NUMBER.Text = CInt(reader("task_number")).ToString("0000")
+                        TASK_DESCRIPTION.Text = reader("task_description").ToString
                         WORK_GROUP.EditValue = reader("work_group")
                         STANDART_JOB_NO.EditValue = reader("standart_job")
                         JOB_DESC_CODE.EditValue = reader("job_desc_code")
                         EXPIRED_DATE.EditValue = reader("expired_date")
-                        SCHEDULE_INDICATOR.Text = reader("schedule_indicator")
+                        SCHEDULE_INDICATOR.Text = reader("schedule_indicator").ToString
                         STATISTIC_TYPE.EditValue = reader("statistic_type")
-                        SCHEDULE_FREQ1.Text = reader("schedule_freq1")
-                        LAST_SCHEDULE_STAT1.Text = reader("last_schedule_stat1")
+                        SCHEDULE_FREQ1.Text = reader("schedule_freq1").ToString
+                        LAST_SCHEDULE_STAT1.Text = reader("last_schedule_stat1").ToString
 
                         XTC.SelectedTabPageIndex = 0
                     End If

@@ -191,11 +191,11 @@ Public Class OperatingStatisticProfile
                 insertCommand.Parameters.AddWithValue("statistic_type", STATISTIC_TYPE.EditValue)
                 ' Only the first letter is stored, so "D - Direct" becomes "D".
                 insertCommand.Parameters.AddWithValue("di", Microsoft.VisualBasic.Left(DIRECT_INFERRED.Text, 1))
-                ' A blank or non-numeric field makes these conversions throw before the insert
-                ' runs.
+                ' A blank or non-numeric days field makes its conversion throw before the insert
+                ' runs; a blank Max Statistic counts as 0.
                 insertCommand.Parameters.AddWithValue("days_for_average", Convert.ToInt32(DAYS_FOR_AVERAGE.Text))
                 insertCommand.Parameters.AddWithValue("max_days", Convert.ToInt32(MAX_DAYS.Text))
-                insertCommand.Parameters.AddWithValue("max_statistic", Convert.ToDecimal(MAX_STATISTIC.Text))
+                insertCommand.Parameters.AddWithValue("max_statistic", Convert.ToDecimal(Val(MAX_STATISTIC.Text)))
 
                 insertCommand.ExecuteNonQuery()
 

@@ -22,7 +22,7 @@ Public Class Supplier
     <Column("keterangan")>
     Public Property keterangan As String
     <Column("t_kontrak")>
-    Public Property t_kontrak As Date
+    Public Property t_kontrak As Date?
     <Column("npwp")>
     Public Property npwp As String
     <Column("top")>
@@ -32,7 +32,7 @@ Public Class Supplier
     <Column("skb")>
     Public Property skb As Boolean
     <Column("masa_berlaku_skb")>
-    Public Property masa_berlaku_skb As Date
+    Public Property masa_berlaku_skb As Date?
     <Column("aktif")>
     Public Property aktif As Boolean
 End Class

@@ -234,10 +234,11 @@ salah:
         If tombol_simpan_rev1.Text = "Update" Then
             Call BukaKoneksi()
             Dim QUERY As String = "update plant_code1 set kode = @kode,
-                keterangan = @keterangan where kode = @kode_awal;"
+                keterangan = @keterangan where kode = @kode_awal and plant_code = @plant_code;"
             CMD = New NpgsqlCommand(QUERY, myConnection)
             CMD.Parameters.AddWithValue("@kode", KODE3.Text)
             CMD.Parameters.AddWithValue("@keterangan", KETERANGAN1.Text)
+            CMD.Parameters.AddWithValue("@plant_code", KODE1.Text)
             CMD.Parameters.AddWithValue("@kode_awal", Me.kode_awal)
             CMD.ExecuteNonQuery()
             MsgBox("Success")
@@ -367,9 +368,10 @@ salah:
         If tanya = vbYes Then
             Call BukaKoneksi()
             Dim Query As String
-            Query = "delete from plant_code1 where kode = @kode;"
+            Query = "delete from plant_code1 where kode = @kode and plant_code = @plant_code;"
             CMD = New NpgsqlCommand(Query, myConnection)
             CMD.Parameters.AddWithValue("@kode", D2View.GetFocusedDataRow.Item("kode").ToString)
+            CMD.Parameters.AddWithValue("@plant_code", KODE1.Text)
             CMD.ExecuteNonQuery()
             MsgBox("Erase Data Successfully")
             Call aturD2()

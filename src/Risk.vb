@@ -21,6 +21,7 @@ Public Class Risk
     End Sub
 
     Private Sub user1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        KeyPreview = True
         ' This assembly name plus form name is the key looked up in s_ja.kode2, so renaming the
         ' assembly or the form locks out every user except postgres.
         frm = System.Reflection.Assembly.GetExecutingAssembly.GetName.Name + "." + Name

@@ -306,8 +306,7 @@ Public Class SWORequest
                 col.Visible = False
             End If
 
-            ' hh is the 12-hour clock with no AM/PM marker, so 14:30:00 displays as 02:30:00. The
-            ' dynamic TIME columns use HH.
+            ' The time columns hold TimeSpan values, whose format needs its colons escaped.
             If fieldName = "required_by_date" Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                 col.DisplayFormat.FormatString = "dd MMM yyyy"
@@ -330,23 +329,23 @@ Public Class SWORequest
             End If
             If fieldName = "required_by_time" Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                col.DisplayFormat.FormatString = "hh:mm:ss"
+                col.DisplayFormat.FormatString = "hh\:mm\:ss"
             End If
             If fieldName = "raised_time" Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                col.DisplayFormat.FormatString = "hh:mm:ss"
+                col.DisplayFormat.FormatString = "hh\:mm\:ss"
             End If
             If fieldName = "creation_time" Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                col.DisplayFormat.FormatString = "hh:mm:ss"
+                col.DisplayFormat.FormatString = "hh\:mm\:ss"
             End If
             If fieldName = "closed_time" Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                col.DisplayFormat.FormatString = "hh:mm:ss"
+                col.DisplayFormat.FormatString = "hh\:mm\:ss"
             End If
             If fieldName = "last_modified_time" Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                col.DisplayFormat.FormatString = "hh:mm:ss"
+                col.DisplayFormat.FormatString = "hh\:mm\:ss"
             End If
 
 
@@ -462,7 +461,7 @@ Public Class SWORequest
             frm1.REQUIRED_BY_TIME.EditValue = Nothing
         End If
         frm1.RAISED_DATE.EditValue = D1View.GetFocusedDataRow.Item("raised_date")
-        frm1.RAISED_TIME.EditValue = D1View.GetFocusedDataRow.Item("raised_time")
+        frm1.RAISED_TIME.EditValue = DateTime.Today.Add(D1View.GetFocusedDataRow.Item("raised_time"))
         frm1.RAISED_BY_USER.Text = D1View.GetFocusedDataRow.Item("raised_by_user").ToString
         frm1.REQUEST_TYPE.EditValue = D1View.GetFocusedDataRow.Item("kode_request_type").ToString
         frm1.REQUEST_TYPE.Properties.NullText = D1View.GetFocusedDataRow.Item("request_type").ToString
@@ -1181,7 +1180,7 @@ pesanx:
                     masterPO += vbCrLf & "insert into wo1 (id, wo, seq, keterangan, work_group, assign_to_individual, job_desc_code, 
                         completion_instruction, work_activity_class, safety_instruction, completion_text_code, job_instruction, 
                         estimated_duration_hour)
-                    values('" & WO_ID & row21("seq").ToString.Replace("'", "''") & "','" & WO_ID & "','" & row21("seq").ToString.Replace("'", "''") & "','" & row21("keterangan").ToString.Replace("'", "''") & "','" & row21("work_group").ToString.Replace("'", "''") & "','" & row21("assign_to_individual").ToString.Replace("'", "''") & "','" & row21("job_desc_code").ToString.Replace("'", "''") & "','" & row21("completion_instruction").ToString.Replace("'", "''") & "','" & row21("work_activity_class").ToString.Replace("'", "''") & "','" & row21("safety_instruction").ToString.Replace("'", "''") & "','" & row21("completion_text_code").ToString.Replace("'", "''") & "','" & row21("job_instruction").ToString.Replace("'", "''") & "','" & row21("estimated_duration_hour").ToString.Replace("'", "''") & "');"
+                    values('" & WO_ID & row21("seq").ToString.Replace("'", "''") & "','" & WO_ID & "','" & row21("seq").ToString.Replace("'", "''") & "','" & row21("keterangan").ToString.Replace("'", "''") & "','" & row21("work_group").ToString.Replace("'", "''") & "','" & row21("assign_to_individual").ToString.Replace("'", "''") & "','" & row21("job_desc_code").ToString.Replace("'", "''") & "','" & row21("completion_instruction").ToString.Replace("'", "''") & "','" & row21("work_activity_class").ToString.Replace("'", "''") & "','" & row21("safety_instruction").ToString.Replace("'", "''") & "','" & row21("completion_text_code").ToString.Replace("'", "''") & "','" & row21("job_instruction").ToString.Replace("'", "''") & "',nullif('" & row21("estimated_duration_hour").ToString.Replace("'", "''") & "','')::numeric);"
 
                     ' Insert Equipment (eq)
                     Dim dt31 As New DataTable
@@ -1199,7 +1198,7 @@ pesanx:
                         x31 += 1
                         Dim urut_x31 = Microsoft.VisualBasic.Right("000" & x31.ToString, 3)
                         masterPO += vbCrLf & "insert into wo1_eq (id, wo1, eq_type, satuan, qty, rate)
-                        values('" & WO_ID & row21("seq").ToString.Replace("'", "''") & urut_x31 & "','" & WO_ID & row21("seq").ToString.Replace("'", "''") & "','" & row31("eq_type").ToString.Replace("'", "''") & "','" & row31("satuan").ToString.Replace("'", "''") & "','" & row31("qty").ToString.Replace("'", "''") & "','" & row31("rate").ToString.Replace("'", "''") & "');"
+                        values('" & WO_ID & row21("seq").ToString.Replace("'", "''") & urut_x31 & "','" & WO_ID & row21("seq").ToString.Replace("'", "''") & "','" & row31("eq_type").ToString.Replace("'", "''") & "','" & row31("satuan").ToString.Replace("'", "''") & "',nullif('" & row31("qty").ToString.Replace("'", "''") & "','')::numeric,nullif('" & row31("rate").ToString.Replace("'", "''") & "','')::numeric);"
                     Next
 
                     ' Insert Material
@@ -1213,7 +1212,7 @@ pesanx:
                         x33 += 1
                         Dim urut_x33 = Microsoft.VisualBasic.Right("000" & x33.ToString, 3)
                         masterPO += vbCrLf & "insert into wo1_material (id, wo1, kode_barang, qty)
-                        values('" & WO_ID & row21("seq").ToString.Replace("'", "''") & urut_x33 & "','" & WO_ID & row21("seq").ToString.Replace("'", "''") & "','" & row33("kode_barang").ToString.Replace("'", "''") & "','" & row33("qty").ToString.Replace("'", "''") & "');"
+                        values('" & WO_ID & row21("seq").ToString.Replace("'", "''") & urut_x33 & "','" & WO_ID & row21("seq").ToString.Replace("'", "''") & "','" & row33("kode_barang").ToString.Replace("'", "''") & "',nullif('" & row33("qty").ToString.Replace("'", "''") & "','')::numeric);"
                     Next
 
                     ' Insert Resource
@@ -1227,7 +1226,7 @@ pesanx:
                         x34 += 1
                         Dim urut_x34 = Microsoft.VisualBasic.Right("000" & x34.ToString, 3)
                         masterPO += vbCrLf & "insert into wo1_resource (id, wo1, resource_class, resource_type, hours, rate)
-                        values('" & WO_ID & row21("seq").ToString.Replace("'", "''") & urut_x34 & "','" & WO_ID & row21("seq").ToString.Replace("'", "''") & "','" & row34("resource_class").ToString.Replace("'", "''") & "','" & row34("resource_type").ToString.Replace("'", "''") & "','" & row34("hours").ToString.Replace("'", "''") & "','" & row34("rate").ToString.Replace("'", "''") & "');"
+                        values('" & WO_ID & row21("seq").ToString.Replace("'", "''") & urut_x34 & "','" & WO_ID & row21("seq").ToString.Replace("'", "''") & "','" & row34("resource_class").ToString.Replace("'", "''") & "','" & row34("resource_type").ToString.Replace("'", "''") & "',nullif('" & row34("hours").ToString.Replace("'", "''") & "','')::numeric,nullif('" & row34("rate").ToString.Replace("'", "''") & "','')::numeric);"
                     Next
 
                 Next

@@ -97,7 +97,7 @@ INSERT INTO standart_job1
                               '" & reader1("safety_instruction").ToString().Replace("'", "''") & "',
                               '" & reader1("completion_text_code").ToString().Replace("'", "''") & "',
                               '" & reader1("job_instruction").ToString().Replace("'", "''") & "',
-                              '" & reader1("estimated_duration_hour").ToString() & "'
+                              nullif('" & reader1("estimated_duration_hour").ToString() & "','')::numeric
                             );"
                             End While
                         End If
@@ -137,8 +137,8 @@ INSERT INTO standart_job1_eq
                               @new_code || '" & reader_eq("seq").ToString().Replace("'", "''") & kode & "',
                               '" & reader_eq("eq_type").ToString().Replace("'", "''") & "',
                               '" & reader_eq("satuan").ToString().Replace("'", "''") & "',
-                              '" & reader_eq("qty").ToString().Replace("'", "''") & "',
-                              '" & reader_eq("rate").ToString() & "'
+                              nullif('" & reader_eq("qty").ToString().Replace("'", "''") & "','')::numeric,
+                              nullif('" & reader_eq("rate").ToString() & "','')::numeric
                             );"
                             End While
                         End If
@@ -171,7 +171,7 @@ INSERT INTO standart_job1_material
                               @new_code || '" & reader_match("seq").ToString().Replace("'", "''") & "',
                               @new_code || '" & reader_match("seq").ToString().Replace("'", "''") & reader_match("kode_barang").ToString().Replace("'", "''") & "',
                               '" & reader_match("kode_barang").ToString().Replace("'", "''") & "',
-                              '" & reader_match("qty").ToString() & "'
+                              nullif('" & reader_match("qty").ToString() & "','')::numeric
                             );"
                             End While
                         End If
@@ -208,8 +208,8 @@ INSERT INTO standart_job1_resource
                               @new_code || '" & reader_res("seq").ToString().Replace("'", "''") & kode & "',
                               '" & reader_res("resource_class").ToString().Replace("'", "''") & "',
                               '" & reader_res("resource_type").ToString().Replace("'", "''") & "',
-                              '" & reader_res("hours").ToString().Replace("'", "''") & "',
-                              '" & reader_res("rate").ToString() & "'
+                              nullif('" & reader_res("hours").ToString().Replace("'", "''") & "','')::numeric,
+                              nullif('" & reader_res("rate").ToString() & "','')::numeric
                             );"
                             End While
                         End If

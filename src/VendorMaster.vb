@@ -317,12 +317,12 @@ L0:
 
 
         ' Handle date fields
-        If Not IsDBNull(D1View.GetFocusedRowCellValue("t_kontrak")) Then
+        If Not IsNothing(D1View.GetFocusedRowCellValue("t_kontrak")) Then
             TGL_KONTRAK.EditValue = CDate(D1View.GetFocusedRowCellValue("t_kontrak"))
         End If
         ' The exemption date is loaded only when skb is set. Otherwise the editor is cleared, so
         ' the next update writes NULL for masa_berlaku_skb.
-        If chkSKB.EditValue = True AndAlso Not IsDBNull(D1View.GetFocusedRowCellValue("masa_berlaku_skb")) Then
+        If chkSKB.EditValue = True AndAlso Not IsNothing(D1View.GetFocusedRowCellValue("masa_berlaku_skb")) Then
             MASA_BERLAKU_SKB.EditValue = CDate(D1View.GetFocusedRowCellValue("masa_berlaku_skb"))
         Else
             MASA_BERLAKU_SKB.EditValue = Nothing

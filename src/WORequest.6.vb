@@ -266,6 +266,9 @@ Partial Public Class WORequest
         S8.EditValue = ""
         S9.EditValue = ""
         S10.EditValue = ""
+        For Each ctrl As Control In PC1.Controls
+            CType(ctrl, DevExpress.XtraEditors.BaseEdit).EditValue = Nothing
+        Next
 
         edit = True
         DESC1.Select()

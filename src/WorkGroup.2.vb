@@ -22,12 +22,12 @@ Partial Public Class WorkGroup
 			myConnection.Open()
 		End If
 	End Sub
-	Private Sub user1_FormClosed(sender As Object, e As FormClosedEventArgs)
+	Private Sub user1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
 		If myConnection.State = ConnectionState.Open Then
 			myConnection.Close()
 		End If
 	End Sub
-	Private Sub user1_Load(sender As Object, e As EventArgs)
+	Private Sub user1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 		' Must be set before aturD1, because it is matched against s_ja.kode2. For example,
 		' assembly "App" and form "WorkGroup" give "App.WorkGroup".
 		frm = Reflection.Assembly.GetExecutingAssembly.GetName.Name & "." & Me.Name

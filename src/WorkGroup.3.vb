@@ -299,9 +299,9 @@ jump:
             BukaKoneksi()
             Dim hapus As String = "delete from work_group where kode = @kode;"
             CMD = New NpgsqlCommand(hapus, myConnection)
-            ' The key is read from the "kode" column of the focused data row. With no row focused,
-            ' this fails and the error goes to salah.
-            CMD.Parameters.AddWithValue("kode", D1View.GetFocusedDataRow()("kode").ToString)
+            ' The key is read from the work_group_code field of the focused row. With no row
+            ' focused, this fails and the error goes to salah.
+            CMD.Parameters.AddWithValue("kode", D1View.GetFocusedRowCellValue("work_group_code").ToString)
             CMD.ExecuteNonQuery()
             MsgBox("Erase Data Successfully")
 

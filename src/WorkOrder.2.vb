@@ -19,7 +19,7 @@ Partial Public Class WorkOrder
         myConnection = New NpgsqlConnection(lokasi_data)
     End Sub
 
-    Private Sub WorkOrder_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub WorkOrder_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         koneksi()
         XTC.ShowTabHeader = DevExpress.Utils.DefaultBoolean.False
         XTC.SelectedTabPageIndex = 0
@@ -237,8 +237,12 @@ Partial Public Class WorkOrder
 
     Private Sub simpan_wo6()
         BukaKoneksi()
-        ' Each call inserts one new row per PC2 control. Nothing here removes rows written by an
-        ' earlier call.
+        ' The order's reference codes are deleted first, as simpan_wo4 does for job codes, then
+        ' each call inserts one new row per PC2 control.
+        Using hapus As New NpgsqlCommand("DELETE FROM wo_reff_code WHERE wo = @wo;", myConnection)
+            hapus.Parameters.AddWithValue("@wo", WORK_ORDER_NO.Text)
+            hapus.ExecuteNonQuery()
+        End Using
         Dim str = "
             INSERT INTO wo_reff_code
             (wo, t3, t31, isi_text, isi_date, isi_boolean, isi_time, isi_memo, isi_numeric)

@@ -402,7 +402,7 @@ jika_error:
             ' WO_TASK_NO holds wo1.id as loaded by tampil_task0, so every task save targets the
             ' task shown.
             sqlCmd.Parameters.AddWithValue("@id", WO_TASK_NO.Text)
-            sqlCmd.Parameters.AddWithValue("@keterangan", WORK_ORDER_DESC_TASK.Text)
+            sqlCmd.Parameters.AddWithValue("@keterangan", WO_TASK_DESC.Text)
             ' An empty lookup is written as NULL, which clears the column.
             sqlCmd.Parameters.AddWithValue("@work_group", If(WORK_GROUP_TASK.EditValue Is Nothing, DBNull.Value, WORK_GROUP_TASK.EditValue))
             sqlCmd.Parameters.AddWithValue("@assign_to_individual", If(ASIGN_TO_INDIVIDUAL.EditValue Is Nothing, DBNull.Value, ASIGN_TO_INDIVIDUAL.EditValue))

@@ -296,7 +296,7 @@ jump:
 
                 sql = sql & "
 insert into wo (kode, keterangan, work_order_type, maintenance_type, work_group, 
-, 
+assigned_to, 
                 originator_priority, egi_component, egi_modifier, extend_desc, work_request_id, equipment_number, standart_job)
                 select " & kutip(WORK_ORDER_NO.Text) & ", 
                     keterangan, 
@@ -430,7 +430,7 @@ insert into wo_reff_code (wo, t3, t31, isi_text, isi_date, isi_boolean, isi_time
 
     Private Shared Function ParameterTeks(perintah As NpgsqlCommand, nilai As Object) As String
         Dim nama = "@p" & perintah.Parameters.Count.ToString()
-        perintah.Parameters.Add(New NpgsqlParameter(nama, NpgsqlTypes.NpgsqlDbType.Unknown) With {.Value = Convert.ToString(nilai)})
+        perintah.Parameters.Add(New NpgsqlParameter(nama, NpgsqlTypes.NpgsqlDbType.Unknown) With {.Value = If(IsDBNull(nilai), nilai, Convert.ToString(nilai))})
         Return nama
     End Function
 

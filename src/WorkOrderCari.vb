@@ -364,6 +364,7 @@ Public Class WorkOrderCari
         ' combo items set in the designer.
         If JENIS.Text = "Required Date" Then Q1 = "select * from v_wo where required_by_date between @tgl1 and @tgl2;"
         If JENIS.Text = "Raised Date" Then Q1 = "select * from v_wo where raised_date between @tgl1 and @tgl2;"
+        If JENIS.Text = "Creation Date" Then Q1 = "select * from v_wo where creation_date between @tgl1 and @tgl2;"
         If JENIS.Text = "Closed Date" Then Q1 = "select * from v_wo where close_date between @tgl1 and @tgl2;"
         If JENIS.Text = "Last Modified Date" Then Q1 = "select * from v_wo where modified_date between @tgl1 and @tgl2;"
         aturD1()

@@ -171,6 +171,7 @@ err:
                         map_code()
                         IsiControlDariGrid()
                         tombol_save_as.Enabled = True
+                        XTC1_SelectedPageChanged(XTC1, Nothing)
                     End If
                 End Using
             End Using
@@ -187,6 +188,7 @@ err:
         STANDART_JOB_CODE.Enabled = True
         STANDART_JOB_CODE.Text = ""
         STATUS.Text = ""
+        aktif()
         KETERANGAN.Text = ""
         WORK_ORDER_TYPE.EditValue = ""
         MAINTENANCE_TYPE.EditValue = ""
@@ -216,6 +218,7 @@ err:
     Private Sub tombol_refresh_Click(sender As Object, e As EventArgs) Handles tombol_refresh.Click
         lihatJobCard()
         map_code()
+        IsiControlDariGrid()
     End Sub
 
     ''' <summary>

@@ -20,10 +20,10 @@ Public Class std_job
     <Column("originator_id_ket")> Public Property originator_id As String
     <Column("creation_by")> Public Property creation_by As String
     <Column("creation_date")> Public Property creation_date As DateTime
-    <Column("creation_time")> Public Property creation_time As DateTime
+    <Column("creation_time")> Public Property creation_time As TimeSpan
     <Column("modified_by")> Public Property modified_by As String
     <Column("modified_date")> Public Property modified_date As DateTime
-    <Column("modified_time")> Public Property modified_time As DateTime
+    <Column("modified_time")> Public Property modified_time As TimeSpan
     <Column("status")> Public Property status As String
     <Column("priority_ket")> Public Property priority As String
     <Column("egi_component_ket")> Public Property egi_component As String

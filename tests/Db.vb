@@ -1,0 +1,57 @@
+Imports Npgsql
+
+' A fresh database from src/schema.sql for each test, with the program's settings pointed at it.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+Public Module Db
+    Public ReadOnly Server As String = If(Environment.GetEnvironmentVariable("MM_TEST_SERVER"), "Host=127.0.0.1;Port=5432;Username=postgres;Password=postgres")
+    Private templateMade As Boolean
+
+    Public Sub Fresh()
+        NpgsqlConnection.ClearAllPools()
+        If Not templateMade Then
+            Exec(Server, "DROP DATABASE IF EXISTS mm_template WITH (FORCE)", "CREATE DATABASE mm_template")
+            Exec(Server & ";Database=mm_template", IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql")))
+            NpgsqlConnection.ClearAllPools()
+            templateMade = True
+        End If
+        Exec(Server, "DROP DATABASE IF EXISTS mm_test WITH (FORCE)", "CREATE DATABASE mm_test TEMPLATE mm_template")
+        GlobalConfig.KoneksiString = Server & ";Database=mm_test"
+        GlobalConfig.nama_user = "postgres"
+    End Sub
+
+    Private Sub Exec(cs As String, ParamArray sqls As String())
+        Using c As New NpgsqlConnection(cs)
+            c.Open()
+            For Each sql In sqls
+                Using cmd As New NpgsqlCommand(sql, c)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    ' Runs SQL on the test database, with @p0, @p1 ... as parameters.
+    Public Sub Run(sql As String, ParamArray values As Object())
+        Query(sql, values).Dispose()
+    End Sub
+
+    Public Function Value(sql As String, ParamArray values As Object()) As Object
+        Using t = Query(sql, values)
+            Return If(t.Rows.Count = 0, Nothing, t.Rows(0)(0))
+        End Using
+    End Function
+
+    Public Function Query(sql As String, ParamArray values As Object()) As DataTable
+        Using c As New NpgsqlConnection(GlobalConfig.KoneksiString), cmd As New NpgsqlCommand(sql, c)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("p" & i, If(values(i), DBNull.Value))
+            Next
+            c.Open()
+            Dim t As New DataTable
+            Using r = cmd.ExecuteReader()
+                t.Load(r)
+            End Using
+            Return t
+        End Using
+    End Function
+End Module
