@@ -22,8 +22,8 @@ Public Module Db
     Private Sub Exec(cs As String, ParamArray sqls As String())
         Using c As New NpgsqlConnection(cs)
             c.Open()
-            For Each sql In sqls
-                Using cmd As New NpgsqlCommand(sql, c)
+            For Each statement As String In sqls
+                Using cmd As New NpgsqlCommand(statement, c)
                     cmd.ExecuteNonQuery()
                 End Using
             Next
