@@ -4,18 +4,19 @@ Imports Npgsql
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 Public Module Db
     Public ReadOnly Server As String = If(Environment.GetEnvironmentVariable("MM_TEST_SERVER"), "Host=127.0.0.1;Port=5432;Username=postgres;Password=postgres")
+    Private ReadOnly Name As String = If(Environment.GetEnvironmentVariable("MM_TEST_DB"), "mm_test")
     Private templateMade As Boolean
 
     Public Sub Fresh()
         NpgsqlConnection.ClearAllPools()
         If Not templateMade Then
-            Exec(Server, "DROP DATABASE IF EXISTS mm_template WITH (FORCE)", "CREATE DATABASE mm_template")
-            Exec(Server & ";Database=mm_template", IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql")))
+            Exec(Server, "DROP DATABASE IF EXISTS " & Name & "_template WITH (FORCE)", "CREATE DATABASE " & Name & "_template")
+            Exec(Server & ";Database=" & Name & "_template", IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql")))
             NpgsqlConnection.ClearAllPools()
             templateMade = True
         End If
-        Exec(Server, "DROP DATABASE IF EXISTS mm_test WITH (FORCE)", "CREATE DATABASE mm_test TEMPLATE mm_template")
-        GlobalConfig.KoneksiString = Server & ";Database=mm_test"
+        Exec(Server, "DROP DATABASE IF EXISTS " & Name & " WITH (FORCE)", "CREATE DATABASE " & Name & " TEMPLATE " & Name & "_template")
+        GlobalConfig.KoneksiString = Server & ";Database=" & Name
         GlobalConfig.nama_user = "postgres"
     End Sub
 
