@@ -20,6 +20,14 @@ Public Module Db
         GlobalConfig.nama_user = "postgres"
     End Sub
 
+    ' Logs the program in as another role: the table rights of postgres, but only the form rights that s_ja gives it.
+    Public Sub LoginAs(role As String)
+        Run("DO $$BEGIN IF NOT EXISTS (SELECT FROM pg_roles WHERE rolname = '" & role & "') THEN CREATE ROLE " & role & " LOGIN; END IF; END$$")
+        Run("GRANT ALL ON ALL TABLES IN SCHEMA public TO " & role & "; GRANT ALL ON ALL SEQUENCES IN SCHEMA public TO " & role)
+        GlobalConfig.KoneksiString = Server.Replace("Username=postgres", "Username=" & role) & ";Database=" & Name
+        GlobalConfig.nama_user = role
+    End Sub
+
     Private Sub Exec(cs As String, ParamArray sqls As String())
         Using c As New NpgsqlConnection(cs)
             c.Open()
