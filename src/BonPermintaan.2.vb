@@ -196,9 +196,9 @@ Partial Public Class BonPermintaan
                     from detail_bon
 	                    join master_barang on detail_bon.kode_barang = master_barang.kode_barang
                     where detail_bon.no_bon = @eqNum"
-                        ' Each expansion runs a fresh query on myConnection. Fill opens a closed
-                        ' connection itself and leaves it in the state it found it.
-                        Dim daDetail As New NpgsqlDataAdapter(sqlDetail, myConnection)
+                        ' Each expansion runs a fresh query on a connection of its own (a reader
+                        ' left open on myConnection would block it). Fill opens and closes it.
+                        Dim daDetail As New NpgsqlDataAdapter(sqlDetail, New NpgsqlConnection(lokasi_data))
                         daDetail.SelectCommand.Parameters.AddWithValue("@eqNum", eqNum)
                         Dim dtDetail As New DataTable()
                         daDetail.Fill(dtDetail)
@@ -210,7 +210,7 @@ Partial Public Class BonPermintaan
                         keterangan as description
                     from bon_permintaan_hist
                     where no_bon = @eqNum"
-                        Dim daHistory As New NpgsqlDataAdapter(sqlHistory, myConnection)
+                        Dim daHistory As New NpgsqlDataAdapter(sqlHistory, New NpgsqlConnection(lokasi_data))
                         daHistory.SelectCommand.Parameters.AddWithValue("@eqNum", eqNum)
                         Dim dtHistory As New DataTable()
                         daHistory.Fill(dtHistory)

@@ -299,8 +299,8 @@ Public Class CariPlantCode
 
         Dim plan As String = ""
 
-        ' Levels 1 to 5 are joined with no separator, so "A1" and "07" search for "A107".
-        plan = PLAN_CODE11.Text & PLAN_CODE12.Text & PLAN_CODE13.Text & PLAN_CODE14.Text & PLAN_CODE15.Text
+        ' Levels 1 to 6 are joined with no separator, so "A1" and "07" search for "A107".
+        plan = PLAN_CODE11.Text & PLAN_CODE12.Text & PLAN_CODE13.Text & PLAN_CODE14.Text & PLAN_CODE15.Text & PLAN_CODE16.Text
 
         ' The grid is unbound before the empty check, so clearing every code also clears the grid.
         D1.DataSource = Nothing

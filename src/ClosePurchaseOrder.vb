@@ -67,7 +67,7 @@ Public Class ClosePurchaseOrder
         ' t_cur is jumlah × harga − disc, so disc is an amount, not a percent. With ppn = 'Ya' and
         ' set_ppn as a fraction: 10 × 1,500 − 1,000 = 14,000, set_ppn 0.11 gives t_ppn_cur 1,540,
         ' gt_cur 15,540, and gt_rp 15,540 × nt. The inner joins drop lines with no matching
-        ' requisition (first 11 characters of id_bon) or item.
+        ' requisition (id_bon without its last 2 digits) or item.
         Dim DA As New NpgsqlDataAdapter("select res1.*,
 	        case when res1.ppn = 'Ya' then res1.set_ppn * res1.t_cur else '0' end AS t_ppn_cur,
 	        case when res1.ppn = 'Ya' then res1.set_ppn * res1.t_cur + res1.t_cur else res1.t_cur end AS gt_cur,
@@ -111,7 +111,7 @@ Public Class ClosePurchaseOrder
         FROM po_pembelian
 	        JOIN detail_po ON po_pembelian.no_po = detail_po.no_po
 	        JOIN supplier ON po_pembelian.kodesup = supplier.kodesup
-	        join bon_permintaan on left(detail_po.id_bon,11) = bon_permintaan.no_bon
+	        join bon_permintaan on left(detail_po.id_bon,-2) = bon_permintaan.no_bon
 	        join master_barang on detail_po.kode_barang = master_barang.kode_barang
         where po_pembelian.tanggal between CAST(@dt1 AS date) 
             AND CAST(@dt2 AS date)) res1

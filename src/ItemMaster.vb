@@ -302,6 +302,7 @@ ada_error:
                 Me.KODE_BARANG.Text = m
             End If
         End If
+        dr.Close()
     End Sub
     ''' <summary>
     ''' Leaves the status radio and the button caption unchanged, so callers set the caption

@@ -779,7 +779,7 @@ Partial Class MST
         Me.TASK_NUMBER.Name = "TASK_NUMBER"
         Me.TASK_NUMBER.Properties.AdvancedModeOptions.Label = "Task Number"
         Me.TASK_NUMBER.Properties.MaskSettings.Set("MaskManagerType", GetType(DevExpress.Data.Mask.NumericMaskManager))
-        Me.TASK_NUMBER.Properties.MaskSettings.Set("mask", "d")
+        Me.TASK_NUMBER.Properties.MaskSettings.Set("mask", "0000")
         Me.TASK_NUMBER.Properties.MaxLength = 4
         Me.TASK_NUMBER.Properties.UseAdvancedMode = DevExpress.Utils.DefaultBoolean.[True]
         Me.TASK_NUMBER.Properties.UseMaskAsDisplayFormat = True

@@ -129,11 +129,9 @@ Public Class PurchaseOrderInfo
         DataSet.Tables.Add(detail)
 
         ' This name must match GridLevelNode1.RelationName, or expanded rows will not use D11View.
-        ' The relation also requires each kodesup to be unique in the master, so a supplier must
-        ' have only one currency in the range.
         DataSet.Relations.Add("Trancsaction Detail", _
-            master.Columns("kodesup"), _
-            detail.Columns("kodesup"))
+            {master.Columns("kodesup"), master.Columns("mu")}, _
+            {detail.Columns("kodesup"), detail.Columns("mu")})
         D1.DataSource = DataSet
         D1.DataMember = "po"
 

@@ -214,7 +214,7 @@ Err_1:
 
     Private Sub ifs_GetQueryable(s As Object, eargs As GetQueryableEventArgs)
         Dim db As PgDbPOPembelian = New PgDbPOPembelian(lokasi_data)
-        Dim tgl_awal As Date = Dt1.EditValue
+        Dim tgl_awal As Date = CDate(Dt1.EditValue).Date
         Dim tgl_akhir As Date = Dt2.EditValue
 
 

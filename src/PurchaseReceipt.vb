@@ -95,8 +95,8 @@ Public Class PurchaseReceipt
     End Sub
     Private Sub aturPO()
         BukaKoneksi()
-        ' Distinct collapses the many detail lines of one order into one row. The first 11
-        ' characters of id_bon are matched to the requisition number to find the warehouse.
+        ' Distinct collapses the many detail lines of one order into one row. The id_bon less its
+        ' last 2 digits is matched to the requisition number to find the warehouse.
         Dim da00 As New NpgsqlDataAdapter("select distinct po_pembelian.no_po,
 	        po_pembelian.tanggal, 
 	        po_pembelian.kodesup, 
@@ -107,7 +107,7 @@ Public Class PurchaseReceipt
         from po_pembelian
 	        join supplier on po_pembelian.kodesup = supplier.kodesup 
 	        join detail_po on po_pembelian.no_po = detail_po.no_po 
-	        join bon_permintaan on left(detail_po.id_bon,11) = bon_permintaan.no_bon
+	        join bon_permintaan on left(detail_po.id_bon,-2) = bon_permintaan.no_bon
 	        join master_barang on detail_po.kode_barang = master_barang.kode_barang
         where po_pembelian.tanggal between @dari_tanggal 
             AND @sd_tanggal
@@ -121,7 +121,7 @@ Public Class PurchaseReceipt
         da00.Fill(ds00, "po_pembelian")
         TDataPO.Properties.DataSource = ds00.Tables("po_pembelian")
         TDataPO.Properties.DisplayMember = "no_po"
-        TDataPO.Properties.ValueMember = "id"
+        TDataPO.Properties.ValueMember = "no_po"
     End Sub
     ''' <summary>
     ''' This puts the form back into its search state and clears the delivery details.

@@ -44,7 +44,7 @@ Public Class VerifyPO
         Call BukaKoneksi()
         ' Disc is an amount, not a percent. With jumlah 2, harga 100 and disc 20, t_cur is 180.
         ' When ppn is 'Ya', t_ppn_cur is 18 and gt_cur is 198. With nt 15000, gt_rp is 2,970,000,
-        ' and a null nt counts as 1. Only lines whose first 11 characters of id_bon match a
+        ' and a null nt counts as 1. Only lines whose id_bon without its last 2 digits matches a
         ' requisition are listed. Both dates are inclusive.
         Dim da3 As New NpgsqlDataAdapter("select res1.*,
 	        res1.jumlah * res1.harga - res1.disc AS t_cur,
@@ -88,7 +88,7 @@ Public Class VerifyPO
         FROM po_pembelian
 	        JOIN detail_po ON po_pembelian.no_po = detail_po.no_po
 	        JOIN supplier ON po_pembelian.kodesup = supplier.kodesup
-	        join bon_permintaan on left(detail_po.id_bon,11) = bon_permintaan.no_bon
+	        join bon_permintaan on left(detail_po.id_bon,-2) = bon_permintaan.no_bon
 	        join master_barang on detail_po.kode_barang = master_barang.kode_barang
         where po_pembelian.tanggal between '" & Format(Dt1.EditValue, "yyyy/MM/dd") & "' 
 	        AND '" & Format(Dt2.EditValue, "yyyy/MM/dd") & "' ) res1", myConnection)

@@ -149,8 +149,8 @@ jump:
         <Column> Public Property hari5 As String
         <Column> Public Property hari6 As String
         <Column> Public Property hari7 As String
-        <Column> Public Property effective_date As DateTime
-        <Column> Public Property start_date As DateTime
+        <Column> Public Property effective_date As DateTime?
+        <Column> Public Property start_date As DateTime?
         <Column> Public Property team_leader_code As String
         <Column> Public Property team_leader_name As String
     End Class

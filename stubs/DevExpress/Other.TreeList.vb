@@ -264,12 +264,12 @@ Namespace DevExpress.XtraTreeList
             Dim old = _focused
             _focused = Nothing
             Refill()
-            Dim keep = If(oldRow Is Nothing, Nothing, AllNodes().FirstOrDefault(Function(n) n.Row Is oldRow))
-            If keep IsNot Nothing Then
-                _focused = keep : SelectRow(keep) ' the same row stays focused: no event
+            Dim first = roots.FirstOrDefault()
+            If first IsNot Nothing AndAlso first.Row Is oldRow Then
+                _focused = first : SelectRow(first) ' the same row stays focused: no event
             Else
                 _focused = old
-                FocusedNode = roots.FirstOrDefault()
+                FocusedNode = first
             End If
         End Sub
         ' Opens the parents of the node and puts the grid's current row on it.
@@ -306,6 +306,7 @@ Namespace DevExpress.XtraTreeList
                 For Each c In VisibleColumns()
                     Dim isImage = t IsNot Nothing AndAlso t.Columns.Contains(c.FieldName) AndAlso t.Columns(c.FieldName).DataType Is GetType(Byte())
                     Dim gc As DataGridViewColumn = If(isImage, New DataGridViewImageColumn With {.ImageLayout = DataGridViewImageCellLayout.Zoom}, New DataGridViewTextBoxColumn())
+                    If isImage Then gc.DefaultCellStyle.NullValue = Nothing
                     Dim e As New CustomDrawColumnHeaderEventArgs(c)
                     RaiseEvent CustomDrawColumnHeader(Me, e)
                     gc.HeaderText = e.Info.Caption

@@ -202,7 +202,11 @@ Namespace DevExpress.XtraReports.UI
                                               End While
                                               e.HasMorePages = index < Lines.Count
                                           End Sub
-                doc.Print()
+                Try
+                    doc.Print()
+                Catch ex As System.Drawing.Printing.InvalidPrinterException
+                    MessageBox.Show(ex.Message, "Print", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End Try
             End Using
         End Sub
     End Class

@@ -96,6 +96,13 @@ Namespace DevExpress.Utils
         Public Function GetDisplayText(value As Object) As String
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
             If FormatType = FormatType.None OrElse String.IsNullOrEmpty(FormatString) Then Return Convert.ToString(value)
+            If TypeOf value Is TimeSpan AndAlso FormatType = FormatType.DateTime Then
+                Try
+                    Return CType(value, TimeSpan).ToString(FormatString) ' a TimeSpan format ("hh\:mm\:ss")
+                Catch ex As FormatException
+                    value = Date.MinValue.Add(CType(value, TimeSpan))
+                End Try
+            End If
             If FormatString.Contains("{0") Then Return String.Format(FormatString, value)
             Dim f = TryCast(value, IFormattable)
             Return If(f Is Nothing, Convert.ToString(value), f.ToString(FormatString, Nothing))
