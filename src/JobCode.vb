@@ -3,15 +3,11 @@ Imports Npgsql
 Imports MyApp.Shared
 
 Public Class JobCode
-    ''' <summary>
-    ''' Shared by both panels: the last edit opened on either side sets it, and the next Update on
-    ''' either side uses it as the WHERE key.
-    ''' </summary>
     Dim myConnection As NpgsqlConnection
     Dim CMD As NpgsqlCommand
     Dim lokasi_data As String
     Dim frm As String = ""
-    Dim kode_awal As String = ""
+    Dim kode_awal As String = "", kode_awal1 As String = ""
     ''' <summary>
     ''' Closes and then reopens, so every caller gets a freshly opened connection. This also drops
     ''' any reader still open from an earlier permission check, which would otherwise block the next
@@ -229,7 +225,7 @@ err:
             CMD.Parameters.AddWithValue("@kode", KODE3.Text)
             CMD.Parameters.AddWithValue("@keterangan", KETERANGAN1.Text)
             CMD.Parameters.AddWithValue("@job_code", KODE1.Text)
-            CMD.Parameters.AddWithValue("@kode_awal", kode_awal)
+            CMD.Parameters.AddWithValue("@kode_awal", kode_awal1)
             CMD.ExecuteNonQuery()
             MsgBox("Success")
             aturD2()
@@ -290,7 +286,7 @@ err:
         Call tombol_new_rev1_Click(tombol_new_rev1, System.EventArgs.Empty)
         KODE3.Enabled = False
         tombol_simpan_rev1.Text = "Update"
-        kode_awal = D2View.GetFocusedDataRow()("kode").ToString()
+        kode_awal1 = D2View.GetFocusedDataRow()("kode").ToString()
         KODE3.Text = D2View.GetFocusedDataRow()("kode").ToString()
         KETERANGAN1.Text = D2View.GetFocusedDataRow()("keterangan").ToString()
     End Sub

@@ -319,9 +319,7 @@ Public Class Jobs
             Call BukaKoneksi()
             CMD = New NpgsqlCommand("", myConnection)
             CMD.CommandText = "select * from wo 
-                where maintenance_shedule_task = " & AddParam(CMD, kunci) & "
-                and mst_statistic = " & AddParam(CMD, statistic_type) & "
-                and kunci_mst = " & AddParam(CMD, kunci_mst)
+                where kunci_mst = " & AddParam(CMD, kunci_mst)
             Dim myDR As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
             Dim cek_bntk As Boolean = False
             Dim TEMP_kode As String = ""

@@ -7,7 +7,7 @@ Public Class PlantCode
     Dim lokasi_data As String
     Dim frm As String = ""
 
-    Dim kode_awal As String = ""
+    Dim kode_awal As String = "", kode_awal1 As String = ""
 
     ''' <summary>
     ''' Closing an open connection before reopening also closes any reader an earlier access check
@@ -168,8 +168,6 @@ Public Class PlantCode
             CMD = New NpgsqlCommand(QUERY, myConnection)
             CMD.Parameters.AddWithValue("@kode", KODE.Text)
             CMD.Parameters.AddWithValue("@keterangan", KETERANGAN.Text)
-            ' kode_awal is shared with the detail panel. Whichever Edit button was clicked last
-            ' sets it.
             CMD.Parameters.AddWithValue("@kode_awal", Me.kode_awal)
             CMD.ExecuteNonQuery()
             MsgBox("Success")
@@ -239,7 +237,7 @@ salah:
             CMD.Parameters.AddWithValue("@kode", KODE3.Text)
             CMD.Parameters.AddWithValue("@keterangan", KETERANGAN1.Text)
             CMD.Parameters.AddWithValue("@plant_code", KODE1.Text)
-            CMD.Parameters.AddWithValue("@kode_awal", Me.kode_awal)
+            CMD.Parameters.AddWithValue("@kode_awal", Me.kode_awal1)
             CMD.ExecuteNonQuery()
             MsgBox("Success")
             Call aturD2()
@@ -298,7 +296,7 @@ salah:
 
         Call tombol_new_rev1_Click(tombol_new_rev1, System.EventArgs.Empty)
         tombol_simpan_rev1.Text = "Update"
-        Me.kode_awal = D2View.GetFocusedDataRow.Item("kode").ToString
+        Me.kode_awal1 = D2View.GetFocusedDataRow.Item("kode").ToString
         KODE3.Text = D2View.GetFocusedDataRow.Item("kode").ToString
         KETERANGAN1.Text = D2View.GetFocusedDataRow.Item("keterangan").ToString
     End Sub

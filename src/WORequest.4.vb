@@ -70,7 +70,7 @@ Partial Public Class WORequest
                     item.Name = row("kode").ToString
                     item.Properties.UseAdvancedMode = DevExpress.Utils.DefaultBoolean.True
                     item.Properties.AdvancedModeOptions.Label = field
-                    item.Properties.Mask.EditMask = "hh:mm:ss"
+                    item.Properties.Mask.EditMask = "HH:mm:ss"
                     item.Properties.Mask.UseMaskAsDisplayFormat = True
                     item.EditValue = DBNull.Value
                     item.EnterMoveNextControl = True

@@ -481,9 +481,8 @@ salah:
         START_DATE.EditValue = SafeGet(D1View, "start_date")
         TEAM_LEADER.EditValue = SafeGet(D1View, "team_leader_code")
 
-        ' The check compares text, so it only matches when the value formats exactly as the
-        ' default date and time. An empty or default date is then cleared, so the editor shows a
-        ' blank instead of year 0001.
+        ' A group without dates gives "" here (the view's dates are nullable), so the editor shows a
+        ' blank. The text check below only clears a default date formatted as in the invariant culture.
         If EFFECTIVE_DATE.EditValue IsNot Nothing AndAlso EFFECTIVE_DATE.EditValue.ToString() = "01/01/0001 00:00:00" Then
             EFFECTIVE_DATE.EditValue = Nothing
         End If

@@ -125,7 +125,7 @@ Public Class bon_permintaan_app
     End Property
 
     <Column("item_code")> _
-    Public Property last_print_date() As String
+    Public Property item_code() As String
         Get
             Return _last_print_date
         End Get
@@ -135,7 +135,7 @@ Public Class bon_permintaan_app
     End Property
 
     <Column("name_code")> _
-    Public Property last_print_time() As String
+    Public Property name_code() As String
         Get
             Return _last_print_time
         End Get

@@ -78,7 +78,7 @@ CREATE TABLE detail_bon_hist (id text PRIMARY KEY DEFAULT nextval('id_seq')::tex
 -- Plant codes, plant numbering, classes (t1/t11..t120), productive units, equipment register
 CREATE TABLE plant_code (kode text PRIMARY KEY, keterangan text);
 CREATE TABLE plant_code1 (plant_code text NOT NULL REFERENCES plant_code ON UPDATE CASCADE ON DELETE CASCADE, keterangan text,
-  kode text PRIMARY KEY);
+  kode text, PRIMARY KEY (plant_code, kode));
 CREATE TABLE plant_number (kode_eq_class text PRIMARY KEY,
   lv1_name text NOT NULL DEFAULT '', lv2_name text NOT NULL DEFAULT '', lv3_name text NOT NULL DEFAULT '',
   lv4_name text NOT NULL DEFAULT '', lv5_name text NOT NULL DEFAULT '', lv6_name text NOT NULL DEFAULT '',
@@ -127,7 +127,7 @@ CREATE TABLE apl_level1 (kode text PRIMARY KEY DEFAULT nextval('id_seq')::text, 
 -- Job codes and risk classification (a1 captions, a11..a110 values)
 CREATE TABLE job_code (kode text PRIMARY KEY, keterangan text);
 CREATE TABLE job_code1 (job_code text NOT NULL REFERENCES job_code ON UPDATE CASCADE ON DELETE CASCADE, keterangan text,
-  kode text PRIMARY KEY);
+  kode text, PRIMARY KEY (job_code, kode));
 CREATE TABLE a1 (id text PRIMARY KEY, a11 text, a12 text, a13 text, a14 text, a15 text, a16 text, a17 text, a18 text, a19 text, a110 text);
 CREATE TABLE a11 (kode text PRIMARY KEY, keterangan text);
 CREATE TABLE a12 (LIKE a11 INCLUDING ALL); CREATE TABLE a13 (LIKE a11 INCLUDING ALL); CREATE TABLE a14 (LIKE a11 INCLUDING ALL);

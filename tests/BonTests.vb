@@ -1,145 +1,573 @@
 Imports System.Reflection
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraReports.UserDesigner
 
+' Purchase requisitions (BonPermintaan), their approval (AppBon) and the report layouts (CustomReport).
 Public Class BonTests
-    ' Right-clicks (or clicks the row header of) a row of a grid, as a user does.
-    Private Shared Sub Click(grid As DevExpress.XtraGrid.GridControl, row As Integer, Optional header As Boolean = False)
+    Private Shared ReadOnly Year As String = Format(Now, "yyyy")
+    Private Shared opened, said As String
+
+    Private Shared Function All(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
+    End Function
+    Private Shared Function Table(grid As DevExpress.XtraGrid.GridControl) As DataGridView
         Dialogs.Pump(100)
-        Dim g = Controls(grid).OfType(Of DataGridView).First()
-        Dim r = g.GetCellDisplayRectangle(If(header, -1, 0), row, False)
+        Return All(grid).OfType(Of DataGridView).First()
+    End Function
+    ' Right-clicks a row (the grid's popup menu opens), or clicks its row header (the row expands), as a user does.
+    Private Shared Sub Click(grid As DevExpress.XtraGrid.GridControl, row As Integer, Optional header As Boolean = False)
+        Dim g = Table(grid), r = g.GetCellDisplayRectangle(If(header, -1, 0), row, False)
         Dim e As New MouseEventArgs(If(header, MouseButtons.Left, MouseButtons.Right), 1, r.X + 5, r.Y + r.Height \ 2, 0)
         Dim invoke = Sub(m As String, a As Object) GetType(DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {a})
-        If header Then invoke("OnRowHeaderMouseClick", New DataGridViewCellMouseEventArgs(-1, row, 5, 5, e)) : Dialogs.Pump(100) : Return
-        invoke("OnMouseDown", e) : invoke("OnMouseUp", e)
+        If header Then invoke("OnRowHeaderMouseClick", New DataGridViewCellMouseEventArgs(-1, row, 5, 5, e)) Else invoke("OnMouseDown", e) : invoke("OnMouseUp", e)
         Dialogs.Pump(100)
     End Sub
-    Private Shared Function Controls(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Controls(x)))
-    End Function
-    Private Shared Sub Menu(popup As ContextMenuStrip, caption As String)
+    Private Shared Sub Menu(grid As DevExpress.XtraGrid.GridControl, row As Integer, popup As ContextMenuStrip, caption As String)
+        Click(grid, row)
         popup.Items.OfType(Of ToolStripMenuItem).First(Function(i) i.Text = caption).PerformClick()
         popup.Close()
+        Dialogs.Pump(200)
+    End Sub
+    ' The text a grid shows in a cell, by column caption.
+    Private Shared Function Cell(grid As DevExpress.XtraGrid.GridControl, row As Integer, caption As String) As String
+        Dim g = Table(grid)
+        Return Convert.ToString(g(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = caption).Index, row).FormattedValue)
+    End Function
+    ' When the report designer opens: keeps the layout it shows in opened, types the given layout and closes the window,
+    ' then answers OK to the message shown while it closes and keeps its text in said (the Dialogs helper can't: the
+    ' message comes up inside its own answer).
+    Private Shared Sub Design(layout As String)
+        opened = Nothing : said = Nothing
+        Dim t As New Timer With {.Interval = 50, .Enabled = True}, d As XRDesignFormEx = Nothing
+        AddHandler t.Tick, Sub()
+                               If d Is Nothing Then
+                                   d = Application.OpenForms.OfType(Of XRDesignFormEx).FirstOrDefault()
+                                   If d Is Nothing Then Return
+                                   Dim box = All(d).OfType(Of TextBox).First()
+                                   opened = box.Text : box.Text = layout
+                                   d.BeginInvoke(New Action(AddressOf d.Close))
+                                   Return
+                               End If
+                               Dim m = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Modal AndAlso x IsNot d)
+                               If m IsNot Nothing Then
+                                   said = CStr(m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m))
+                                   m.DialogResult = DialogResult.OK
+                               End If
+                               If m IsNot Nothing OrElse d.IsDisposed OrElse Not d.Visible Then t.Dispose()
+                           End Sub
     End Sub
 
-    <Fact>
-    Public Sub Probe()
-        Db.Fresh()
+    Private Shared Sub Requisition(no As String, Optional tanggal As String = Nothing, Optional app As String = Nothing)
+        Db.Run("insert into master_barang (kode_barang, nama_barang, satuan) values ('B1','Bolt','PCS') on conflict do nothing")
+        Db.Run("insert into bon_permintaan (no_bon, region, tanggal) values (@p0, 'R1', coalesce(@p1::date, current_date));
+                insert into detail_bon (id, no_bon, kode_barang, qty, est_tanggal) values (@p0 || '01', @p0, 'B1', 4, '2026-03-05')", no, tanggal)
+        If app = "closed" Then
+            Db.Run("insert into detail_bon_app (id_bon, qty, os_bon, close, qty_close) values (@p0 || '01', 3, 0, true, 3)", no)
+        ElseIf app IsNot Nothing Then
+            Db.Run("insert into detail_bon_app (id_bon, qty, os_bon) values (@p0 || '01', 3, 3)", no)
+        End If
+    End Sub
+    Private Shared Function Entry() As BonPermintaan
         Db.Run("insert into region values ('R1','North'); insert into eq_district values ('D1','Dist'); insert into warehouse values ('W1','Main')")
-        Db.Run("insert into master_barang (kode_barang, nama_barang, satuan) values ('B1','Bolt','PCS'), ('B2','Nut','PCS')")
+        Db.Run("insert into master_barang (kode_barang, nama_barang, satuan) values ('B1','Bolt','PCS'), ('B2','Nut','SET') on conflict do nothing")
         Dim f = Ui.Open(Of BonPermintaan)()
-        Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
-            f.REGION.ShowPopup() : f.REGION.ClosePopup() : f.REGION.EditValue = "R1"
-            f.DISTRICT.ShowPopup() : f.DISTRICT.ClosePopup() : f.DISTRICT.EditValue = "D1"
-            f.WAREHOUSE.ShowPopup() : f.WAREHOUSE.ClosePopup() : f.WAREHOUSE.EditValue = "W1"
-            Console.WriteLine("region text " & f.REGION.Text)
-            Dialogs.Pump(300)
-            f.ITEM_MASTER.EditValue = "B1"
-            Console.WriteLine("unit " & f.TSATUAN.Text & " soh " & f.SOH.Text)
-            f.QTY.Text = "3" : f.REMARKS.Text = "need"
-            f.TGL_ESTIMASI.EditValue = Date.Today
-            f.tombol_input_grid.PerformClick()
-            Console.WriteLine("row0 " & f.D1View.GetRowCellValue(0, "kode_barang").ToString)
-            f.tombol_proses.PerformClick()
-            Dialogs.Pump(200)
-            Console.WriteLine(String.Join("|", d.Shown))
-        End Using
-        Console.WriteLine(Db.Value("select string_agg(no_bon, ',') from bon_permintaan"))
-        f.XTC.SelectedTabPageIndex = 1
-        f.tombol_view_data.PerformClick()
-        Dialogs.Pump(500)
-        Console.WriteLine("D2 rows " & f.D2View.RowCount)
-        Click(f.D2, 0, True)
-        Dim dv = CType(f.D2View.GetDetailView(0, 1), DevExpress.XtraGrid.Views.Grid.GridView)
-        Console.WriteLine("hist " & If(dv Is Nothing, "none", dv.RowCount & " " & dv.GetRowCellValue(0, "description")))
-        Click(f.D2, 0)
-        Console.WriteLine("menu " & String.Join(",", f.PU_Option.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text)))
-        f.Close()
+        Dialogs.Pump(200)
+        Return f
+    End Function
+    Private Shared Sub Line(f As BonPermintaan, item As String, qty As String)
+        f.ITEM_MASTER.EditValue = item : f.QTY.Text = qty : f.REMARKS.Text = "for pump" : f.TGL_ESTIMASI.EditValue = New Date(2026, 3, 5)
+        f.tombol_input_grid.PerformClick()
     End Sub
-
-    <Fact>
-    Public Sub Probe2()
-        Db.Fresh()
-        Db.Run("insert into master_barang (kode_barang, nama_barang, satuan) values ('B1','Bolt','PCS')")
-        Db.Run("insert into bon_permintaan (no_bon, region) values ('20260000001','R1'); insert into detail_bon (id, no_bon, kode_barang, qty, est_tanggal) values ('2026000000101','20260000001','B1',4,current_date)")
-        Db.Run("insert into detail_bon_app (id_bon, qty, os_bon) values ('2026000000101',4,4)")
-        Db.Run("insert into custom_laporan (reff_table, keterangan, utama, design, q) values ('Purchase Requisition','Std',true,'<x/>','select no_bon, region from bon_permintaan where no_bon = @no_bon')")
-        Db.Run("insert into pass values ('Reprint Purchase Requisition','k1')")
-        Dim f = Ui.Open(Of BonPermintaan)()
-        Console.WriteLine("layout " & f.NamaLaporan.Text)
+    Private Shared Sub Place(f As BonPermintaan)
+        For Each ed In {f.REGION, f.DISTRICT, f.WAREHOUSE}
+            ed.ShowPopup() : ed.ClosePopup()
+        Next
+        f.REGION.EditValue = "R1" : f.DISTRICT.EditValue = "D1" : f.WAREHOUSE.EditValue = "W1"
+    End Sub
+    Private Shared Function View(f As BonPermintaan) As BonPermintaan
         f.XTC.SelectedTabPageIndex = 1
         f.tombol_view_data.PerformClick()
         Dialogs.Pump(300)
-        Click(f.D2, 0)
-        Menu(f.PU_Option, "Print Purchase Requisition")
-        Console.WriteLine("tab " & f.XTC.SelectedTabPageIndex & " " & f.NO_BON_CETAK.Text & " " & f.PC.Controls(0).Text)
-        Using d As New Dialogs(DialogResult.OK, "k1", DialogResult.OK, "bad")
-            f.tmbol_cetak_asli.PerformClick()
-            Console.WriteLine(Db.Value("select cetak from bon_permintaan"))
-            f.tmbol_cetak_asli.PerformClick()
-            Dialogs.Pump(200)
-            f.tmbol_cetak_asli.PerformClick()
-            Dialogs.Pump(200)
-            Console.WriteLine(Db.Value("select cetak from bon_permintaan") & String.Join("|", d.Shown))
-            Click(f.D2, 0, True)
-        End Using
-        Console.WriteLine(Db.Value("select string_agg(keterangan, ',') from bon_permintaan_hist"))
+        Return f
+    End Function
+
+    ' ---- BonPermintaan ----
+    <Fact>
+    Public Sub ChoosesRegionDistrictAndWarehouse()
+        Db.Fresh()
+        Dim f = Entry()
+        Place(f)
+        Assert.Equal("R1 - North", f.REGION.Text)
+        Assert.Equal("D1 - Dist", f.DISTRICT.Text)
+        Assert.Equal("W1 - Main", f.WAREHOUSE.Text)
         f.Close()
     End Sub
 
     <Fact>
-    Public Sub Probe3()
+    Public Sub ChoosingAnItemShowsItsUnitAndStock()
         Db.Fresh()
-        Db.Run("insert into master_barang (kode_barang, nama_barang, satuan) values ('B1','Bolt','PCS')")
-        Db.Run("insert into bon_permintaan (no_bon, region) values ('20260000001','R1'); insert into detail_bon (id, no_bon, kode_barang, qty, est_tanggal) values ('2026000000101','20260000001','B1',4,'2026-03-05')")
+        Dim f = Entry()
+        f.ITEM_MASTER.EditValue = "B2"
+        Assert.Equal("Nut", f.ITEM_MASTER.Text)
+        Assert.Equal("SET", f.TSATUAN.Text)
+        Assert.NotEqual("", f.SOH.Text)
+        Assert.NotEqual("", f.AVAILABLE.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AddsLinesAndRemovesOne()
+        Db.Fresh()
+        Dim f = Entry()
+        Line(f, "B1", "2") : Line(f, "B2", "5")
+        Assert.Equal("B2", f.D1View.GetRowCellValue(1, "kode_barang"))
+        Assert.Equal(5D, f.D1View.GetRowCellValue(1, "qty"))
+        Assert.Equal("SET", f.D1View.GetRowCellValue(1, "sat"))
+        Using d As New Dialogs(DialogResult.Yes)
+            Menu(f.D1, 0, f.PU_Option, "Delete Purchase Requisition")
+        End Using
+        Assert.Equal("", f.D1View.GetRowCellValue(0, "kode_barang").ToString)
+        Assert.Equal("B2", f.D1View.GetRowCellValue(1, "kode_barang"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SavesNumberedRequisitions()
+        Db.Fresh()
+        Dim f = Entry()
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
+            For Each item In {"B1", "B2"}
+                Place(f) : Line(f, item, "3")
+                f.tombol_proses.PerformClick()
+            Next
+            Assert.Equal({"Requisition has been processed successfully", "Requisition has been processed successfully"}, d.Shown)
+        End Using
+        Dim rows = Db.Query("select b.no_bon, b.region, b.district, b.warehouse, d.id, d.kode_barang, d.qty, h.keterangan from bon_permintaan b
+                             join detail_bon d on d.no_bon = b.no_bon join bon_permintaan_hist h on h.no_bon = b.no_bon order by b.no_bon")
+        Assert.Equal(2, rows.Rows.Count)
+        Assert.Equal({Year & "0000001", "R1", "D1", "W1", Year & "000000101", "B1", 3D, "Create Purchase Requisition"}, rows.Rows(0).ItemArray)
+        Assert.Equal(Year & "0000002", rows.Rows(1)("no_bon"))
+        Assert.Equal("", f.D1View.GetRowCellValue(0, "kode_barang").ToString)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ListsRequisitionsBetweenDatesAndExpandsOne()
+        Db.Fresh()
+        Requisition("20200000001", "2020-01-10")
+        Dim f = Entry()
+        Using d As New Dialogs(DialogResult.OK)
+            Place(f) : Line(f, "B2", "7")
+            f.tombol_proses.PerformClick()
+        End Using
+        f.DARI_TANGGAL.EditValue = Date.Today.AddDays(-1) : f.SD_TANGGAL.EditValue = Date.Today
+        View(f)
+        Assert.Equal(1, f.D2View.RowCount)
+        Assert.Equal(Year & "0000001", f.D2View.GetRowCellValue(0, "purchase_requisition_no"))
+        Click(f.D2, 0, header:=True)
+        Dim items = CType(f.D2View.GetDetailView(0, 0), GridView), history = CType(f.D2View.GetDetailView(0, 1), GridView)
+        Assert.Equal({"B2", "Nut"}, {items.GetRowCellValue(0, "item_code"), items.GetRowCellValue(0, "item")})
+        Assert.Equal(7D, items.GetRowCellValue(0, "qty"))
+        Assert.Equal("Create Purchase Requisition", history.GetRowCellValue(0, "description"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CancelsARequisition()
+        Db.Fresh()
+        Requisition("20260000007")
+        Dim f = View(Entry())
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
+            Menu(f.D2, 0, f.PU_Option, "Delete Purchase Requisition")
+            Assert.Equal({"Do you want to cancel Requisition No : 20260000007?", "The data was canceled successfully"}, d.Shown)
+        End Using
+        Dialogs.Pump(300)
+        Assert.Equal(0L, Db.Value("select count(*) from bon_permintaan"))
+        Assert.Equal(0L, Db.Value("select count(*) from detail_bon"))
+        Assert.Equal(0, f.D2View.RowCount)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ChoosesAReportLayout()
+        Db.Fresh()
+        Db.Run("insert into custom_laporan (id, reff_table, keterangan, utama) values ('1','Purchase Requisition','Plain',false),
+                ('2','Purchase Requisition','Signed',true), ('3','Purchase Order','PO form',true)")
+        Dim f = Entry()
+        Assert.Equal("Signed", f.NamaLaporan.Text)
+        f.NamaLaporan.ShowPopup() : f.NamaLaporan.ClosePopup()
+        Assert.Equal(2, f.NamaLaporan.Properties.View.RowCount)
+        f.NamaLaporan.EditValue = "1"
+        Assert.Equal("Plain", f.NamaLaporan.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PreviewsARequisition()
+        Db.Fresh()
+        Requisition("20260000003")
+        Db.Run("insert into custom_laporan (reff_table, keterangan, utama, q) values ('Purchase Requisition','Std',true,
+                'select no_bon, region from bon_permintaan where no_bon = @no_bon')")
+        Dim f = View(Entry())
+        Menu(f.D2, 0, f.PU_Option, "Print Purchase Requisition")
+        Assert.Equal(2, f.XTC.SelectedTabPageIndex)
+        Assert.Equal("20260000003", f.NO_BON_CETAK.Text)
+        Assert.True(f.tmbol_cetak_asli.Enabled)
+        Assert.Contains("20260000003 | R1", f.PC.Controls(0).Text)
+        f.Close()
+    End Sub
+
+    ' No printer is installed where the tests run: the report tool says so (the first OK of each print).
+    <Fact>
+    Public Sub PrintsThenReprintsWithTheKey()
+        Db.Fresh()
+        Requisition("20260000004", app:="approved")
+        Db.Run("insert into custom_laporan (reff_table, keterangan, utama, q) values ('Purchase Requisition','Std',true,'select 1')")
+        Db.Run("insert into pass values ('Reprint Purchase Requisition','k1')")
+        Dim f = View(Entry())
+        Menu(f.D2, 0, f.PU_Option, "Print Purchase Requisition")
+        Using d As New Dialogs(DialogResult.OK, "k1", DialogResult.OK)
+            f.tmbol_cetak_asli.PerformClick()
+            Assert.Equal(1, Db.Value("select cetak from bon_permintaan"))
+            f.tmbol_cetak_asli.PerformClick()
+            Assert.Equal("Please enter the key code:", d.Shown(1))
+        End Using
+        Assert.Equal(2, Db.Value("select cetak from bon_permintaan"))
+        Assert.Equal("Print Purchase Requisition,Reprint Purchase Requisition",
+                     Db.Value("select string_agg(keterangan, ',' order by keterangan) from bon_permintaan_hist"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintIsRefusedForUnapprovedLinesAndAWrongKey()
+        Db.Fresh()
+        Requisition("20260000005")
+        Db.Run("insert into custom_laporan (reff_table, keterangan, utama, q) values ('Purchase Requisition','Std',true,'select 1')")
+        Db.Run("insert into pass values ('Reprint Purchase Requisition','k1')")
+        Dim f = View(Entry())
+        Menu(f.D2, 0, f.PU_Option, "Print Purchase Requisition")
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK, "bad", DialogResult.OK)
+            f.tmbol_cetak_asli.PerformClick()
+            Assert.Equal("Cannot proceed, number of items not approved = 1 item(s)", d.Shown(0))
+            Db.Run("insert into detail_bon_app (id_bon, qty, os_bon) values ('2026000000501', 4, 4)")
+            f.tmbol_cetak_asli.PerformClick()
+            f.tmbol_cetak_asli.PerformClick()
+            Assert.Equal("Wrong Password !!!", d.Shown.Last())
+        End Using
+        Assert.Equal(1, Db.Value("select cetak from bon_permintaan"))
+        f.XTC.SelectedTabPageIndex = 1
+        Click(f.D2, 0, header:=True)
+        Dim history = CType(f.D2View.GetDetailView(0, 1), GridView)
+        Assert.Equal({1, "Print Purchase Requisition"}, {history.RowCount, history.GetRowCellValue(0, "description")})
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SaveAndInputGridRequireTheirFields()
+        Db.Fresh()
+        Dim f = Entry()
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK)
+            Line(f, "B1", "1")
+            f.tombol_input_grid.PerformClick()
+            f.ITEM_MASTER.EditValue = "B1" : f.tombol_input_grid.PerformClick()
+            f.TGL_ESTIMASI.EditValue = Date.Today : f.tombol_input_grid.PerformClick()
+            f.QTY.Text = "1" : f.tombol_input_grid.PerformClick()
+            f.REMARKS.Text = "again" : f.tombol_input_grid.PerformClick()
+            f.tombol_proses.PerformClick()
+            f.REGION.ShowPopup() : f.REGION.ClosePopup() : f.REGION.EditValue = "R1" : f.tombol_proses.PerformClick()
+            f.DISTRICT.ShowPopup() : f.DISTRICT.ClosePopup() : f.DISTRICT.EditValue = "D1" : f.tombol_proses.PerformClick()
+            Assert.Equal({"Item Name has not been selected/entered", "Estimated Date has not been selected", "Quantity has not been entered",
+                          "Remarks has not been entered", "This item already exists", "Region is required", "District is required", "Warehouse is required"}, d.Shown)
+        End Using
+        Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            Menu(f.D1, 0, f.PU_Option, "Delete Purchase Requisition")
+            Place(f) : f.tombol_proses.PerformClick()
+            Assert.Equal("Item Request List is empty", d.Shown.Last())
+        End Using
+        Assert.Equal(0L, Db.Value("select count(*) from bon_permintaan"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RequisitionRightsComeFromSja()
+        Db.Fresh()
+        Requisition("20260000006")
+        Db.Run("insert into s_ja (kode1, kode2, view1) values ('clerk_bon', 'modulMaintenance.BonPermintaan', true)")
+        Db.LoginAs("clerk_bon")
+        Dim f = Entry()
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
+            Place(f) : Line(f, "B1", "1")
+            f.tombol_proses.PerformClick()
+            View(f)
+            Menu(f.D2, 0, f.PU_Option, "Delete Purchase Requisition")
+            Assert.Equal({"Access Locked", "Access Locked"}, d.Shown)
+        End Using
+        Assert.Equal(1L, Db.Value("select count(*) from bon_permintaan"))
+        f.Close()
+        Db.Run("update s_ja set view1 = false")
+        f = Ui.Open(Of BonPermintaan)()
+        f.REGION.ShowPopup() : f.REGION.ClosePopup()
+        Assert.Null(f.REGION.Properties.DataSource)
+        Assert.Null(f.ITEM_MASTER.Properties.DataSource)
+        f.Close()
+    End Sub
+
+    ' ---- AppBon ----
+    Private Shared Function Approvals() As AppBon
         Dim f = Ui.Open(Of AppBon)()
         f.tombol_view_data.PerformClick()
         Dialogs.Pump(300)
-        Dim g = Controls(f.D2).OfType(Of DataGridView).First()
-        Console.WriteLine("rows " & f.D2View.RowCount & " " & String.Join(",", g.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText & "=" & Convert.ToString(g(c.Index, 0).FormattedValue))))
-        Using d As New Dialogs("9", DialogResult.OK, "3", DialogResult.OK)
-            Click(f.D2, 0)
-            Console.WriteLine("menu " & String.Join(",", f.PU_Option.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text)))
-            Menu(f.PU_Option, "Approve Purchase Requisition")
-            Click(f.D2, 0)
-            Menu(f.PU_Option, "Approve Purchase Requisition")
-            Dialogs.Pump(300)
-            Console.WriteLine(String.Join("|", d.Shown) & " status " & f.D2View.GetRowCellValue(0, "status"))
-        End Using
-        Console.WriteLine(Db.Value("select qty from detail_bon_app"))
-        f.XTC.SelectedTabPageIndex = 1
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ListsLinesForApprovalBetweenDates()
+        Db.Fresh()
+        Requisition("20260000001") : Requisition("20200000001", "2020-01-10")
+        Dim f = Ui.Open(Of AppBon)()
+        f.DARI_TANGGAL.EditValue = Date.Today.AddDays(-1) : f.SD_TANGGAL.EditValue = Date.Today
         f.tombol_view_data.PerformClick()
         Dialogs.Pump(300)
-        Console.WriteLine("hist " & f.D1View.RowCount & " " & f.D1View.GetRowCellValue(0, "description"))
-        f.XTC.SelectedTabPageIndex = 0
-        Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
-            Click(f.D2, 0)
-            Menu(f.PU_Option, "Close Purchase Requisition")
-            Dialogs.Pump(300)
-            Console.WriteLine(String.Join("|", d.Shown) & " status " & f.D2View.GetRowCellValue(0, "status") & " hist rows " & f.D1View.RowCount)
-        End Using
+        Assert.Equal(1, f.D2View.RowCount)
+        Assert.Equal("2026000000101", Cell(f.D2, 0, "ID"))
+        Assert.Equal("B1", Cell(f.D2, 0, "ITEM CODE"))
+        Assert.Equal("Bolt", Cell(f.D2, 0, "NAME CODE"))
+        Assert.Equal("05 Mar 2026", Cell(f.D2, 0, "ESTIMATED DATE OF USE"))
+        Assert.Equal("Not Approved", Cell(f.D2, 0, "STATUS"))
         f.Close()
     End Sub
 
     <Fact>
-    Public Sub Probe4()
+    Public Sub ApprovesALineWithAQuantity()
         Db.Fresh()
-        Db.Run("insert into custom_laporan (reff_table, keterangan, design, q) values ('Purchase Requisition','Std','<a/>','select 1')")
+        Requisition("20260000001")
+        Dim f = Approvals()
+        Using d As New Dialogs("3", DialogResult.OK)
+            Menu(f.D2, 0, f.PU_Option, "Approve Purchase Requisition")
+            Assert.Equal({"Enter Approved Quantity (Max 4):", "Qty updated successfully."}, d.Shown)
+        End Using
+        Assert.Equal({3D, 3D, False}, Db.Query("select qty, os_bon, close from detail_bon_app where id_bon = '2026000000101'").Rows(0).ItemArray)
+        Assert.Equal("Approve Purchase Requisition", Db.Value("select keterangan from detail_bon_hist where no_transaksi = '2026000000101'"))
+        Dialogs.Pump(200)
+        Assert.Equal("Approved", Cell(f.D2, 0, "STATUS"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CancelsAnApprovalWithQuantityZero()
+        Db.Fresh()
+        Requisition("20260000001", app:="approved")
+        Dim f = Approvals()
+        Using d As New Dialogs("0", DialogResult.OK)
+            Menu(f.D2, 0, f.PU_Option, "Approve Purchase Requisition")
+        End Using
+        Assert.Equal(0L, Db.Value("select count(*) from detail_bon_app"))
+        Assert.Equal("Cancel Approve Purchase Requisition", Db.Value("select keterangan from detail_bon_hist"))
+        Dialogs.Pump(200)
+        Assert.Equal("Not Approved", Cell(f.D2, 0, "STATUS"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ClosesALine()
+        Db.Fresh()
+        Requisition("20260000001", app:="approved")
+        Dim f = Approvals()
+        f.XTC.SelectedTabPageIndex = 1 : f.tombol_view_data.PerformClick() : f.XTC.SelectedTabPageIndex = 0
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
+            Menu(f.D2, 0, f.PU_Option, "Close Purchase Requisition")
+            Assert.Equal({"Close Purchase Requisition: 2026000000101?", "Purchase Requisition closed successfully."}, d.Shown)
+        End Using
+        Assert.Equal({True, 0D, 3D, "postgres"}, Db.Query("select close, os_bon, qty_close, nk_close from detail_bon_app").Rows(0).ItemArray)
+        Assert.Equal("Close Purchase Requisition", Db.Value("select keterangan from detail_bon_hist"))
+        Dialogs.Pump(200)
+        Assert.Equal("Closed", Cell(f.D2, 0, "STATUS"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ReopensAClosedLine()
+        Db.Fresh()
+        Requisition("20260000001", app:="closed")
+        Dim f = Approvals()
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
+            Menu(f.D2, 0, f.PU_Option, "Cancel Close Purchase Requisition")
+            Assert.Equal("Purchase Requisition reopened successfully.", d.Shown.Last())
+        End Using
+        Assert.Equal({False, 3D, 0D}, Db.Query("select close, os_bon, qty_close from detail_bon_app").Rows(0).ItemArray)
+        Assert.Equal("Reopen Purchase Requisition", Db.Value("select keterangan from detail_bon_hist"))
+        Dialogs.Pump(200)
+        Assert.Equal("Approved", Cell(f.D2, 0, "STATUS"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ShowsTheApprovalHistory()
+        Db.Fresh()
+        Db.Run("insert into detail_bon_hist (keterangan, no_transaksi) values ('Approve Purchase Requisition', '2026000000101');
+                insert into detail_bon_hist (keterangan, no_transaksi, tanggal) values ('Close Purchase Requisition', '2020000000101', '2020-01-10')")
+        Dim f = Ui.Open(Of AppBon)()
+        f.XTC.SelectedTabPageIndex = 1
+        f.tombol_view_data.PerformClick()
+        Dialogs.Pump(300)
+        Assert.Equal(1, f.D1View.RowCount)
+        Assert.Equal("Approve Purchase Requisition", Cell(f.D1, 0, "DESCRIPTION"))
+        Assert.Equal("2026000000101", Cell(f.D1, 0, "TRANSACTION NO"))
+        Assert.Equal(Format(Now, "dd MMM yyyy"), Cell(f.D1, 0, "TRANSACTION DATE"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ApprovalRefusesWrongQuantitiesAndStates()
+        Db.Fresh()
+        Requisition("20260000001") : Requisition("20260000002", app:="approved")
+        Dim f = Approvals()
+        Dim open = If(Cell(f.D2, 0, "ID") = "2026000000101", 0, 1)
+        Using d As New Dialogs("9", DialogResult.OK, "x", DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK)
+            Menu(f.D2, open, f.PU_Option, "Approve Purchase Requisition")
+            Menu(f.D2, open, f.PU_Option, "Approve Purchase Requisition")
+            Menu(f.D2, open, f.PU_Option, "Close Purchase Requisition")
+            Menu(f.D2, 1 - open, f.PU_Option, "Cancel Close Purchase Requisition")
+            Assert.Equal({"Approved quantity cannot exceed 4.", "Invalid number.", "Cannot close. Purchase Requisition has not been approved yet.",
+                          "Cannot reopen. Purchase Requisition is not closed."}, {d.Shown(1), d.Shown(3), d.Shown(5), d.Shown(7)})
+        End Using
+        Assert.Equal(1L, Db.Value("select count(*) from detail_bon_app where not close"))
+        Assert.Equal(0L, Db.Value("select count(*) from detail_bon_hist"))
+        f.Close()
+    End Sub
+
+    ' ---- CustomReport ----
+    Private Shared Sub Layouts()
+        Db.Run("insert into custom_laporan (id, reff_table, keterangan, utama, asli, design, q) values
+                ('1','Purchase Requisition','Plain',true,false,'<a/>','select 1'), ('2','Purchase Requisition','Signed',false,false,null,null),
+                ('3','Purchase Order','PO form',true,false,null,null), ('4','Purchase Order','Original',false,true,'<o/>','select 2')")
+    End Sub
+    Private Shared Function Row(f As CustomReport, id As String) As Integer
+        Return Enumerable.Range(0, f.D1View.RowCount).First(Function(i) f.D1View.GetRowCellValue(i, "id").ToString = id)
+    End Function
+
+    <Fact>
+    Public Sub ListsTheReportLayouts()
+        Db.Fresh()
+        Layouts()
         Dim f = Ui.Open(Of CustomReport)()
-        Console.WriteLine("rows " & f.D1View.RowCount & " items " & String.Join(",", f.REFF_TABLE.Properties.Items.Cast(Of Object)))
-        Using d As New Dialogs("<b/>", DialogResult.OK)
-            f.REFF_TABLE.Text = "Purchase Order" : f.NAMA_REPORT.Text = "PO"
+        Assert.Equal(4, f.D1View.RowCount)
+        Assert.Equal({"Purchase Order", "Purchase Order", "Purchase Requisition", "Purchase Requisition"},
+                     Enumerable.Range(0, 4).Select(Function(i) f.D1View.GetRowCellValue(i, "reff_table")))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DesignsANewLayout()
+        Db.Fresh()
+        Dim f = Ui.Open(Of CustomReport)()
+        f.REFF_TABLE.Text = "Purchase Order" : f.NAMA_REPORT.Text = "PO signed"
+        Design("<po/>")
+        f.tombol_simpan.PerformClick()
+        Assert.Equal("The custom report was created successfully", said)
+        Assert.Equal({"Purchase Order", "PO signed", False, False, "<po/>"}, Db.Query("select reff_table, keterangan, asli, utama, design from custom_laporan").Rows(0).ItemArray)
+        Assert.Equal(1, f.D1View.RowCount)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EditsALayoutsDesign()
+        Db.Fresh()
+        Layouts()
+        Dim f = Ui.Open(Of CustomReport)()
+        Design("<b/>")
+        Menu(f.D1, Row(f, "1"), f.PU_Option, "Edit Custom Report")
+        Assert.Equal("The custom report was edited successfully", said)
+        Assert.Equal("<a/>", opened)
+        Assert.Equal("<b/>", Db.Value("select design from custom_laporan where id = '1'"))
+        Assert.Equal(4L, Db.Value("select count(*) from custom_laporan"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DeletesALayout()
+        Db.Fresh()
+        Layouts()
+        Dim f = Ui.Open(Of CustomReport)()
+        Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            Menu(f.D1, Row(f, "2"), f.PU_Option, "Delete Custom Report")
+            Assert.Equal("Erase Data Successfully", d.Shown.Last())
+        End Using
+        Assert.Equal("1,3,4", Db.Value("select string_agg(id, ',' order by id) from custom_laporan"))
+        Assert.Equal(3, f.D1View.RowCount)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MakesALayoutTheDefaultOfItsTable()
+        Db.Fresh()
+        Layouts()
+        Dim f = Ui.Open(Of CustomReport)()
+        Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            Menu(f.D1, Row(f, "2"), f.PU_Option, "Set To Default")
+            Assert.Equal("Success", d.Shown.Last())
+        End Using
+        Assert.Equal("2,3", Db.Value("select string_agg(id, ',' order by id) from custom_laporan where utama"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EditsALayoutsDataQuery()
+        Db.Fresh()
+        Layouts()
+        Dim f = Ui.Open(Of CustomReport)()
+        Menu(f.D1, Row(f, "1"), f.PU_Option, "Edit Query")
+        Assert.Equal("select 1", f.MMQuery.Text)
+        Assert.True(f.tombol_simpan_query.Enabled)
+        f.MMQuery.Text = "select * from bon_permintaan where no_bon = @no_bon"
+        Using d As New Dialogs(DialogResult.OK)
+            f.tombol_simpan_query.PerformClick()
+        End Using
+        Assert.Equal("select * from bon_permintaan where no_bon = @no_bon", Db.Value("select q from custom_laporan where id = '1'"))
+        Assert.Equal("", f.MMQuery.Text)
+        Assert.False(f.tombol_simpan_query.Enabled)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LayoutsNeedTableAndNameAndOriginalsStayUnchanged()
+        Db.Fresh()
+        Layouts()
+        Dim f = Ui.Open(Of CustomReport)()
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
             f.tombol_simpan.PerformClick()
-            Dialogs.Pump(200)
-            Console.WriteLine(String.Join("|", d.Shown))
+            f.REFF_TABLE.Text = "Purchase Order" : f.tombol_simpan.PerformClick()
+            Assert.Equal({"Chosee Refference Table !", "Please Fill Report Name !"}, d.Shown)
         End Using
-        Console.WriteLine(Db.Value("select string_agg(id || ':' || reff_table || ':' || keterangan || ':' || design, ',') from custom_laporan"))
-        Using d As New Dialogs("<c/>", DialogResult.OK)
-            Click(f.D1, 1)
-            Console.WriteLine("menu " & String.Join(",", f.PU_Option.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text)) & f.D1View.GetFocusedDataRow()("keterangan"))
-            Menu(f.PU_Option, "Edit Custom Report")
-            Dialogs.Pump(200)
-            Console.WriteLine(String.Join("|", d.Shown))
+        Menu(f.D1, Row(f, "4"), f.PU_Option, "Edit Query")
+        Assert.Equal({"select 2", "True", "False"}, {f.MMQuery.Text, f.MMQuery.ReadOnly.ToString, f.tombol_simpan_query.Enabled.ToString})
+        Design("<changed/>")
+        Menu(f.D1, Row(f, "4"), f.PU_Option, "Edit Custom Report")
+        Assert.Equal({"<o/>", Nothing}, {opened, said})
+        Assert.Equal("<o/>", Db.Value("select design from custom_laporan where id = '4'"))
+        Assert.Equal(4L, Db.Value("select count(*) from custom_laporan"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LayoutRightsComeFromSja()
+        Db.Fresh()
+        Layouts()
+        Db.Run("insert into s_ja (kode1, kode2, view1) values ('clerk_bon', 'modulMaintenance.CustomReport', true)")
+        Db.LoginAs("clerk_bon")
+        Dim f = Ui.Open(Of CustomReport)()
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK)
+            For Each item In {"Delete Custom Report", "Set To Default", "Edit Custom Report"}
+                Menu(f.D1, Row(f, "2"), f.PU_Option, item)
+            Next
+            Assert.Equal({"Access Locked", "Access Locked", "Access Locked"}, d.Shown)
         End Using
-        Console.WriteLine(Db.Value("select string_agg(id || ':' || reff_table || ':' || keterangan || ':' || design, ',') from custom_laporan"))
+        Assert.Equal("1,3", Db.Value("select string_agg(id, ',' order by id) from custom_laporan where utama"))
+        Assert.Equal(4L, Db.Value("select count(*) from custom_laporan"))
+        f.Close()
+        Db.Run("update s_ja set view1 = false")
+        f = Ui.Open(Of CustomReport)()
+        Assert.Equal(0, f.D1View.RowCount)
         f.Close()
     End Sub
 End Class

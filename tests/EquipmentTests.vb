@@ -47,9 +47,9 @@ Public Class EquipmentTests
         Dialogs.Pump(50)
     End Sub
 
-    ' Presses a key in an editor: the key message goes to its text box, as the message loop delivers it.
-    Private Shared Sub Press(editor As Control, key As Keys)
-        Dim box = editor.Controls.OfType(Of TextBox).First()
+    ' Presses a key in a control (in an editor: in its text box), as the message loop delivers it.
+    Private Shared Sub Press(target As Control, key As Keys)
+        Dim box = If(target.Controls.OfType(Of TextBox).FirstOrDefault(), target)
         Dim m = Message.Create(box.Handle, &H100, CType(key, IntPtr), IntPtr.Zero)
         GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {m})
         Dialogs.Pump(100)
@@ -63,7 +63,12 @@ Public Class EquipmentTests
                                     Dim dlg = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Modal)
                                     If dlg Is Nothing OrElse done Then Return
                                     done = True
-                                    work(dlg)
+                                    Try
+                                        work(dlg)
+                                    Catch
+                                        dlg.Close()
+                                        Throw
+                                    End Try
                                 End Sub
             tm.Start()
             open()
@@ -78,25 +83,26 @@ Public Class EquipmentTests
         Dialogs.Pump(50)
     End Sub
 
-    ' PlantCode and JobCode: add, edit and delete a code, pick it, then add, edit and delete a detail code of it.
+    ' PlantCode and JobCode: add a code, pick it, add a detail code, open both for editing, update both, delete both.
     Private Shared Sub CodesAndDetails(f As Form, table As String, code As String)
         Dim c = Function(n As String) f.GetType().GetProperty(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
         Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.Yes)
             c("tombol_new_rev").PerformClick()
             c("KODE").Text = "AR" : c("KETERANGAN").Text = "Area"
             c("tombol_simpan_rev").PerformClick()
-            ClickCell(c("D1View"), 0, c("tombol_edit_d1r"))
-            c("KODE").Text = code : c("KETERANGAN").Text = "Plant area"
-            c("tombol_simpan_rev").PerformClick()
             ClickCell(c("D1View"), 0, c("tombol_tambah"))
-            Assert.Equal(code, c("KODE1").Text)
+            Assert.Equal("AR", c("KODE1").Text)
             c("KODE3").Text = "N" : c("KETERANGAN1").Text = "North"
             c("tombol_simpan_rev1").PerformClick()
+            ClickCell(c("D1View"), 0, c("tombol_edit_d1r"))
             ClickCell(c("D2View"), 0, c("tombol_edit_d2"))
             c("KETERANGAN1").Text = "North side"
             c("tombol_simpan_rev1").PerformClick()
+            c("KODE").Text = code : c("KETERANGAN").Text = "Plant area"
+            c("tombol_simpan_rev").PerformClick()
             Assert.Equal("N|North side|" & code, String.Join("|", Db.Query("select kode, keterangan, " & table & " from " & table & "1").Rows(0).ItemArray))
             Assert.Equal("Plant area", Db.Value("select keterangan from " & table & " where kode = @p0", code))
+            ClickCell(c("D1View"), 0, c("tombol_tambah"))
             ClickCell(c("D2View"), 0, c("tombol_hapus_d2"))
             Assert.Equal(0, c("D2View").DataRowCount)
             Assert.Empty(d.Shown.Where(Function(t) Not t.Contains("Success") AndAlso t <> "Erase Data ?"))
@@ -138,6 +144,9 @@ Public Class EquipmentTests
         Assert.Equal("Area|Unit|2|3|True|True|AR", String.Join("|", Db.Query("select lv1_name, lv2_name, lv1_size, lv2_size, lv1_valid, lv2_mand, lv1_table from plant_number where kode_eq_class = 'C1'").Rows(0).ItemArray))
         ClickCell(f.D2View, 0, f.tombol_view_plan)
         Assert.Equal("N", f.D3View.GetRowCellValue(0, "kode"))
+        Db.Run("insert into eq_class values ('C2', 'Fan', '')")
+        Press(Dgv(f.D1), Keys.F5)
+        Assert.Equal(2, f.D1View.DataRowCount)
         Dim key = "DevExpress\XtraGrid\Layouts\MainLayout\PlantNumberFRMD1"
         Using d As New Dialogs()
             f.tombol_save_layout_rev.PerformClick()
@@ -462,7 +471,7 @@ Public Class EquipmentTests
         End Using
         InDialog(Of CariPlantCode)(AddressOf f.tombol_cari.PerformClick,
             Sub(c)
-                c.PLAN_CODE11.Text = "XYZ"
+                c.PLAN_CODE11.Text = "X"
                 c.PLAN_CODE16.Text = "2"
                 Assert.Equal("000002", c.D1View.GetRowCellValue(0, "code"))
                 Assert.Equal(1, c.D1View.DataRowCount)
@@ -506,11 +515,8 @@ Public Class EquipmentTests
         End Using
         w.Close()
         Dim s = Ui.Open(Of SEQRegister)()
-        s.EQ_CLASS1.ShowPopup() : s.EQ_CLASS1.ClosePopup()
-        s.EQ_CLASS1.Properties.DataSource = Db.Query("select 'C1' as kode, 'Pump' as keterangan")
-        s.EQ_CLASS1.EditValue = "C1"
-        s.tombol_cari.PerformClick()
-        Assert.Equal(0, s.D1View.DataRowCount)
+        Pick(s.EQ_CLASS1, "C1")
+        Assert.Null(s.EQ_CLASS1.Properties.DataSource)
         s.Close()
     End Sub
 

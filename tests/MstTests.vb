@@ -58,16 +58,22 @@ Public Class MstTests
         Raise(g, "OnCellContentClick", New DataGridViewCellEventArgs(col.Index, row))
     End Sub
 
-    ' Does in the modal dialog T what the user does there, once it shows (ShowDialog holds the caller until it closes).
-    Private Shared Sub InDialog(Of T As Form)(act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 300}
+    ' Opens the modal dialog T, then does there what the user does once it shows (ShowDialog holds open until it closes).
+    Private Shared Sub InDialog(Of T As Form)(open As Action, act As Action(Of T))
+        Dim tm As New Timer With {.Interval = 300}, err As Exception = Nothing
         AddHandler tm.Tick, Sub()
                                 Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
                                 If d Is Nothing Then Return
                                 tm.Dispose()
-                                act(d)
+                                Try
+                                    act(d)
+                                Catch ex As Exception
+                                    err = ex : d.Close()
+                                End Try
                             End Sub
         tm.Start()
+        open()
+        If err IsNot Nothing Then Throw err
     End Sub
 
     Private Shared Function Scalar(sql As String) As String
@@ -121,18 +127,18 @@ Public Class MstTests
             Assert.Equal("", f.EQUIPMENT_NUMBER.Text)
         End Using
         Dim details As New List(Of String)
-        InDialog(Of MSTCariEQ)(Sub(s)
-                                    Pick(s.EQ_CLASS1, "CL")
-                                    s.tombol_cari.PerformClick()
-                                    Dialogs.Pump(300)
-                                    Raise(Table(s.D1), "OnRowHeaderMouseClick", New DataGridViewCellMouseEventArgs(-1, 0, 3, 3, New MouseEventArgs(MouseButtons.Left, 1, 3, 3, 0)))
-                                    For i = 0 To 1
-                                        Dim v = CType(s.D1View.GetDetailView(0, i), DevExpress.XtraGrid.Views.Grid.GridView)
-                                        details.Add(v.GetRowCellValue(0, v.Columns(1).FieldName).ToString())
-                                    Next
-                                    MenuOnRow(s.D1, 0, s.PU_Option, "Select Equipment")
-                                End Sub)
-        f.tombol_cari_equipment.PerformClick()
+        InDialog(Of MSTCariEQ)(AddressOf f.tombol_cari_equipment.PerformClick,
+            Sub(s)
+                Pick(s.EQ_CLASS1, "CL")
+                s.tombol_cari.PerformClick()
+                Dialogs.Pump(300)
+                Raise(Table(s.D1), "OnRowHeaderMouseClick", New DataGridViewCellMouseEventArgs(-1, 0, 3, 3, New MouseEventArgs(MouseButtons.Left, 1, 3, 3, 0)))
+                For i = 0 To 1
+                    Dim v = CType(s.D1View.GetDetailView(0, i), DevExpress.XtraGrid.Views.Grid.GridView)
+                    details.Add(v.GetRowCellValue(0, v.Columns(1).FieldName).ToString())
+                Next
+                MenuOnRow(s.D1, 0, s.PU_Option, "Select Equipment")
+            End Sub)
         Assert.Equal({"Big pump", "Acme"}, details)
         Assert.Equal("EQ1 PL1", f.EQUIPMENT_NUMBER.Text & " " & f.PLANT_NUMBER.Text)
         f.Close()
@@ -144,8 +150,7 @@ Public Class MstTests
         Db.Run(Lookups)
         Db.Run("insert into mst values ('EQ10010HM','EQ1',10,'Oil change','WG','SJ','JD',null,'2.  Last Sched Stat','HM',250,1000)")
         Dim f = Ui.Open(Of MST)()
-        InDialog(Of MSTCari)(Sub(s) MenuOnRow(s.D1, 0, s.PU_Option, "View Maintenance Schedule Task"))
-        f.tombol_new_search.PerformClick()
+        InDialog(Of MSTCari)(AddressOf f.tombol_new_search.PerformClick, Sub(s) MenuOnRow(s.D1, 0, s.PU_Option, "View Maintenance Schedule Task"))
         Assert.Equal("0010 Oil change PL1", String.Join(" ", f.TASK_NUMBER.Text, f.TASK_DESCRIPTION.Text, f.PLANT_NUMBER.Text))
         Assert.False(f.G1.Enabled)
         Using d As New Dialogs(DialogResult.Yes)
@@ -171,8 +176,7 @@ Public Class MstTests
         Db.Run(Lookups)
         Db.Run(Schedule)
         Dim f = Ui.Open(Of MST)()
-        InDialog(Of MSTCari)(Sub(s) MenuOnRow(s.D1, 0, s.PU_Option, "View Maintenance Schedule Task"))
-        f.tombol_new_search.PerformClick()
+        InDialog(Of MSTCari)(AddressOf f.tombol_new_search.PerformClick, Sub(s) MenuOnRow(s.D1, 0, s.PU_Option, "View Maintenance Schedule Task"))
         f.XTC.SelectedTabPageIndex = 2
         Assert.Equal("Oil change|WG|PM - Preventive|1.5", String.Join("|", f.DESC_STANDART_JOB.Text, f.WORK_GROUP_STANDART_JOB.Text, f.MAINTENANCE_TYPE.Text, f.DURATION_HOURS.Text))
         f.XTC.SelectedTabPageIndex = 3
@@ -246,12 +250,11 @@ Public Class MstTests
         Using d As New Dialogs()
             MenuOnRow(f.D1, 1, f.PU_Option, "Create Work Order")
             MenuOnRow(f.D1, 0, f.PU_Option, "Create Work Order")
+            Assert.Equal("00000002", f.D1View.GetRowCellValue(0, "reference"))
+            MenuOnRow(f.D1, 0, f.PU_Option, "Create Work Order")
             Assert.Equal({"Successfully created work order.", "Successfully created work order."}, d.Shown)
         End Using
         Assert.Equal("00000001 EQ10010HM500 Drain|00000002 EQ10010HM250 Drain", Scalar("select string_agg(concat(wo.kode, ' ', kunci_mst, ' ', wo1.keterangan), '|' order by wo.kode) from wo join wo1 on wo1.wo = wo.kode"))
-        Assert.Equal("00000002", f.D1View.GetRowCellValue(0, "reference"))
-        MenuOnRow(f.D1, 0, f.PU_Option, "Create Work Order")
-        Assert.Equal(2L, Db.Value("select count(*) from wo"))
         f.Close()
     End Sub
 

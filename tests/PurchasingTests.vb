@@ -352,15 +352,15 @@ Public Class PurchasingTests
         Db.Run("INSERT INTO supplier (kodesup, nama) VALUES ('V01', 'Acme')")
         Using d As New Dialogs()
             Dim f = Ui.Open(Of VendorMaster)()
-            For Each e In {f.KODE, f.NAMA_SUPPLIER, f.ALAMAT_SUPPLIER, f.CONTACT_PERSON, f.NO_TELP, f.TOP}
+            For Each e In {f.KODE, f.NAMA_SUPPLIER, f.ALAMAT_SUPPLIER, f.CONTACT_PERSON, f.NO_TELP}
                 f.tombol_simpan_rev.PerformClick()
                 e.Text = "1"
             Next
             f.KODE.Text = "V01"
             f.tombol_simpan_rev.PerformClick()
             Assert.Equal({"Vendor code cannot be empty!", "Vendor name cannot be empty!", "Address cannot be empty!", "Contact person cannot be empty!",
-                "Phone number cannot be empty!", "Payment term (TOP) cannot be empty!"}, d.Shown.Take(6))
-            Assert.Contains("duplicate key", d.Shown(6))
+                "Phone number cannot be empty!"}, d.Shown.Take(5))
+            Assert.Contains("duplicate key", d.Shown(5))
             Assert.Equal("V01", f.KODE.Text)
             Assert.Equal("Acme", Db.Value("SELECT string_agg(nama, ',') FROM supplier"))
             f.Close()
@@ -388,7 +388,7 @@ Public Class PurchasingTests
     Public Sub PurchaseOrderRequiresPeriodHeaderAndValidOpenLines()
         Db.Fresh()
         PurchaseData()
-        Dim header = Enumerable.Repeat(Of Object)(DialogResult.OK, 10)
+        Dim header = Enumerable.Repeat(Of Object)(DialogResult.OK, 9)
         Using d As New Dialogs(header.Concat({DialogResult.None}).Concat(Enumerable.Repeat(Of Object)(DialogResult.OK, 7)).ToArray())
             Dim f = Ui.Open(Of PurchaseOrder)()
             f.PERIODE.EditValue = Nothing

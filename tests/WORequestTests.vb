@@ -10,7 +10,7 @@ Public Class WORequestTests
             insert into eq_register (equipment_number, plant_number, desc1, desc2, region) values ('EQ1','PL1','Pump','Main pump','RG');
             insert into standart_job (kode, keterangan, eq_district) values ('SJ1','Overhaul','D1');
             insert into a1 (id, a11) values ('1','Risk'); insert into a11 values ('R1','Low');
-            insert into t3 (kode, table_reff, nama_field, tipe_data) values ('WT','Work Request','Note','TEXT'), ('WL','Work Request','Area','LOOKUP');
+            insert into t3 (kode, table_reff, nama_field, tipe_data) values ('WT','Work Request','Note','TEXT'), ('WL','Work Request','Area','LOOKUP'), ('WH','Work Request','Hour','TIME');
             insert into t31 values ('WLX1','WL','Yard')")
     End Sub
 
@@ -104,6 +104,8 @@ Public Class WORequestTests
             f.XTC.SelectedTabPageIndex = 5
             f.PC1.Controls("WT").Text = "note 1"
             CType(f.PC1.Controls("WL"), SearchLookUpEdit).EditValue = "WLX1"
+            CType(f.PC1.Controls("WH"), TimeEdit).EditValue = Date.Today.AddHours(14.5)
+            Assert.Equal("14:30:00", f.PC1.Controls("WH").Text)
             f.tombol_simpan_rev.PerformClick()
             Assert.Equal({"Success", "Success"}, d.Shown.Skip(1))
         End Using
@@ -111,7 +113,7 @@ Public Class WORequestTests
         Assert.Equal("Leak|Valve|Drips|E1|WC|EQ1|RG|E2|WG|E1|SJ1|D1|MT|P1|R1|14:30:00",
                      Db.Value("select concat_ws('|', desc1, desc2, desc3, employe, wr_class, eq_register, region, assiged_to, work_group, owner_id,
                         standart_job, standart_job_district, request_type, priority, a11, required_by_time) from work_request where work_request_id = @p0", id))
-        Assert.Equal("WL:WLX1,WT:note 1", Db.Value("select string_agg(t3 || ':' || coalesce(t31, isi_text), ',' order by t3) from work_request_reff_code where work_request_id = @p0", id))
+        Assert.Equal("WH:14:30:00,WL:WLX1,WT:note 1", Db.Value("select string_agg(t3 || ':' || coalesce(t31, isi_text, isi_time::text), ',' order by t3) from work_request_reff_code where work_request_id = @p0", id))
         Assert.Equal(id, Db.Value("select work_request_id from work_request_file"))
         Assert.Equal({"", "", ""}, {f.DESC1.Text, f.EQUIPMENT_REFERENCE.Text, f.PC1.Controls("WT").Text})
         f.DESC3.Text = "typo"
@@ -123,7 +125,7 @@ Public Class WORequestTests
             f.REQUIRED_BY_TIME.EditValue = Date.Today.AddHours(9)
             f.tombol_simpan_rev.PerformClick()
         End Using
-        Assert.Equal(2L, Db.Value("select count(*) from work_request_reff_code where work_request_id = @p0 and t31 is null and isi_text is null", Date.Today.Year & "000002"))
+        Assert.Equal(3L, Db.Value("select count(*) from work_request_reff_code where work_request_id = @p0 and t31 is null and isi_text is null and isi_time is null", Date.Today.Year & "000002"))
         f.Close()
     End Sub
     <Fact>
