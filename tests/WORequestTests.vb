@@ -35,7 +35,8 @@ Public Class WORequestTests
         Return Nothing
     End Function
 
-    ' Runs the action on the form of type T once it is shown (ShowDialog blocks the caller meanwhile).
+    ' Runs the action on the form of type T once it is shown (ShowDialog blocks the caller meanwhile). Dialogs counts that modal
+    ' form too: its answer DialogResult.None leaves it open.
     Private Shared Sub WhenOpen(Of T As Form)(action As Action(Of T))
         Dim tm As New Timer With {.Interval = 100}
         AddHandler tm.Tick, Sub()
@@ -128,6 +129,7 @@ Public Class WORequestTests
         Assert.Equal(3L, Db.Value("select count(*) from work_request_reff_code where work_request_id = @p0 and t31 is null and isi_text is null and isi_time is null", Date.Today.Year & "000002"))
         f.Close()
     End Sub
+
     <Fact>
     Public Sub SearchByEachDateKindShowsReferenceCodeColumn()
         Db.Fresh()
@@ -289,6 +291,7 @@ Public Class WORequestTests
                         from wo1 t, wo1_eq e, wo1_material m, wo1_resource r, wo_job_code j, wo_reff_code c"))
         f.Close()
     End Sub
+
     <Fact>
     Public Sub SaveNeedsDescriptionClassificationEquipmentAndTime()
         Db.Fresh()

@@ -169,7 +169,7 @@ Public Class WorkOrderTests
         f.XTC1.SelectedTabPageIndex = 3
         Assert.Equal("Long text", f.EXTENDED_DESC.Text)
         f.XTC1.SelectedTabPageIndex = 4
-        Assert.Equal("ST1 - Hours|120", f.MST_STATISTIC.Text & "|" & CDec(f.CURRENT_STATISTIC_VALUE.Text))
+        Assert.Equal("ST1 - Hours|120", f.MST_STATISTIC.Text & "|" & CDbl(f.CURRENT_STATISTIC_VALUE.Text))
         f.XTC1.SelectedTabPageIndex = 5
         Assert.Equal("2|20|15", String.Join("|", f.LAB_HOURS1.Text, CDec(f.LAB_COST1.Text), CDec(f.MATERIAL_COST1.Text)))
         f.XTC1.SelectedTabPageIndex = 6

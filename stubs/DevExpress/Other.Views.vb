@@ -262,6 +262,12 @@ Namespace DevExpress.XtraReports.UserDesigner
         End Sub
         Protected Overrides Sub OnFormClosing(e As FormClosingEventArgs)
             If DesignPanel.Report IsNot Nothing Then DesignPanel.Report.LayoutXml = editor.Text
+            ' Mono disables the other forms while a dialog runs; closing handlers read their controls' Enabled.
+            If Modal Then
+                For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot Me AndAlso Not x.Enabled).ToList()
+                    f.Enabled = True
+                Next
+            End If
             MyBase.OnFormClosing(e)
         End Sub
     End Class

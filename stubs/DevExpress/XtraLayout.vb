@@ -306,7 +306,8 @@ Namespace DevExpress.XtraLayout
                 c.Visible = True
             End If
             If Not enabled Then
-                If c.Enabled AndAlso disabledByLayout.Add(c) Then c.Enabled = False
+                ' While a dialog runs Mono disables the form, so every control reads disabled: it counts as enabled then.
+                If (c.Enabled OrElse Not Enabled) AndAlso disabledByLayout.Add(c) Then c.Enabled = False
             ElseIf disabledByLayout.Remove(c) Then
                 c.Enabled = True
             End If
@@ -341,7 +342,7 @@ Namespace DevExpress.XtraLayout
             End If
             If t.SelectedTabPageIndex >= 0 AndAlso h.SelectedIndex <> t.SelectedTabPageIndex Then h.SelectedIndex = t.SelectedTabPageIndex
             Dim hh = Math.Max(h.ItemSize.Height, 18) + 4
-            Dim w = Math.Max(content.Width, captions.Sum(Function(c) TextRenderer.MeasureText(c, h.Font).Width + 16))
+            Dim w = Math.Max(content.Width, Math.Min(captions.Sum(Function(c) TextRenderer.MeasureText(c, h.Font).Width + 16), ClientSize.Width - content.Left))
             h.Bounds = New Rectangle(content.Left, content.Top - hh - 4, w, hh)
             h.Visible = visible
             h.Enabled = enabled
