@@ -159,7 +159,6 @@ Public Class StandartJobTests
             f.KETERANGAN.Text = "Overhaul"
             Pick(f.WORK_ORDER_TYPE, "K1")
             Pick(f.STANDART_JOB_DISTRICT, "K1")
-            f.XTC1.SelectedTabPageIndex = 4
             CType(f.PC1.Controls("J1"), SearchLookUpEdit).EditValue = "J1A"
             f.PC2.Controls("R1").Text = "hello"
             CType(f.PC2.Controls("R2"), SearchLookUpEdit).EditValue = "R2X1"
@@ -171,7 +170,7 @@ Public Class StandartJobTests
             CType(f.PC2.Controls("R8"), CheckEdit).Checked = True
             f.tombol_submit.PerformClick()
             Dim refs = "select string_agg(t3||'='||concat(t31,isi_text,isi_numeric,isi_date,isi_time,isi_memo,isi_boolean), ',' order by t3) from standart_job_reff_code"
-            Dim saved = "R1=hello,R2=R2X1,R3=2.5,R4=2024-05-06,R5=07:08:09,R6=long,R7=4,R8=true"
+            Dim saved = "R1=hello,R2=R2X1,R3=2.5,R4=2024-05-06,R5=07:08:09,R6=long,R7=4,R8=t"
             Assert.Equal("Overhaul K1 K1 INACTIVE", Db.Value("select concat_ws(' ', keterangan, work_order_type, eq_district, status) from standart_job"))
             Assert.Equal("J1A", Db.Value("select job_code1 from standart_job_job_code where standart_job = 'SJ5'"))
             Assert.Equal(saved, Db.Value(refs))
@@ -453,7 +452,11 @@ Public Class StandartJobTests
                                              End Sub)
                 f.tombol_add_material.PerformClick()
             End Using
-            Using OnModal(Of SJCariAPL)(Sub(m) m.tombol_submit.PerformClick())
+            Using OnModal(Of SJCariAPL)(Sub(m)
+                                            m.XTC.SelectedTabPageIndex = 1
+                                            m.tombol_submit.PerformClick()
+                                            m.Close()
+                                        End Sub)
                 f.tombol_add_apl.PerformClick()
             End Using
             Assert.Equal({"Please Fill task Description", "Choose Resource Class", "Choose Equipment Type", "Choose Material", "Please select at least one item (checklist)."},
@@ -463,7 +466,8 @@ Public Class StandartJobTests
         Assert.Equal(1L, Count("standart_job_equipment"))
         Assert.Equal(0L, Count("standart_job_file"))
         Assert.Equal(1L, Count("standart_job1_material"))
-        Assert.Equal(1L, Count("standart_job1_resource") * Count("standart_job1_eq"))
+        Assert.Equal(1L, Count("standart_job1_resource"))
+        Assert.Equal(1L, Count("standart_job1_eq"))
         f.Close()
     End Sub
 

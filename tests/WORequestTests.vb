@@ -254,12 +254,12 @@ Public Class WORequestTests
         Dim opened As New List(Of String)
         For i = 1 To 2
             WhenOpen(Of WorkOrder)(Sub(w)
-                                       opened.Add(w.WORK_ORDER_NO.Text)
+                                       opened.Add(w.WORK_ORDER_NO.Text & " " & w.WORK_REQUEST_NO.Text)
                                        w.Close()
                                    End Sub)
             MenuOnRow(f, "Create Work Order")
         Next
-        Assert.Equal({"00000001", "00000001"}, opened)
+        Assert.Equal({"00000001 2020000001", "00000001 2020000001"}, opened)
         Assert.Equal("00000001|EQ1|P1", Db.Value("select string_agg(concat_ws('|', kode, equipment_number, originator_priority), ',') from wo where work_request_id = '2020000001'"))
         f.Close()
     End Sub
@@ -280,11 +280,11 @@ Public Class WORequestTests
         Search(f, 0, Date.Today, Date.Today)
         Dim opened As String = Nothing
         WhenOpen(Of WorkOrder)(Sub(w)
-                                   opened = w.WORK_ORDER_NO.Text
+                                   opened = w.WORK_ORDER_NO.Text & " " & w.WORK_ORDER_DESC.Text
                                    w.Close()
                                End Sub)
         MenuOnRow(f, "Create Work Order")
-        Assert.Equal("00000001", opened)
+        Assert.Equal("00000001 Overhaul", opened)
         Assert.Equal("Overhaul|WG|P1|2020000001|EQ1|SJ1", Db.Value("select concat_ws('|', keterangan, work_group, originator_priority, work_request_id, equipment_number, standart_job) from wo"))
         Assert.Equal("00000001001|Open|00000001001000|Crane|2.5|B1|Fitter|1.5|JC|copied",
                      Db.Value("select concat_ws('|', t.id, t.keterangan, t.estimated_duration_hour, e.id, e.eq_type, e.qty, e.rate, m.kode_barang, m.qty, r.resource_class, r.hours, r.rate, j.job_code, c.isi_text)
