@@ -993,8 +993,8 @@ Public Class SWORequest
 
     ''' <summary>
     ''' Deleting needs the hapus flag in s_ja for current_user and this form, unless the login is
-    ''' postgres. Only the work_request row is deleted here, and the grid then reloads with the last
-    ''' Q1.
+    ''' postgres. The work_request row is deleted here (the database removes its reference codes and
+    ''' images with it), and the grid then reloads with the last Q1.
     ''' </summary>
     Private Sub tombol_hapus_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles tombol_hapus.ItemClick
         If Not MyApp.Shared.GlobalConfig.nama_user = "postgres" Then 'jika bukan user postgres, cek hak akses

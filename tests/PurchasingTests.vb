@@ -33,12 +33,14 @@ Public Class PurchasingTests
         All(grid).OfType(Of TextBox).First().Text = text
     End Sub
 
-    ' Does what a user does in the dialog T that a job opens, once it shows (a Dialogs answer DialogResult.None lets it be).
+    ' Does what a user does in the dialog T that a job opens, once it shows and Dialogs has let it be (answer DialogResult.None).
     Private Shared Sub OnShown(Of T As Form)(act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 50}
+        Dim tm As New Timer With {.Interval = 50}, seen = 0
         AddHandler tm.Tick, Sub()
                                 Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
                                 If f Is Nothing Then Return
+                                seen += 1
+                                If seen < 6 Then Return
                                 tm.Dispose()
                                 act(f)
                             End Sub
