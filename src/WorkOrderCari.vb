@@ -316,15 +316,14 @@ Public Class WorkOrderCari
 
             Dim fieldName As String = col.FieldName.ToLower()
 
-            ' Formats are chosen from the name suffix, so "close_date" gets the date format. The
-            ' "time" format uses 12-hour "hh".
+            ' Formats are chosen from the name suffix, so "close_date" gets the date format.
             If Strings.Right(fieldName, 4) = "date" Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                 col.DisplayFormat.FormatString = "dd MMM yyyy"
             End If
             If Strings.Right(fieldName, 4) = "time" Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                col.DisplayFormat.FormatString = "hh:mm:ss"
+                col.DisplayFormat.FormatString = "HH:mm:ss"
             End If
         Next
 

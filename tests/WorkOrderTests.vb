@@ -39,10 +39,18 @@ Public Class WorkOrderTests
         c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
+    ' The table that shows a grid, once its rows are shown.
+    Private Shared Function Table(g As GridControl) As DataGridView
+        Dim dgv = Find(Of DataGridView)(g), until = Date.Now.AddSeconds(3)
+        Do
+            Dialogs.Pump(50)
+        Loop While dgv.RowCount = 0 AndAlso Date.Now < until
+        Return dgv
+    End Function
+
     ' Clicks, on a row of a grid, the button cell of the column that uses the given button editor.
     Private Shared Sub ClickCell(g As GridControl, row As Integer, edit As RepositoryItem)
-        Dialogs.Pump(50)
-        Dim dgv = Find(Of DataGridView)(g)
+        Dim dgv = Table(g)
         Dim col = dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) CType(c.Tag, GridColumn).ColumnEdit Is edit)
         Raise(dgv, "OnCellContentClick", New DataGridViewCellEventArgs(col.Index, row))
     End Sub
@@ -68,7 +76,7 @@ Public Class WorkOrderTests
         failure = Nothing
         Dim tm As New Timer With {.Interval = 50}
         AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible AndAlso x.Modal)
                                 If f Is Nothing Then Return
                                 tm.Dispose()
                                 Try
@@ -104,7 +112,7 @@ Public Class WorkOrderTests
         Db.Run(Seed & "
             UPDATE wo SET raised_date = '2000-01-01', creation_date = '2000-01-01';
             INSERT INTO wo (kode, required_by_date, raised_date, creation_date) VALUES ('A1', '2024-03-10', '2000-01-01', '2000-01-01');
-            INSERT INTO wo (kode, raised_date, creation_date) VALUES ('A2', '2024-03-10', '2000-01-01'), ('A3', '2000-01-01', '2024-03-10');
+            INSERT INTO wo (kode, raised_date, creation_date, raised_time) VALUES ('A2', '2024-03-10', '2000-01-01', '14:05:00'), ('A3', '2000-01-01', '2024-03-10', '14:05:00');
             INSERT INTO wo (kode, close_date, raised_date, creation_date) VALUES ('A4', '2024-03-10', '2000-01-01', '2000-01-01');
             INSERT INTO wo (kode, modified_date, raised_date, creation_date) VALUES ('A5', '2024-03-10', '2000-01-01', '2000-01-01');
             INSERT INTO wo_reff_code (wo, t3, t31) VALUES ('A1', 'R1', 'R101'); INSERT INTO wo_reff_code (wo, t3, isi_text) VALUES ('A1', 'R2', 'oily');")
@@ -117,6 +125,10 @@ Public Class WorkOrderTests
             Assert.Equal(1, f.D1View.RowCount)
             Assert.Equal("A" & (i + 1), f.D1View.GetRowCellValue(0, "kode"))
         Next
+        f.JENIS.SelectedIndex = 1
+        f.tombol_cari.PerformClick()
+        Dim dgv = Table(f.D1)
+        Assert.Equal("14:05:00", dgv(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "RAISED TIME").Index, 0).FormattedValue)
         f.JENIS.SelectedIndex = 0
         f.tombol_cari.PerformClick()
         Assert.Equal("Red", f.D1View.GetRowCellValue(0, "Color"))
@@ -127,24 +139,23 @@ Public Class WorkOrderTests
     <Fact>
     Public Sub ViewWorkOrderFromTheRightClickMenu()
         Db.Fresh()
-        Db.Run(Seed & "UPDATE wo SET required_by_date = '2024-03-10';")
+        Db.Run(Seed & "UPDATE wo SET required_by_date = '2024-03-10', maintenance_shedule_task = 'MST1';")
         Dim f = Ui.Open(Of WorkOrderCari)()
         f.DT1.EditValue = #2024-03-10#
         f.DT2.EditValue = #2024-03-10#
         f.tombol_cari.PerformClick()
-        Dialogs.Pump(100)
-        Dim dgv = Find(Of DataGridView)(f.D1)
+        Dim dgv = Table(f.D1)
         Dim r = dgv.GetCellDisplayRectangle(0, 0, False)
         Raise(dgv, "OnCellMouseDown", New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Right, 1, r.X + 1, r.Y + 1, 0)))
         Raise(dgv, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, r.X + 1, r.Y + 1, 0))
         Dim shown As String = Nothing, tasks = 0
         WhenShown(Of WorkOrder)(Sub(w)
-                                    shown = w.WORK_ORDER_NO.Text & " " & w.EQUIPMENT_NUMBER.Text & " " & w.WORK_GROUP.Text
+                                    shown = String.Join(" ", w.WORK_ORDER_NO.Text, w.EQUIPMENT_NUMBER.Text, w.WORK_GROUP.Text, w.tombol_rebuild.Enabled)
                                     tasks = w.D1.Nodes(0).Nodes.Count
                                 End Sub)
         f.PU_Option.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = "View Work Order").PerformClick()
         Check()
-        Assert.Equal("WO1 EQ1 Mechanics", shown)
+        Assert.Equal("WO1 EQ1 Mechanics False", shown)
         Assert.Equal(1, tasks)
         f.Close()
     End Sub
@@ -171,7 +182,7 @@ Public Class WorkOrderTests
         f.XTC1.SelectedTabPageIndex = 4
         Assert.Equal("ST1 - Hours|120", f.MST_STATISTIC.Text & "|" & CDbl(f.CURRENT_STATISTIC_VALUE.Text))
         f.XTC1.SelectedTabPageIndex = 5
-        Assert.Equal("2|20|15", String.Join("|", f.LAB_HOURS1.Text, CDec(f.LAB_COST1.Text), CDec(f.MATERIAL_COST1.Text)))
+        Assert.Equal("2|20|15", String.Join("|", CDbl(f.LAB_HOURS1.Text), CDbl(f.LAB_COST1.Text), CDbl(f.MATERIAL_COST1.Text)))
         f.XTC1.SelectedTabPageIndex = 6
         Assert.Equal("Wear", Assert.Single(f.PC1.Controls.Cast(Of Control)).Text.Split("-"c)(1).Trim())
         f.XTC1.SelectedTabPageIndex = 7
@@ -228,6 +239,346 @@ Public Class WorkOrderTests
         f.XTC1.SelectedTabPageIndex = 9
         f.XTC1.SelectedTabPageIndex = 10
         Assert.Equal("dry", f.PC2.Controls("R2").Text)
+        f.Close()
+    End Sub
+    <Fact>
+    Public Sub CompleteReopenAndDurations()
+        Db.Fresh()
+        Db.Run(Seed)
+        Dim f = OpenWO()
+        f.XTC1.SelectedTabPageIndex = 7
+        Pick(f.COMPLETION_CODE, "Done")
+        f.tombol_complete.PerformClick()
+        Assert.Equal("CC1|postgres|Close", String.Join("|", Db.Query("SELECT completion_code, close_by, CASE WHEN close_date IS NULL THEN 'Open' ELSE 'Close' END FROM wo").Rows(0).ItemArray))
+        Assert.Equal("Uncomplete", f.tombol_complete.Text)
+        f.tombol_complete.PerformClick()
+        Assert.Equal(0L, Db.Value("SELECT count(*) FROM wo WHERE completion_code IS NOT NULL OR close_date IS NOT NULL OR completed_by IS NOT NULL"))
+        Assert.Equal("Complete", f.tombol_complete.Text)
+        Pick(f.DURATION_CODE, "Repair")
+        f.START_DURATION_DATE.EditValue = #2024-01-01#
+        f.START_DURATION_TIME.EditValue = "22:00:00"
+        f.FINISH_DURATION_DATE.EditValue = #2024-01-02#
+        f.FINISH_DURATION_TIME.EditValue = "02:30:00"
+        f.tombol_save_durations.PerformClick()
+        Assert.Equal(4.5D, CDec(f.DDView.GetRowCellValue(0, "duration_hour")))
+        Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            ClickCell(f.DD, 0, f.tombol_hapus_dd)
+            Assert.Equal({"Erase Data ?", "Erase Data Successfully"}, d.Shown)
+        End Using
+        Assert.Equal(0L, Db.Value("SELECT count(*) FROM wo_duration"))
+        Assert.Equal(0, f.DDView.RowCount)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AttachOpenAndDeleteDocumentsAndImages()
+        Db.Fresh()
+        Db.Run(Seed)
+        Dim f = OpenWO()
+        f.XTC1.SelectedTabPageIndex = 11
+        Using d As New Dialogs(FileOf("report.txt", {65, 66}))
+            f.tombol_upload_dokumen.PerformClick()
+            Assert.Equal("Success", d.Shown.Last())
+        End Using
+        Dim list = Find(Of ListView)(f.GC)
+        Dim r = list.Items(0).Bounds
+        Raise(list, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0))
+        IO.File.Delete(IO.Path.Combine(IO.Path.GetTempPath(), "report.txt"))
+        Try
+            f.tombol_view_gc.PerformClick()
+        Catch ex As ComponentModel.Win32Exception ' written to a temp file, then no program here opens it
+        End Try
+        Assert.Equal({65, 66}, IO.File.ReadAllBytes(IO.Path.Combine(IO.Path.GetTempPath(), "report.txt")))
+        Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            f.tombol_hapus_gc.PerformClick()
+        End Using
+        Assert.Equal(0, list.Items.Count)
+        f.XTC1.SelectedTabPageIndex = 12
+        f.KETERANGAN_IMAGE.Text = "Before repair"
+        Using d As New Dialogs(FileOf("pic.png", Png()))
+            f.tombol_upload_before.PerformClick()
+        End Using
+        Assert.Equal("Before repair|Gambar|postgres", String.Join("|", Db.Query("SELECT desc1, jenis, nama_user FROM wo_file").Rows(0).ItemArray))
+        Dialogs.Pump(100)
+        Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            Find(Of Button)(f.DGambarBefore).PerformClick()
+        End Using
+        Assert.Equal(0L, Db.Value("SELECT count(*) FROM wo_file"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AddAndDeleteTasksThenDeleteTheOrder()
+        Db.Fresh()
+        Db.Run(Seed)
+        Dim f = OpenWO()
+        f.tombol_add_task.PerformClick()
+        Assert.Equal("WO1002 002", Db.Value("SELECT id || ' ' || seq FROM wo1 WHERE id <> 'WO1001'"))
+        Dim root = f.D1.Nodes(0)
+        Assert.Equal(2, root.Nodes.Count)
+        f.D1.FocusedNode = root.Nodes(1)
+        Assert.Equal("WO1002", f.WO_TASK_NO.Text)
+        Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            f.tombol_hapus_rev.PerformClick()
+        End Using
+        Assert.Equal(1, f.D1.Nodes(0).Nodes.Count)
+        Assert.Equal(0, f.XTC.SelectedTabPageIndex)
+        Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            f.tombol_hapus_rev.PerformClick()
+        End Using
+        Assert.False(f.Visible)
+        Assert.Equal(0L, Db.Value("SELECT (SELECT count(*) FROM wo) + (SELECT count(*) FROM wo1)"))
+    End Sub
+
+    <Fact>
+    Public Sub RebuildFromTheStandardJob()
+        Db.Fresh()
+        Db.Run(Seed & "
+            INSERT INTO standart_job1 (id, standart_job, seq, keterangan, estimated_duration_hour) VALUES ('S1', 'SJ1', '001', 'Inspect', NULL);
+            INSERT INTO standart_job1_material (id, standart_job1, kode_barang, qty) VALUES ('S1M', 'S1', 'M1', 2);
+            INSERT INTO standart_job1_resource (standart_job1, resource_class, hours) VALUES ('S1', 'RC1', NULL);
+            INSERT INTO standart_job1_eq (standart_job1, eq_type, qty, rate) VALUES ('S1', 'ET1', 1, NULL);
+            INSERT INTO standart_job_job_code VALUES ('J', 'SJ1', 'JC1', 'JC101');
+            INSERT INTO standart_job_reff_code (standart_job, t3, isi_text) VALUES ('SJ1', 'R2', 'from job');")
+        Dim f = OpenWO()
+        Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            f.tombol_rebuild.PerformClick()
+            Assert.Equal("Rebuild standard job succeeded.", d.Shown.Last())
+        End Using
+        Assert.Equal("Pump service|WR1|EQ1|SJ1|P1", String.Join("|", Db.Query("SELECT keterangan, work_request_id, equipment_number, standart_job, originator_priority FROM wo").Rows(0).ItemArray))
+        Assert.Equal("WO1001 Inspect ", Db.Value("SELECT string_agg(id || ' ' || keterangan || ' ' || coalesce(estimated_duration_hour::text, ''), ',') FROM wo1"))
+        Assert.Equal("M1 2|RC1|ET1|JC101|from job", Db.Value("SELECT (SELECT kode_barang || ' ' || qty FROM wo1_material) || '|' || (SELECT resource_class FROM wo1_resource)
+            || '|' || (SELECT eq_type FROM wo1_eq) || '|' || (SELECT job_code1 FROM wo_job_code) || '|' || (SELECT isi_text FROM wo_reff_code)"))
+        Assert.Equal("001 - Inspect", f.D1.Nodes(0).Nodes(0).GetValue("keterangan"))
+        Assert.Equal("Pump service", f.WORK_ORDER_DESC.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TaskTabsShowSaveAndComplete()
+        Db.Fresh()
+        Db.Run(Seed & "UPDATE wo1 SET job_instruction = 'Open it', task_notes = 'n1', estimated_duration_hour = 3;
+            INSERT INTO wo1_resource (wo1, hours, rate) VALUES ('WO1001', 2, 10);")
+        Dim f = OpenWO()
+        f.D1.FocusedNode = f.D1.Nodes(0).Nodes(0)
+        Assert.Equal("WO1001|Check seal|Fix pump|Open", String.Join("|", f.WO_TASK_NO.Text, f.WO_TASK_DESC.Text, f.WORK_ORDER_DESC_TASK.Text, f.STATUS_TASK.Text))
+        f.WO_TASK_DESC.Text = "Replace seal"
+        Pick(f.WORK_GROUP_TASK, "Mechanics")
+        Pick(f.ASIGN_TO_INDIVIDUAL, "Budi")
+        Pick(f.JOB_DESC_CODE, "Inspect")
+        f.tombol_submit.PerformClick()
+        Assert.Equal("001 - Replace seal", f.D1.Nodes(0).Nodes(0).GetValue("keterangan"))
+        f.XTC2.SelectedTabPageIndex = 1
+        Assert.Equal("Open it", f.JOB_INSTRUCTION.Text)
+        f.JOB_INSTRUCTION.Text = "Open it slowly"
+        f.tombol_submit.PerformClick()
+        f.XTC2.SelectedTabPageIndex = 2
+        Pick(f.COMPLETION_INSTRUCTION, "Clean up")
+        f.tombol_submit.PerformClick()
+        f.XTC2.SelectedTabPageIndex = 3
+        Assert.Equal("2|20|3", String.Join("|", CDbl(f.LAB_HOURS.Text), CDbl(f.LAB_COST.Text), CDbl(f.ESTIMATED_DURATION_HOUR.Text)))
+        f.ESTIMATED_DURATION_HOUR.Text = "1.5"
+        f.tombol_submit.PerformClick()
+        f.XTC2.SelectedTabPageIndex = 7
+        Assert.Equal("n1", f.TASK_NOTES.Text)
+        f.TASK_NOTES.Text = "n2"
+        f.tombol_submit.PerformClick()
+        f.XTC2.SelectedTabPageIndex = 9
+        f.COMPLETION_COMMENTS.Text = "ok"
+        f.tombol_submit.PerformClick()
+        Assert.Equal("Replace seal|WG1|EC1|JD1|Open it slowly|CI1|1.5|n2|ok", String.Join("|", Db.Query("SELECT keterangan, work_group, assign_to_individual,
+            job_desc_code, job_instruction, completion_instruction, estimated_duration_hour, task_notes, completion_comments FROM wo1").Rows(0).ItemArray))
+        f.XTC2.SelectedTabPageIndex = 8
+        Pick(f.COMPLETION_CODE_TASK, "Done")
+        f.tombol_complete_task.PerformClick()
+        Assert.Equal("CC1 postgres", Db.Value("SELECT completion_code || ' ' || completed_by FROM wo1 WHERE completed_date IS NOT NULL"))
+        Assert.Equal("Uncomplete", f.tombol_complete_task.Text)
+        f.tombol_complete_task.PerformClick()
+        Assert.Equal(0L, Db.Value("SELECT count(*) FROM wo1 WHERE completion_code IS NOT NULL OR completed_date IS NOT NULL"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TaskMaterialsFromSearchAndPartsList()
+        Db.Fresh()
+        Db.Run(Seed & "INSERT INTO apl_level VALUES ('AL1', 'Pump parts');
+            INSERT INTO apl_level1 (apl_level, kode_barang, qty_installted) VALUES ('AL1', 'M2', 4);")
+        Dim f = OpenWO()
+        f.D1.FocusedNode = f.D1.Nodes(0).Nodes(0)
+        f.XTC2.SelectedTabPageIndex = 4
+        Using d As New Dialogs(DialogResult.None, DialogResult.OK)
+            WhenShown(Of WOCariMaterial)(Sub(m)
+                                             Dialogs.Pump(200)
+                                             Dim row = Enumerable.Range(0, m.D1View.RowCount).First(Function(i) m.D1View.GetRowCellValue(i, "kode") = "M1")
+                                             ClickCell(m.D1, row, m.tombol_tambah)
+                                             m.QTY.Text = "3"
+                                             m.tombol_submit.PerformClick()
+                                         End Sub)
+            f.tombol_add_material.PerformClick()
+            Check()
+            Assert.Equal("Save successful.", d.Shown.Last())
+        End Using
+        Using d As New Dialogs(DialogResult.None, DialogResult.OK)
+            WhenShown(Of WOCariAPL)(Sub(a)
+                                        Dialogs.Pump(200)
+                                        ClickCell(a.D1, 0, a.tombol_tambah)
+                                        Dialogs.Pump(100)
+                                        Table(a.D2)(0, 0).Value = True
+                                        a.tombol_submit.PerformClick()
+                                    End Sub)
+            f.tombol_add_apl.PerformClick()
+            Check()
+            Assert.Equal("Save successful.", d.Shown.Last())
+        End Using
+        Assert.Equal("M1 3,M2 4", Db.Value("SELECT string_agg(kode_barang || ' ' || qty, ',' ORDER BY kode_barang) FROM wo1_material WHERE wo1 = 'WO1001'"))
+        Assert.Equal(2, f.DMaterialView.RowCount)
+        Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            ClickCell(f.DMaterial, 0, f.TOMBOL_HAPUS_DMATERIAL)
+        End Using
+        Assert.Equal(1, f.DMaterialView.RowCount)
+        Assert.Equal(1L, Db.Value("SELECT count(*) FROM wo1_material"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TaskResourceEquipmentAndDispatchLines()
+        Db.Fresh()
+        Db.Run(Seed)
+        Dim f = OpenWO()
+        f.D1.FocusedNode = f.D1.Nodes(0).Nodes(0)
+        Using d As New Dialogs()
+            f.XTC2.SelectedTabPageIndex = 5
+            Pick(f.RESOURCE_CLASS, "Fitter")
+            Pick(f.RESOURCE_TYPE, "Senior")
+            f.HOURS_REQUIRED.Text = "2"
+            f.RATE_AMMOUNT.Text = "10"
+            f.tombol_simpan_resource.PerformClick()
+            f.XTC2.SelectedTabPageIndex = 6
+            Pick(f.EQUIPMENT_TYPE, "Crane")
+            Pick(f.UOM, "HR")
+            f.UNIT_QTY.Text = "3"
+            f.RATE_EQUIPMENT.Text = "50"
+            f.tombol_simpan_equipment.PerformClick()
+            f.XTC2.SelectedTabPageIndex = 10
+            Pick(f.ASSIGN_PERSON, "Budi")
+            For Each de In {f.PLAN_START_DATE, f.PLAN_FINISH_DATE, f.ACT_START_DATE, f.ACT_FINISH_DATE}
+                de.EditValue = #2024-02-01#
+            Next
+            f.PLAN_FINISH_TIME.EditValue = "04:00:00"
+            f.ACT_FINISH_TIME.EditValue = "05:00:00"
+            f.tombol_save_dispatch.PerformClick()
+            Assert.Equal({"Save successful.", "Save successful."}, d.Shown)
+        End Using
+        Assert.Equal("RC1 RT1 2 10|ET1 HR 3 50|EC1 04:00:00", Db.Value("SELECT (SELECT concat_ws(' ', resource_class, resource_type, hours::float, rate::float) FROM wo1_resource)
+            || '|' || (SELECT concat_ws(' ', eq_type, satuan, qty::float, rate::float) FROM wo1_eq) || '|' || (SELECT concat_ws(' ', assign_person, plan_finish_time) FROM wo1_dispatch)"))
+        Assert.Equal(5D, CDec(f.DDispatchView.GetRowCellValue(0, "act_duration_hour")))
+        Using d As New Dialogs(DialogResult.Yes, DialogResult.OK, DialogResult.Yes, DialogResult.OK, DialogResult.Yes, DialogResult.OK)
+            ClickCell(f.DDispatch, 0, f.tombol_hapus_dispatch)
+            f.XTC2.SelectedTabPageIndex = 6
+            ClickCell(f.DEQ, 0, f.tombol_hapus_eq_sj2)
+            f.XTC2.SelectedTabPageIndex = 5
+            ClickCell(f.DResource, 0, f.tombol_hapus_resource)
+        End Using
+        Assert.Equal(0L, Db.Value("SELECT (SELECT count(*) FROM wo1_resource) + (SELECT count(*) FROM wo1_eq) + (SELECT count(*) FROM wo1_dispatch)"))
+        Assert.Equal(0, f.DResourceView.RowCount)
+        f.Close()
+    End Sub
+    <Fact>
+    Public Sub SearchNeedsBothDatesAndTheViewRight()
+        Db.Fresh()
+        Db.Run(Seed & "UPDATE wo SET required_by_date = current_date;")
+        Dim f = Ui.Open(Of WorkOrderCari)()
+        Using d As New Dialogs()
+            f.DT2.EditValue = Nothing
+            f.tombol_cari.PerformClick()
+            f.DT1.EditValue = Nothing
+            f.tombol_cari.PerformClick()
+            Assert.Equal({"Chose To Date", "Chose From Date"}, d.Shown)
+        End Using
+        f.Close()
+        Db.LoginAs("clerk_wo")
+        Dim rows = Function()
+                       Dim g = Ui.Open(Of WorkOrderCari)()
+                       g.tombol_cari.PerformClick()
+                       Dim n = g.D1View.RowCount
+                       g.Close()
+                       Return n
+                   End Function
+        Assert.Equal(0, rows())
+        Db.Run("INSERT INTO s_ja (kode1, kode2, view1) VALUES ('clerk_wo', 'modulMaintenance.WorkOrderCari', false)")
+        Assert.Equal(0, rows())
+        Db.Run("UPDATE s_ja SET view1 = true")
+        Assert.Equal(1, rows())
+    End Sub
+
+    <Fact>
+    Public Sub OrderAndTaskJobsRefuseMissingFields()
+        Db.Fresh()
+        Db.Run(Seed & "UPDATE wo SET standart_job = NULL;")
+        Dim f = OpenWO()
+        Using d As New Dialogs()
+            f.tombol_rebuild.PerformClick()
+            f.XTC1.SelectedTabPageIndex = 7
+            f.tombol_complete.PerformClick()
+            f.tombol_save_durations.PerformClick()
+            Pick(f.DURATION_CODE, "Repair")
+            f.tombol_save_durations.PerformClick()
+            f.START_DURATION_DATE.EditValue = #2024-01-01#
+            f.tombol_save_durations.PerformClick()
+            f.XTC1.SelectedTabPageIndex = 11
+            f.tombol_view_gc.PerformClick()
+            f.tombol_hapus_gc.PerformClick()
+            f.XTC1.SelectedTabPageIndex = 12
+            f.tombol_upload_before.PerformClick()
+            Assert.Equal({"Chosee Standart Job", "Chosee Completion Code", "Chosee Duration Code", "Chosee Start Duration Date", "Chosee Finish Duration Date",
+                "Chosee File", "Chosee File", "Description Has Not Been Filled In Yet"}, d.Shown)
+        End Using
+        f.D1.FocusedNode = f.D1.Nodes(0).Nodes(0)
+        Using d As New Dialogs()
+            f.XTC2.SelectedTabPageIndex = 5
+            f.tombol_simpan_resource.PerformClick()
+            Pick(f.RESOURCE_CLASS, "Fitter")
+            f.tombol_simpan_resource.PerformClick()
+            f.XTC2.SelectedTabPageIndex = 6
+            f.tombol_simpan_equipment.PerformClick()
+            Pick(f.EQUIPMENT_TYPE, "Crane")
+            f.tombol_simpan_equipment.PerformClick()
+            f.XTC2.SelectedTabPageIndex = 8
+            f.tombol_complete_task.PerformClick()
+            f.XTC2.SelectedTabPageIndex = 10
+            f.tombol_save_dispatch.PerformClick()
+            Pick(f.ASSIGN_PERSON, "Budi")
+            f.tombol_save_dispatch.PerformClick()
+            Assert.Equal({"Choose Resource Class", "Choose Resource Type", "Choose Equipment Type", "Choose Unit Of Measure", "Chosee Completion Code",
+                "Chosee Assign Person", "Chosee Plan Start Date"}, d.Shown)
+        End Using
+        Assert.Equal(0L, Db.Value("SELECT (SELECT count(*) FROM wo_duration) + (SELECT count(*) FROM wo_file) + (SELECT count(*) FROM wo1_resource)
+            + (SELECT count(*) FROM wo1_eq) + (SELECT count(*) FROM wo1_dispatch) + (SELECT count(*) FROM wo WHERE completion_code IS NOT NULL)"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MaterialDialogsRefuseNothingChosen()
+        Db.Fresh()
+        Db.Run(Seed & "INSERT INTO apl_level1 (apl_level, kode_barang, qty_installted) VALUES ('AL1', 'M2', 4);")
+        Dim f = OpenWO()
+        f.D1.FocusedNode = f.D1.Nodes(0).Nodes(0)
+        f.XTC2.SelectedTabPageIndex = 4
+        Using d As New Dialogs(DialogResult.None, DialogResult.OK, DialogResult.None, DialogResult.OK)
+            WhenShown(Of WOCariMaterial)(Sub(m) m.tombol_submit.PerformClick())
+            f.tombol_add_material.PerformClick()
+            Check()
+            WhenShown(Of WOCariAPL)(Sub(a)
+                                        Dialogs.Pump(200)
+                                        ClickCell(a.D1, 0, a.tombol_tambah)
+                                        a.tombol_submit.PerformClick()
+                                    End Sub)
+            f.tombol_add_apl.PerformClick()
+            Check()
+            Assert.Contains("Choose Material", d.Shown)
+            Assert.Contains("Please select at least one item (checklist).", d.Shown)
+        End Using
+        Assert.Equal(0L, Db.Value("SELECT count(*) FROM wo1_material"))
         f.Close()
     End Sub
 End Class
