@@ -83,9 +83,12 @@ Public Class EquipmentTests
         Dialogs.Pump(50)
     End Sub
 
-    ' PlantCode and JobCode: add a code, pick it, add a detail code, open both for editing, update both, delete both.
+    ' PlantCode and JobCode: add a code, pick it, add a detail code, open both for editing, update both, delete both;
+    ' the same detail code under another code stays as it is.
     Private Shared Sub CodesAndDetails(f As Form, table As String, code As String)
         Dim c = Function(n As String) f.GetType().GetProperty(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+        Db.Run("insert into " & table & " values ('ZZ', 'Other'); insert into " & table & "1 (" & table & ", keterangan, kode) values ('ZZ', 'Other north', 'N')")
+        Dim other = Function() Db.Value("select keterangan from " & table & "1 where " & table & " = 'ZZ'")
         Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.Yes)
             c("tombol_new_rev").PerformClick()
             c("KODE").Text = "AR" : c("KETERANGAN").Text = "Area"
@@ -100,17 +103,18 @@ Public Class EquipmentTests
             c("tombol_simpan_rev1").PerformClick()
             c("KODE").Text = code : c("KETERANGAN").Text = "Plant area"
             c("tombol_simpan_rev").PerformClick()
-            Assert.Equal("N|North side|" & code, String.Join("|", Db.Query("select kode, keterangan, " & table & " from " & table & "1").Rows(0).ItemArray))
+            Assert.Equal("N|North side|" & code, String.Join("|", Db.Query("select kode, keterangan, " & table & " from " & table & "1 where " & table & " <> 'ZZ'").Rows(0).ItemArray))
             Assert.Equal("Plant area", Db.Value("select keterangan from " & table & " where kode = @p0", code))
             ClickCell(c("D1View"), 0, c("tombol_tambah"))
             ClickCell(c("D2View"), 0, c("tombol_hapus_d2"))
             Assert.Equal(0, c("D2View").DataRowCount)
+            Assert.Equal("Other north", other())
             Assert.Empty(d.Shown.Where(Function(t) Not t.Contains("Success") AndAlso t <> "Erase Data ?"))
         End Using
         Using d As New Dialogs(DialogResult.Yes)
             ClickCell(c("D1View"), 0, c("tombol_hapus_d1r"))
         End Using
-        Assert.Equal(0L, Db.Value("select count(*) from " & table))
+        Assert.Equal(1L, Db.Value("select count(*) from " & table))
         f.Close()
     End Sub
 
