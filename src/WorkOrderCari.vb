@@ -316,14 +316,15 @@ Public Class WorkOrderCari
 
             Dim fieldName As String = col.FieldName.ToLower()
 
-            ' Formats are chosen from the name suffix, so "close_date" gets the date format.
+            ' Formats are chosen from the name suffix, so "close_date" gets the date format. The
+            ' time columns hold TimeSpan values, whose format needs its colons escaped.
             If Strings.Right(fieldName, 4) = "date" Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                 col.DisplayFormat.FormatString = "dd MMM yyyy"
             End If
             If Strings.Right(fieldName, 4) = "time" Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                col.DisplayFormat.FormatString = "HH:mm:ss"
+                col.DisplayFormat.FormatString = "hh\:mm\:ss"
             End If
         Next
 
