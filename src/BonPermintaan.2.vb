@@ -45,7 +45,7 @@ Partial Public Class BonPermintaan
         mulai = "2"
     End Sub
     Private Sub in_grid()
-        If IsDBNull(ITEM_MASTER.EditValue) Then
+        If IsDBNull(ITEM_MASTER.EditValue) OrElse ITEM_MASTER.EditValue = "" Then
             MsgBox("Item Name has not been selected/entered")
             Exit Sub
         End If

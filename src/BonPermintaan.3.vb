@@ -240,8 +240,13 @@ keluar:
             simpan()
         End If
         If e.KeyCode = Keys.F5 Then
-            Refresh()
+            tombol_refresh.PerformClick()
         End If
+    End Sub
+
+    Private Sub tombol_refresh_Click(sender As Object, e As EventArgs) Handles tombol_refresh.Click
+        tampilBarang()
+        tampilCustomReport()
     End Sub
 
     Private Sub D1View_PopupMenuShowing(sender As Object, e As PopupMenuShowingEventArgs) Handles D1View.PopupMenuShowing

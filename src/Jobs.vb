@@ -122,9 +122,10 @@ Public Class Jobs
         ' value reaches each threshold at the average daily rate. For example, freq 250,
         ' last_schedule_stat1 1000, cumulative 1200, avg 10 and i = 1 give floor(50 / 10) = 5 days
         ' after last_entry_date. A zero average gives a null date, which never passes the date
-        ' filter. DISTINCT ON keeps one row per scheduled date. An occurrence whose kunci_mst, the
-        ' task id joined with the threshold, is already stored on a wo row is left out here and
-        ' appears through the second half instead. BETWEEN includes both end dates.
+        ' filter. DISTINCT ON keeps one row per equipment and scheduled date, the lowest task id.
+        ' An occurrence whose kunci_mst, the task id joined with the threshold, is already stored
+        ' on a wo row is left out here and appears through the second half instead. BETWEEN
+        ' includes both end dates.
         Q = "select res1.id as reference,
 	        res1.next_sched_date as tanggal1,
 	        '00:00:00':: time without time zone as jam1,
@@ -144,7 +145,7 @@ Public Class Jobs
 	        res1.freq,
 	        res1.last_entry_date,
 	        res1.kunci_mst
-        from (select DISTINCT ON (res1.next_sched_date)
+        from (select DISTINCT ON (res1.equipment_number, res1.next_sched_date)
 	        res1.next_sched_date,
 	        res1.id,
 	        res1.description,
@@ -202,7 +203,8 @@ Public Class Jobs
 	        left join work_group on standart_job.work_group = work_group.kode
 	        left join priority on standart_job.priority = priority.kode
 	        left join eq_register on mst.equipment_number = eq_register.equipment_number
-	        CROSS JOIN generate_series(1,100) i) res1) res1) res1
+	        CROSS JOIN generate_series(1,100) i) res1) res1
+	        ORDER BY res1.equipment_number, res1.next_sched_date, res1.id) res1
 
         where res1.next_sched_date between '" & Format(DARI_TANGGAL.EditValue, "yyyy-MM-dd") & "' 
 	        and '" & Format(SD_TANGGAL.EditValue, "yyyy-MM-dd") & "'
@@ -300,7 +302,7 @@ Public Class Jobs
         ' tanggal1, only shows the error text. No insert is attempted in that case.
         On Error GoTo HELL
 
-        If D1View.GetFocusedDataRow()("standart_job").ToString <> "" Then
+        If D1View.GetFocusedDataRow()("standart_job_code").ToString <> "" Then
             Dim kunci = D1View.GetFocusedDataRow()("kunci").ToString
             Dim equipment_number = D1View.GetFocusedDataRow()("equipment_number").ToString
             Dim standart_job_code = D1View.GetFocusedDataRow()("standart_job_code").ToString

@@ -319,6 +319,8 @@ L0:
         ' Handle date fields
         If Not IsNothing(D1View.GetFocusedRowCellValue("t_kontrak")) Then
             TGL_KONTRAK.EditValue = CDate(D1View.GetFocusedRowCellValue("t_kontrak"))
+        Else
+            TGL_KONTRAK.EditValue = Nothing
         End If
         ' The exemption date is loaded only when skb is set. Otherwise the editor is cleared, so
         ' the next update writes NULL for masa_berlaku_skb.

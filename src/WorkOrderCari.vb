@@ -317,12 +317,12 @@ Public Class WorkOrderCari
             Dim fieldName As String = col.FieldName.ToLower()
 
             ' Formats are chosen from the name suffix, so "close_date" gets the date format. The
-            ' time columns hold TimeSpan values, whose format needs its colons escaped.
+            ' bound time columns hold TimeSpan values, whose format needs its colons escaped.
             If Strings.Right(fieldName, 4) = "date" Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                 col.DisplayFormat.FormatString = "dd MMM yyyy"
             End If
-            If Strings.Right(fieldName, 4) = "time" Then
+            If Strings.Right(fieldName, 4) = "time" AndAlso col.UnboundType = DevExpress.Data.UnboundColumnType.Bound Then
                 col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                 col.DisplayFormat.FormatString = "hh\:mm\:ss"
             End If

@@ -42,10 +42,9 @@ Public Class eq_register
     <Column("kode_eq_custodian")> Public Property kode_eq_custodian() As String
     <Column("kode_eq_warranty")> Public Property kode_eq_warranty() As String
     ''' <summary>
-    ''' DateTime is not nullable, so a new object that never sets this property carries
-    ''' DateTime.MinValue into any insert or update.
+    ''' Nullable, so an empty warranty date stays empty when read, inserted or updated.
     ''' </summary>
-    <Column("warranty_date")> Public Property warranty_date() As DateTime
+    <Column("warranty_date")> Public Property warranty_date() As DateTime?
     ''' <summary>
     ''' Decimal is not nullable, so an unset value is written as 0.
     ''' </summary>

@@ -236,6 +236,12 @@ CREATE MATERIALIZED VIEW mv_eq_reff_code AS
   SELECT v.equipment_number, string_agg(concat(t3.nama_field, ': ', COALESCE(t31.keterangan, v.isi_text, v.isi_memo,
     v.isi_numeric::text, v.isi_date::text, v.isi_time::text, v.isi_boolean::text)), '; ' ORDER BY t3.nama_field) AS reff_code
   FROM eq_register_reff_code v JOIN t3 ON t3.kode = v.t3 LEFT JOIN t31 ON t31.kode = v.t31 GROUP BY v.equipment_number;
+-- They belong to eq_refresh, a role without login: grant it to each user of the program so that the user may refresh them
+DO $$BEGIN IF NOT EXISTS (SELECT FROM pg_roles WHERE rolname = 'eq_refresh') THEN CREATE ROLE eq_refresh NOLOGIN; END IF; END$$;
+GRANT SELECT ON eq_register_alt_reff, t2, eq_register_reff_code, t3, t31 TO eq_refresh;
+ALTER MATERIALIZED VIEW mv_eq_colloquial OWNER TO eq_refresh;
+ALTER MATERIALIZED VIEW mv_eq_alt_reff OWNER TO eq_refresh;
+ALTER MATERIALIZED VIEW mv_eq_reff_code OWNER TO eq_refresh;
 
 -- Views
 CREATE VIEW v_master_barang AS

@@ -22,8 +22,8 @@ Public Class std_job
     <Column("creation_date")> Public Property creation_date As DateTime
     <Column("creation_time")> Public Property creation_time As TimeSpan
     <Column("modified_by")> Public Property modified_by As String
-    <Column("modified_date")> Public Property modified_date As DateTime
-    <Column("modified_time")> Public Property modified_time As TimeSpan
+    <Column("modified_date")> Public Property modified_date As DateTime?
+    <Column("modified_time")> Public Property modified_time As TimeSpan?
     <Column("status")> Public Property status As String
     <Column("priority_ket")> Public Property priority As String
     <Column("egi_component_ket")> Public Property egi_component As String

@@ -263,10 +263,24 @@ Public Class BonTests
     End Sub
 
     <Fact>
+    Public Sub RefreshAndF5ReloadTheLayouts()
+        Db.Fresh()
+        Dim f = Entry()
+        Db.Run("insert into custom_laporan (reff_table, keterangan) values ('Purchase Requisition','Wide')")
+        f.tombol_refresh.PerformClick()
+        Assert.Equal(1, CType(f.NamaLaporan.Properties.DataSource, DataTable).Rows.Count)
+        Db.Run("insert into custom_laporan (reff_table, keterangan) values ('Purchase Requisition','Narrow')")
+        Press(f, Keys.F5)
+        Assert.Equal(2, CType(f.NamaLaporan.Properties.DataSource, DataTable).Rows.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub SaveAndInputGridRequireTheirFields()
         Db.Fresh()
         Dim f = Entry()
-        Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK)
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK)
+            f.QTY.Text = "1" : f.REMARKS.Text = "no item" : f.tombol_input_grid.PerformClick()
             Line(f, "B1", "1")
             f.tombol_input_grid.PerformClick()
             f.ITEM_MASTER.EditValue = "B1" : f.tombol_input_grid.PerformClick()
@@ -276,7 +290,7 @@ Public Class BonTests
             f.tombol_proses.PerformClick()
             f.REGION.ShowPopup() : f.REGION.ClosePopup() : f.REGION.EditValue = "R1" : f.tombol_proses.PerformClick()
             f.DISTRICT.ShowPopup() : f.DISTRICT.ClosePopup() : f.DISTRICT.EditValue = "D1" : f.tombol_proses.PerformClick()
-            Assert.Equal({"Item Name has not been selected/entered", "Estimated Date has not been selected", "Quantity has not been entered",
+            Assert.Equal({"Item Name has not been selected/entered", "Item Name has not been selected/entered", "Estimated Date has not been selected", "Quantity has not been entered",
                           "Remarks has not been entered", "This item already exists", "Region is required", "District is required", "Warehouse is required"}, d.Shown)
         End Using
         Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)

@@ -23,7 +23,7 @@ Public Module Db
     ' Logs the program in as another role: the table rights of postgres, but only the form rights that s_ja gives it.
     Public Sub LoginAs(role As String)
         Run("DO $$BEGIN IF NOT EXISTS (SELECT FROM pg_roles WHERE rolname = '" & role & "') THEN CREATE ROLE " & role & " LOGIN; END IF; END$$")
-        Run("GRANT ALL ON ALL TABLES IN SCHEMA public TO " & role & "; GRANT ALL ON ALL SEQUENCES IN SCHEMA public TO " & role)
+        Run("GRANT ALL ON ALL TABLES IN SCHEMA public TO " & role & "; GRANT ALL ON ALL SEQUENCES IN SCHEMA public TO " & role & "; GRANT eq_refresh TO " & role)
         GlobalConfig.KoneksiString = Server.Replace("Username=postgres", "Username=" & role) & ";Database=" & Name
         GlobalConfig.nama_user = role
     End Sub

@@ -6,39 +6,45 @@ Public Class Dialogs
 
     Public ReadOnly Shown As New List(Of String)
     Private ReadOnly answers As New Queue(Of Object)
-    Private WithEvents timer As New Timer With {.Interval = 50, .Enabled = True}
-    Private ReadOnly seen As New HashSet(Of Form)
+    Private ReadOnly timer As New Timer With {.Interval = 50}
+    ' The dialogs answered while they show; one that is shown again is answered again.
+    Private ReadOnly answered As New HashSet(Of Form)
 
     ' Each answer is a DialogResult for a message box, the text to type into an input box, or the path to open in a file dialog.
     Public Sub New(ParamArray replies As Object())
         For Each r In replies
             answers.Enqueue(r)
         Next
+        Application.DoEvents() ' gives this thread its message queue: a timer started without one never runs
+        AddHandler timer.Tick, AddressOf Tick
+        timer.Start()
     End Sub
 
-    Private Shared Function All(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
-    End Function
-
-    Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Modal OrElse seen.Contains(f) Then Continue For
-            seen.Add(f)
+    Private Sub Tick(sender As Object, e As EventArgs)
+        answered.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso x.IsHandleCreated AndAlso Not answered.Contains(x)).ToList()
+            answered.Add(f)
             Dim field = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            Dim controls = All(f).ToList()
-            Dim label = controls.OfType(Of Label).FirstOrDefault()
+            Dim label = Ui.All(f).OfType(Of Label).FirstOrDefault()
             Shown.Add(If(field IsNot Nothing, CStr(field.GetValue(f)), If(label IsNot Nothing, label.Text, f.Text)))
             Dim answer = If(answers.Count > 0, answers.Dequeue(), Nothing)
-            Dim box = controls.OfType(Of TextBox).FirstOrDefault()
-            Dim fileName = controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-            If TypeOf answer Is String AndAlso box Is Nothing AndAlso fileName IsNot Nothing Then
-                fileName.Text = CStr(answer)
-                controls.OfType(Of Button).First(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))).PerformClick()
-                Continue For
-            End If
-            If box IsNot Nothing AndAlso TypeOf answer Is String Then box.Text = CStr(answer)
-            f.DialogResult = If(TypeOf answer Is DialogResult, CType(answer, DialogResult), If(fileName IsNot Nothing, DialogResult.Cancel, DialogResult.OK))
+            ' Given from the dialog's own message loop, not inside this tick, so that a dialog the answer brings up is answered too.
+            f.BeginInvoke(New Action(Sub() Reply(f, answer)))
         Next
+    End Sub
+
+    Private Shared Sub Reply(f As Form, answer As Object)
+        If f.IsDisposed OrElse Not f.Visible Then Return
+        Dim controls = Ui.All(f).ToList()
+        Dim box = controls.OfType(Of TextBox).FirstOrDefault()
+        Dim fileName = controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+        If TypeOf answer Is String AndAlso box Is Nothing AndAlso fileName IsNot Nothing Then
+            fileName.Text = CStr(answer)
+            controls.OfType(Of Button).First(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+            Return
+        End If
+        If box IsNot Nothing AndAlso TypeOf answer Is String Then box.Text = CStr(answer)
+        f.DialogResult = If(TypeOf answer Is DialogResult, CType(answer, DialogResult), If(fileName IsNot Nothing, DialogResult.Cancel, DialogResult.OK))
     End Sub
 
     ' Lets the forms handle what is queued for them.

@@ -255,6 +255,17 @@ Public Class MstTests
             Assert.Equal({"Successfully created work order.", "Successfully created work order."}, d.Shown)
         End Using
         Assert.Equal("00000001 EQ10010HM500 Drain|00000002 EQ10010HM250 Drain", Scalar("select string_agg(concat(wo.kode, ' ', kunci_mst, ' ', wo1.keterangan), '|' order by wo.kode) from wo join wo1 on wo1.wo = wo.kode"))
+        ' A task of another equipment due on the same dates is listed too; it has no standard job, so it makes no order.
+        Db.Run("delete from wo; insert into eq_register (equipment_number, egi_level) values ('EQ2','EG');
+            insert into operating_statistic values ('o2','EQ2','HM',current_date,'1',100,1000,1000,'Statistic');
+            insert into mst values ('EQ20010HM','EQ2',10,'Oil change','WG',null,'JD',null,'2.  Last Sched Stat','HM',250,1000)")
+        f.tombol_view.PerformClick()
+        Assert.Equal(4, f.D1View.RowCount)
+        Using d As New Dialogs()
+            MenuOnRow(f.D1, Enumerable.Range(0, 4).First(Function(i) f.D1View.GetRowCellValue(i, "equipment_number") = "EQ2"), f.PU_Option, "Create Work Order")
+            Assert.Equal({"Unable to process: Standard job has Not been configured."}, d.Shown)
+        End Using
+        Assert.Equal(0L, Db.Value("select count(*) from wo"))
         f.Close()
     End Sub
 

@@ -91,7 +91,7 @@ Public Class PurchasingTests
     <Fact>
     Public Sub VendorMasterAddSearchEditDeleteClear()
         Db.Fresh()
-        Db.Run("INSERT INTO supplier (kodesup, nama) VALUES ('V00', 'Other')")
+        Db.Run("INSERT INTO supplier (kodesup, nama, alamat, cp, telp1, fax, email, keterangan, npwp, t_kontrak) VALUES ('V00', 'Other', '', '', '', '', '', '', '', '2024-01-31')")
         Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.Yes, DialogResult.OK)
             Dim f = Ui.Open(Of VendorMaster)()
             f.KODE.Text = "V01" : f.NAMA_SUPPLIER.Text = "Acme" : f.ALAMAT_SUPPLIER.Text = "Street 1"
@@ -99,6 +99,9 @@ Public Class PurchasingTests
             f.tombol_simpan_rev.PerformClick()
             Assert.Equal(30, Db.Value("SELECT top FROM supplier WHERE kodesup = 'V01' AND t_kontrak IS NULL AND aktif"))
             Dialogs.Pump()
+            Search(f.D1, "other")
+            RightClick(f.D1, 0, f.PU_Option, "Edit")
+            Assert.NotEqual("", f.TGL_KONTRAK.Text)
             Search(f.D1, "acme")
             Assert.Equal(1, f.D1View.RowCount)
             RightClick(f.D1, 0, f.PU_Option, "Edit")

@@ -127,9 +127,10 @@ Public Class StandartJobTests
         Dim f = Open("SJ2")
         f.XTC1.SelectedTabPageIndex = 3
         Assert.Equal(0, f.DEquipmentView.RowCount)
-        Dim details As New List(Of Integer)
+        Dim details As New List(Of Integer), modified As String = Nothing
         Using OnModal(Of StandartJobView)(Sub(v)
                                               Dim row = Enumerable.Range(0, v.D1View.RowCount).First(Function(i) v.D1View.GetRowCellValue(i, "standart_job_code") = "SJ1")
+                                              modified = String.Concat({"modified_date", "modified_time"}.Select(Function(c) v.D1View.Columns(c).DisplayFormat.GetDisplayText(v.D1View.GetRowCellValue(row, c))))
                                               Invoke(Grid(v.D1), GetType(DataGridView), "OnRowHeaderMouseClick", New DataGridViewCellMouseEventArgs(-1, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)))
                                               For i = 0 To 6
                                                   details.Add(CType(v.D1View.GetDetailView(row, i), DevExpress.XtraGrid.Views.Grid.GridView).RowCount)
@@ -144,6 +145,7 @@ Public Class StandartJobTests
             f.tombol_new_search.PerformClick()
         End Using
         Assert.Equal({1, 1, 1, 1, 1, 1, 1}, details)
+        Assert.Equal("", modified)
         Assert.Equal("SJ1", f.STANDART_JOB_CODE.Text)
         Assert.Equal("Pump", f.KETERANGAN.Text)
         Assert.Equal(1, f.DEquipmentView.RowCount)

@@ -115,7 +115,9 @@ Public Class WorkOrderTests
             INSERT INTO wo (kode, raised_date, creation_date, raised_time) VALUES ('A2', '2024-03-10', '2000-01-01', '14:05:00'), ('A3', '2000-01-01', '2024-03-10', '14:05:00');
             INSERT INTO wo (kode, close_date, raised_date, creation_date) VALUES ('A4', '2024-03-10', '2000-01-01', '2000-01-01');
             INSERT INTO wo (kode, modified_date, raised_date, creation_date) VALUES ('A5', '2024-03-10', '2000-01-01', '2000-01-01');
-            INSERT INTO wo_reff_code (wo, t3, t31) VALUES ('A1', 'R1', 'R101'); INSERT INTO wo_reff_code (wo, t3, isi_text) VALUES ('A1', 'R2', 'oily');")
+            INSERT INTO wo_reff_code (wo, t3, t31) VALUES ('A1', 'R1', 'R101'); INSERT INTO wo_reff_code (wo, t3, isi_text) VALUES ('A1', 'R2', 'oily');
+            INSERT INTO t3 (kode, table_reff, nama_field, tipe_data) VALUES ('R3', 'Work Order / Standart Job', 'Start time', 'TIME');
+            INSERT INTO wo_reff_code (wo, t3, isi_time) VALUES ('A1', 'R3', '14:30');")
         Dim f = Ui.Open(Of WorkOrderCari)()
         f.DT1.EditValue = #2024-03-10#
         f.DT2.EditValue = #2024-03-10#
@@ -133,6 +135,8 @@ Public Class WorkOrderTests
         f.tombol_cari.PerformClick()
         Assert.Equal("Red", f.D1View.GetRowCellValue(0, "Color"))
         Assert.Equal("oily", f.D1View.GetRowCellValue(0, "Note"))
+        dgv = Table(f.D1)
+        Assert.Equal("14:30:00", dgv(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "START TIME").Index, 0).FormattedValue)
         f.Close()
     End Sub
 
