@@ -1,61 +1,29 @@
-Imports System.Reflection
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraReports.UserDesigner
 
 ' Purchase requisitions (BonPermintaan), their approval (AppBon) and the report layouts (CustomReport).
 Public Class BonTests
     Private Shared ReadOnly Year As String = Format(Now, "yyyy")
-    Private Shared opened, said As String
 
-    Private Shared Function All(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
-    End Function
-    Private Shared Function Table(grid As DevExpress.XtraGrid.GridControl) As DataGridView
-        Dialogs.Pump(100)
-        Return All(grid).OfType(Of DataGridView).First()
-    End Function
-    ' Right-clicks a row (the grid's popup menu opens), or clicks its row header (the row expands), as a user does.
-    Private Shared Sub Click(grid As DevExpress.XtraGrid.GridControl, row As Integer, Optional header As Boolean = False)
-        Dim g = Table(grid), r = g.GetCellDisplayRectangle(If(header, -1, 0), row, False)
-        Dim e As New MouseEventArgs(If(header, MouseButtons.Left, MouseButtons.Right), 1, r.X + 5, r.Y + r.Height \ 2, 0)
-        Dim invoke = Sub(m As String, a As Object) GetType(DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {a})
-        If header Then invoke("OnRowHeaderMouseClick", New DataGridViewCellMouseEventArgs(-1, row, 5, 5, e)) Else invoke("OnMouseDown", e) : invoke("OnMouseUp", e)
-        Dialogs.Pump(100)
-    End Sub
-    Private Shared Sub Menu(grid As DevExpress.XtraGrid.GridControl, row As Integer, popup As ContextMenuStrip, caption As String)
-        Click(grid, row)
-        popup.Items.OfType(Of ToolStripMenuItem).First(Function(i) i.Text = caption).PerformClick()
-        popup.Close()
-        Dialogs.Pump(200)
-    End Sub
     ' The text a grid shows in a cell, by column caption.
     Private Shared Function Cell(grid As DevExpress.XtraGrid.GridControl, row As Integer, caption As String) As String
-        Dim g = Table(grid)
+        Dim g = Ui.Grid(grid)
         Return Convert.ToString(g(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = caption).Index, row).FormattedValue)
     End Function
-    ' When the report designer opens: keeps the layout it shows in opened, types the given layout and closes the window,
-    ' then answers OK to the message shown while it closes and keeps its text in said (the Dialogs helper can't: the
-    ' message comes up inside its own answer).
-    Private Shared Sub Design(layout As String)
-        opened = Nothing : said = Nothing
-        Dim t As New Timer With {.Interval = 50, .Enabled = True}, d As XRDesignFormEx = Nothing
-        AddHandler t.Tick, Sub()
-                               If d Is Nothing Then
-                                   d = Application.OpenForms.OfType(Of XRDesignFormEx).FirstOrDefault()
-                                   If d Is Nothing Then Return
-                                   Dim box = All(d).OfType(Of TextBox).First()
-                                   opened = box.Text : box.Text = layout
-                                   d.BeginInvoke(New Action(AddressOf d.Close))
-                                   Return
-                               End If
-                               Dim m = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Modal AndAlso x IsNot d)
-                               If m IsNot Nothing Then
-                                   said = CStr(m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m))
-                                   m.DialogResult = DialogResult.OK
-                               End If
-                               If m IsNot Nothing OrElse d.IsDisposed OrElse Not d.Visible Then t.Dispose()
-                           End Sub
-    End Sub
+    ' In the report designer that open() shows: types the given layout and closes it, answering OK to the message shown
+    ' then. Gives the layout the designer showed and that message (Nothing when there is none).
+    Private Shared Function Design(open As Action, layout As String) As String()
+        Dim opened As String = Nothing
+        Using d As New Dialogs(DialogResult.None, DialogResult.OK)
+            InDialog(Of XRDesignFormEx)(open,
+                Sub(x)
+                    Dim box = All(x).OfType(Of TextBox).First()
+                    opened = box.Text : box.Text = layout
+                    x.Close()
+                End Sub)
+            Return {opened, d.Shown.Skip(1).FirstOrDefault()}
+        End Using
+    End Function
 
     Private Shared Sub Requisition(no As String, Optional tanggal As String = Nothing, Optional app As String = Nothing)
         Db.Run("insert into master_barang (kode_barang, nama_barang, satuan) values ('B1','Bolt','PCS') on conflict do nothing")
@@ -124,7 +92,7 @@ Public Class BonTests
         Assert.Equal(5D, f.D1View.GetRowCellValue(1, "qty"))
         Assert.Equal("SET", f.D1View.GetRowCellValue(1, "sat"))
         Using d As New Dialogs(DialogResult.Yes)
-            Menu(f.D1, 0, f.PU_Option, "Delete Purchase Requisition")
+            MenuOnRow(f.D1, 0, f.PU_Option, "Delete Purchase Requisition")
         End Using
         Assert.Equal("", f.D1View.GetRowCellValue(0, "kode_barang").ToString)
         Assert.Equal("B2", f.D1View.GetRowCellValue(1, "kode_barang"))
@@ -164,7 +132,7 @@ Public Class BonTests
         View(f)
         Assert.Equal(1, f.D2View.RowCount)
         Assert.Equal(Year & "0000001", f.D2View.GetRowCellValue(0, "purchase_requisition_no"))
-        Click(f.D2, 0, header:=True)
+        Expand(f.D2, 0)
         Dim items = CType(f.D2View.GetDetailView(0, 0), GridView), history = CType(f.D2View.GetDetailView(0, 1), GridView)
         Assert.Equal({"B2", "Nut"}, {items.GetRowCellValue(0, "item_code"), items.GetRowCellValue(0, "item")})
         Assert.Equal(7D, items.GetRowCellValue(0, "qty"))
@@ -178,7 +146,7 @@ Public Class BonTests
         Requisition("20260000007")
         Dim f = View(Entry())
         Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
-            Menu(f.D2, 0, f.PU_Option, "Delete Purchase Requisition")
+            MenuOnRow(f.D2, 0, f.PU_Option, "Delete Purchase Requisition")
             Assert.Equal({"Do you want to cancel Requisition No : 20260000007?", "The data was canceled successfully"}, d.Shown)
         End Using
         Dialogs.Pump(300)
@@ -209,7 +177,7 @@ Public Class BonTests
         Db.Run("insert into custom_laporan (reff_table, keterangan, utama, q) values ('Purchase Requisition','Std',true,
                 'select no_bon, region from bon_permintaan where no_bon = @no_bon')")
         Dim f = View(Entry())
-        Menu(f.D2, 0, f.PU_Option, "Print Purchase Requisition")
+        MenuOnRow(f.D2, 0, f.PU_Option, "Print Purchase Requisition")
         Assert.Equal(2, f.XTC.SelectedTabPageIndex)
         Assert.Equal("20260000003", f.NO_BON_CETAK.Text)
         Assert.True(f.tmbol_cetak_asli.Enabled)
@@ -225,7 +193,7 @@ Public Class BonTests
         Db.Run("insert into custom_laporan (reff_table, keterangan, utama, q) values ('Purchase Requisition','Std',true,'select 1')")
         Db.Run("insert into pass values ('Reprint Purchase Requisition','k1')")
         Dim f = View(Entry())
-        Menu(f.D2, 0, f.PU_Option, "Print Purchase Requisition")
+        MenuOnRow(f.D2, 0, f.PU_Option, "Print Purchase Requisition")
         Using d As New Dialogs(DialogResult.OK, "k1", DialogResult.OK)
             f.tmbol_cetak_asli.PerformClick()
             Assert.Equal(1, Db.Value("select cetak from bon_permintaan"))
@@ -245,7 +213,7 @@ Public Class BonTests
         Db.Run("insert into custom_laporan (reff_table, keterangan, utama, q) values ('Purchase Requisition','Std',true,'select 1')")
         Db.Run("insert into pass values ('Reprint Purchase Requisition','k1')")
         Dim f = View(Entry())
-        Menu(f.D2, 0, f.PU_Option, "Print Purchase Requisition")
+        MenuOnRow(f.D2, 0, f.PU_Option, "Print Purchase Requisition")
         Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK, "bad", DialogResult.OK)
             f.tmbol_cetak_asli.PerformClick()
             Assert.Equal("Cannot proceed, number of items not approved = 1 item(s)", d.Shown(0))
@@ -256,7 +224,7 @@ Public Class BonTests
         End Using
         Assert.Equal(1, Db.Value("select cetak from bon_permintaan"))
         f.XTC.SelectedTabPageIndex = 1
-        Click(f.D2, 0, header:=True)
+        Expand(f.D2, 0)
         Dim history = CType(f.D2View.GetDetailView(0, 1), GridView)
         Assert.Equal({1, "Print Purchase Requisition"}, {history.RowCount, history.GetRowCellValue(0, "description")})
         f.Close()
@@ -294,7 +262,7 @@ Public Class BonTests
                           "Remarks has not been entered", "This item already exists", "Region is required", "District is required", "Warehouse is required"}, d.Shown)
         End Using
         Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
-            Menu(f.D1, 0, f.PU_Option, "Delete Purchase Requisition")
+            MenuOnRow(f.D1, 0, f.PU_Option, "Delete Purchase Requisition")
             Place(f) : f.tombol_proses.PerformClick()
             Assert.Equal("Item Request List is empty", d.Shown.Last())
         End Using
@@ -313,7 +281,7 @@ Public Class BonTests
             Place(f) : Line(f, "B1", "1")
             f.tombol_proses.PerformClick()
             View(f)
-            Menu(f.D2, 0, f.PU_Option, "Delete Purchase Requisition")
+            MenuOnRow(f.D2, 0, f.PU_Option, "Delete Purchase Requisition")
             Assert.Equal({"Access Locked", "Access Locked"}, d.Shown)
         End Using
         Assert.Equal(1L, Db.Value("select count(*) from bon_permintaan"))
@@ -357,7 +325,7 @@ Public Class BonTests
         Requisition("20260000001")
         Dim f = Approvals()
         Using d As New Dialogs("3", DialogResult.OK)
-            Menu(f.D2, 0, f.PU_Option, "Approve Purchase Requisition")
+            MenuOnRow(f.D2, 0, f.PU_Option, "Approve Purchase Requisition")
             Assert.Equal({"Enter Approved Quantity (Max 4):", "Qty updated successfully."}, d.Shown)
         End Using
         Assert.Equal({3D, 3D, False}, Db.Query("select qty, os_bon, close from detail_bon_app where id_bon = '2026000000101'").Rows(0).ItemArray)
@@ -373,7 +341,7 @@ Public Class BonTests
         Requisition("20260000001", app:="approved")
         Dim f = Approvals()
         Using d As New Dialogs("0", DialogResult.OK)
-            Menu(f.D2, 0, f.PU_Option, "Approve Purchase Requisition")
+            MenuOnRow(f.D2, 0, f.PU_Option, "Approve Purchase Requisition")
         End Using
         Assert.Equal(0L, Db.Value("select count(*) from detail_bon_app"))
         Assert.Equal("Cancel Approve Purchase Requisition", Db.Value("select keterangan from detail_bon_hist"))
@@ -389,7 +357,7 @@ Public Class BonTests
         Dim f = Approvals()
         f.XTC.SelectedTabPageIndex = 1 : f.tombol_view_data.PerformClick() : f.XTC.SelectedTabPageIndex = 0
         Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
-            Menu(f.D2, 0, f.PU_Option, "Close Purchase Requisition")
+            MenuOnRow(f.D2, 0, f.PU_Option, "Close Purchase Requisition")
             Assert.Equal({"Close Purchase Requisition: 2026000000101?", "Purchase Requisition closed successfully."}, d.Shown)
         End Using
         Assert.Equal({True, 0D, 3D, "postgres"}, Db.Query("select close, os_bon, qty_close, nk_close from detail_bon_app").Rows(0).ItemArray)
@@ -405,7 +373,7 @@ Public Class BonTests
         Requisition("20260000001", app:="closed")
         Dim f = Approvals()
         Using d As New Dialogs(DialogResult.OK, DialogResult.OK)
-            Menu(f.D2, 0, f.PU_Option, "Cancel Close Purchase Requisition")
+            MenuOnRow(f.D2, 0, f.PU_Option, "Cancel Close Purchase Requisition")
             Assert.Equal("Purchase Requisition reopened successfully.", d.Shown.Last())
         End Using
         Assert.Equal({False, 3D, 0D}, Db.Query("select close, os_bon, qty_close from detail_bon_app").Rows(0).ItemArray)
@@ -438,10 +406,10 @@ Public Class BonTests
         Dim f = Approvals()
         Dim open = If(Cell(f.D2, 0, "ID") = "2026000000101", 0, 1)
         Using d As New Dialogs("9", DialogResult.OK, "x", DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK)
-            Menu(f.D2, open, f.PU_Option, "Approve Purchase Requisition")
-            Menu(f.D2, open, f.PU_Option, "Approve Purchase Requisition")
-            Menu(f.D2, open, f.PU_Option, "Close Purchase Requisition")
-            Menu(f.D2, 1 - open, f.PU_Option, "Cancel Close Purchase Requisition")
+            MenuOnRow(f.D2, open, f.PU_Option, "Approve Purchase Requisition")
+            MenuOnRow(f.D2, open, f.PU_Option, "Approve Purchase Requisition")
+            MenuOnRow(f.D2, open, f.PU_Option, "Close Purchase Requisition")
+            MenuOnRow(f.D2, 1 - open, f.PU_Option, "Cancel Close Purchase Requisition")
             Assert.Equal({"Approved quantity cannot exceed 4.", "Invalid number.", "Cannot close. Purchase Requisition has not been approved yet.",
                           "Cannot reopen. Purchase Requisition is not closed."}, {d.Shown(1), d.Shown(3), d.Shown(5), d.Shown(7)})
         End Using
@@ -476,9 +444,7 @@ Public Class BonTests
         Db.Fresh()
         Dim f = Ui.Open(Of CustomReport)()
         f.REFF_TABLE.Text = "Purchase Order" : f.NAMA_REPORT.Text = "PO signed"
-        Design("<po/>")
-        f.tombol_simpan.PerformClick()
-        Assert.Equal("The custom report was created successfully", said)
+        Assert.Equal("The custom report was created successfully", Design(AddressOf f.tombol_simpan.PerformClick, "<po/>")(1))
         Assert.Equal({"Purchase Order", "PO signed", False, False, "<po/>"}, Db.Query("select reff_table, keterangan, asli, utama, design from custom_laporan").Rows(0).ItemArray)
         Assert.Equal(1, f.D1View.RowCount)
         f.Close()
@@ -489,10 +455,7 @@ Public Class BonTests
         Db.Fresh()
         Layouts()
         Dim f = Ui.Open(Of CustomReport)()
-        Design("<b/>")
-        Menu(f.D1, Row(f, "1"), f.PU_Option, "Edit Custom Report")
-        Assert.Equal("The custom report was edited successfully", said)
-        Assert.Equal("<a/>", opened)
+        Assert.Equal({"<a/>", "The custom report was edited successfully"}, Design(Sub() MenuOnRow(f.D1, Row(f, "1"), f.PU_Option, "Edit Custom Report"), "<b/>"))
         Assert.Equal("<b/>", Db.Value("select design from custom_laporan where id = '1'"))
         Assert.Equal(4L, Db.Value("select count(*) from custom_laporan"))
         f.Close()
@@ -504,7 +467,7 @@ Public Class BonTests
         Layouts()
         Dim f = Ui.Open(Of CustomReport)()
         Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
-            Menu(f.D1, Row(f, "2"), f.PU_Option, "Delete Custom Report")
+            MenuOnRow(f.D1, Row(f, "2"), f.PU_Option, "Delete Custom Report")
             Assert.Equal("Erase Data Successfully", d.Shown.Last())
         End Using
         Assert.Equal("1,3,4", Db.Value("select string_agg(id, ',' order by id) from custom_laporan"))
@@ -518,7 +481,7 @@ Public Class BonTests
         Layouts()
         Dim f = Ui.Open(Of CustomReport)()
         Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
-            Menu(f.D1, Row(f, "2"), f.PU_Option, "Set To Default")
+            MenuOnRow(f.D1, Row(f, "2"), f.PU_Option, "Set To Default")
             Assert.Equal("Success", d.Shown.Last())
         End Using
         Assert.Equal("2,3", Db.Value("select string_agg(id, ',' order by id) from custom_laporan where utama"))
@@ -530,7 +493,7 @@ Public Class BonTests
         Db.Fresh()
         Layouts()
         Dim f = Ui.Open(Of CustomReport)()
-        Menu(f.D1, Row(f, "1"), f.PU_Option, "Edit Query")
+        MenuOnRow(f.D1, Row(f, "1"), f.PU_Option, "Edit Query")
         Assert.Equal("select 1", f.MMQuery.Text)
         Assert.True(f.tombol_simpan_query.Enabled)
         f.MMQuery.Text = "select * from bon_permintaan where no_bon = @no_bon"
@@ -553,11 +516,9 @@ Public Class BonTests
             f.REFF_TABLE.Text = "Purchase Order" : f.tombol_simpan.PerformClick()
             Assert.Equal({"Chosee Refference Table !", "Please Fill Report Name !"}, d.Shown)
         End Using
-        Menu(f.D1, Row(f, "4"), f.PU_Option, "Edit Query")
+        MenuOnRow(f.D1, Row(f, "4"), f.PU_Option, "Edit Query")
         Assert.Equal({"select 2", "True", "False"}, {f.MMQuery.Text, f.MMQuery.ReadOnly.ToString, f.tombol_simpan_query.Enabled.ToString})
-        Design("<changed/>")
-        Menu(f.D1, Row(f, "4"), f.PU_Option, "Edit Custom Report")
-        Assert.Equal({"<o/>", Nothing}, {opened, said})
+        Assert.Equal({"<o/>", Nothing}, Design(Sub() MenuOnRow(f.D1, Row(f, "4"), f.PU_Option, "Edit Custom Report"), "<changed/>"))
         Assert.Equal("<o/>", Db.Value("select design from custom_laporan where id = '4'"))
         Assert.Equal(4L, Db.Value("select count(*) from custom_laporan"))
         f.Close()
@@ -572,7 +533,7 @@ Public Class BonTests
         Dim f = Ui.Open(Of CustomReport)()
         Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK)
             For Each item In {"Delete Custom Report", "Set To Default", "Edit Custom Report"}
-                Menu(f.D1, Row(f, "2"), f.PU_Option, item)
+                MenuOnRow(f.D1, Row(f, "2"), f.PU_Option, item)
             Next
             Assert.Equal({"Access Locked", "Access Locked", "Access Locked"}, d.Shown)
         End Using

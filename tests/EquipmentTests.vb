@@ -1,88 +1,8 @@
 Imports System.Reflection
 Imports DevExpress.XtraGrid.Views.Grid
-Imports DevExpress.XtraEditors.Repository
 
 ' Equipment set-up: plant numbers and codes, job codes, productive units, class lists, EGI, APL, risk, work groups, register search.
 Public Class EquipmentTests
-    Private Shared Function Dgv(c As Control) As DataGridView
-        For Each x As Control In c.Controls
-            Dim d = If(TryCast(x, DataGridView), Dgv(x))
-            If d IsNot Nothing Then Return d
-        Next
-        Return Nothing
-    End Function
-
-    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
-        GetType(DataGridView).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
-    ' Clicks the button cell of a grid row (the column whose editor is the given button).
-    Private Shared Sub ClickCell(view As GridView, row As Integer, button As RepositoryItem)
-        Dialogs.Pump(50)
-        Dim g = Dgv(view.GridControl)
-        Dim col = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Tag.ColumnEdit Is button)
-        Raise(g, "OnCellContentClick", New DataGridViewCellEventArgs(col.Index, row))
-        Dialogs.Pump(50)
-    End Sub
-
-    ' Right-clicks a row of a grid or tree and clicks an item of the menu that opens.
-    Private Shared Sub MenuOnRow(grid As Control, row As Integer, menu As ContextMenuStrip, item As String)
-        Dialogs.Pump(50)
-        Dim g = Dgv(grid)
-        Dim r = g.GetCellDisplayRectangle(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index, row, False)
-        Dim e As New MouseEventArgs(MouseButtons.Right, 1, r.X + 3, r.Y + 3, 0)
-        Raise(g, "OnMouseDown", e)
-        Raise(g, "OnMouseUp", e)
-        menu.Items.OfType(Of ToolStripMenuItem).First(Function(i) i.Text = item).PerformClick()
-        menu.Close()
-        Dialogs.Pump(50)
-    End Sub
-
-    ' Opens a lookup (its list loads then), closes it and sets the chosen value.
-    Private Shared Sub Pick(edit As DevExpress.XtraEditors.TextEdit, value As Object)
-        edit.ShowPopup()
-        Dialogs.Pump(50)
-        edit.ClosePopup()
-        edit.EditValue = value
-        Dialogs.Pump(50)
-    End Sub
-
-    ' Presses a key in a control (in an editor: in its text box), as the message loop delivers it.
-    Private Shared Sub Press(target As Control, key As Keys)
-        Dim box = If(target.Controls.OfType(Of TextBox).FirstOrDefault(), target)
-        Dim m = Message.Create(box.Handle, &H100, CType(key, IntPtr), IntPtr.Zero)
-        GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {m})
-        Dialogs.Pump(100)
-    End Sub
-
-    ' Works in the modal dialog of type T while open() runs the code that shows it.
-    Private Shared Sub InDialog(Of T As Form)(open As Action, work As Action(Of T))
-        Dim done = False
-        Using tm As New Timer With {.Interval = 50}
-            AddHandler tm.Tick, Sub()
-                                    Dim dlg = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Modal)
-                                    If dlg Is Nothing OrElse done Then Return
-                                    done = True
-                                    Try
-                                        work(dlg)
-                                    Catch
-                                        dlg.Close()
-                                        Throw
-                                    End Try
-                                End Sub
-            tm.Start()
-            open()
-        End Using
-        Assert.True(done)
-    End Sub
-
-    ' Clicks the row header of a master row: its details open under the grid.
-    Private Shared Sub Expand(view As GridView, row As Integer)
-        Dialogs.Pump(50)
-        Raise(Dgv(view.GridControl), "OnRowHeaderMouseClick", New DataGridViewCellMouseEventArgs(-1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
-        Dialogs.Pump(50)
-    End Sub
-
     ' PlantCode and JobCode: add a code, pick it, add a detail code, open both for editing, update both, delete both;
     ' the same detail code under another code stays as it is.
     Private Shared Sub CodesAndDetails(f As Form, table As String, code As String)
@@ -93,26 +13,26 @@ Public Class EquipmentTests
             c("tombol_new_rev").PerformClick()
             c("KODE").Text = "AR" : c("KETERANGAN").Text = "Area"
             c("tombol_simpan_rev").PerformClick()
-            ClickCell(c("D1View"), 0, c("tombol_tambah"))
+            ClickCell(c("D1"), 0, c("tombol_tambah"))
             Assert.Equal("AR", c("KODE1").Text)
             c("KODE3").Text = "N" : c("KETERANGAN1").Text = "North"
             c("tombol_simpan_rev1").PerformClick()
-            ClickCell(c("D1View"), 0, c("tombol_edit_d1r"))
-            ClickCell(c("D2View"), 0, c("tombol_edit_d2"))
+            ClickCell(c("D1"), 0, c("tombol_edit_d1r"))
+            ClickCell(c("D2"), 0, c("tombol_edit_d2"))
             c("KETERANGAN1").Text = "North side"
             c("tombol_simpan_rev1").PerformClick()
             c("KODE").Text = code : c("KETERANGAN").Text = "Plant area"
             c("tombol_simpan_rev").PerformClick()
             Assert.Equal("N|North side|" & code, String.Join("|", Db.Query("select kode, keterangan, " & table & " from " & table & "1 where " & table & " <> 'ZZ'").Rows(0).ItemArray))
             Assert.Equal("Plant area", Db.Value("select keterangan from " & table & " where kode = @p0", code))
-            ClickCell(c("D1View"), 0, c("tombol_tambah"))
-            ClickCell(c("D2View"), 0, c("tombol_hapus_d2"))
+            ClickCell(c("D1"), 0, c("tombol_tambah"))
+            ClickCell(c("D2"), 0, c("tombol_hapus_d2"))
             Assert.Equal(0, c("D2View").DataRowCount)
             Assert.Equal("Other north", other())
             Assert.Empty(d.Shown.Where(Function(t) Not t.Contains("Success") AndAlso t <> "Erase Data ?"))
         End Using
         Using d As New Dialogs(DialogResult.Yes)
-            ClickCell(c("D1View"), 0, c("tombol_hapus_d1r"))
+            ClickCell(c("D1"), 0, c("tombol_hapus_d1r"))
         End Using
         Assert.Equal(1L, Db.Value("select count(*) from " & table))
         f.Close()
@@ -136,7 +56,7 @@ Public Class EquipmentTests
         Db.Run("insert into eq_class values ('C1', 'Pump', ''); insert into plant_code values ('AR', 'Area'); insert into plant_code1 values ('AR', 'North', 'N')")
         Dim f = Ui.Open(Of PlantNumber)()
         Assert.Equal(1, f.D1View.DataRowCount)
-        ClickCell(f.D1View, 0, f.tombol_view)
+        ClickCell(f.D1, 0, f.tombol_view)
         Assert.Equal(6, f.D2View.DataRowCount)
         f.D2View.SetRowCellValue(0, "plan_name", "Area") : f.D2View.SetRowCellValue(0, "size1", 2)
         f.D2View.SetRowCellValue(0, "valid1", True) : f.D2View.SetRowCellValue(0, "plant_code", "AR")
@@ -146,10 +66,10 @@ Public Class EquipmentTests
             Assert.Equal({"Success"}, d.Shown)
         End Using
         Assert.Equal("Area|Unit|2|3|True|True|AR", String.Join("|", Db.Query("select lv1_name, lv2_name, lv1_size, lv2_size, lv1_valid, lv2_mand, lv1_table from plant_number where kode_eq_class = 'C1'").Rows(0).ItemArray))
-        ClickCell(f.D2View, 0, f.tombol_view_plan)
+        ClickCell(f.D2, 0, f.tombol_view_plan)
         Assert.Equal("N", f.D3View.GetRowCellValue(0, "kode"))
         Db.Run("insert into eq_class values ('C2', 'Fan', '')")
-        Press(Dgv(f.D1), Keys.F5)
+        Press(Grid(f.D1), Keys.F5)
         Assert.Equal(2, f.D1View.DataRowCount)
         Dim key = "DevExpress\XtraGrid\Layouts\MainLayout\PlantNumberFRMD1"
         Using d As New Dialogs()
@@ -341,11 +261,11 @@ Public Class EquipmentTests
             f.tombol_simpan_employee.PerformClick()
             Assert.Equal("Mechanical|E1|2024-01-01|2024-02-01|L1|10|Yes", String.Join("|", Db.Query("select keterangan, team_leader, effective_date::text, start_date::text, work_group_location, breakdown_allowance, hari1 from work_group").Rows(0).ItemArray))
             f.D2View.FocusedRowHandle = 1
-            ClickCell(f.D2View, 1, f.tombol_hapus_employee)
+            ClickCell(f.D2, 1, f.tombol_hapus_employee)
             Assert.Equal("E2", Db.Value("select string_agg(employee, ',') from work_group1"))
             f.XTC.SelectedTabPageIndex = 1
             Dialogs.Pump()
-            Expand(f.D1View, 0)
+            Expand(f.D1, 0)
             Assert.Equal("Sari", CType(f.D1View.GetDetailView(0, 0), GridView).GetRowCellValue(0, "employee"))
             MenuOnRow(f.D1, 0, f.PU_Option, "Delete")
             Assert.Equal(9, d.Shown.Count)
@@ -375,7 +295,7 @@ Public Class EquipmentTests
         Assert.Equal("SN-1", f.D1View.GetRowCellValue(r, "serial"))
         Assert.Equal("Colour", f.D1View.Columns("isi_t11").Caption)
         Assert.Equal("Red", f.D1View.GetRowCellValue(r, "isi_t11"))
-        Expand(f.D1View, r)
+        Expand(f.D1, r)
         Assert.Equal("main pump", CType(f.D1View.GetDetailView(r, 0), GridView).GetRowCellValue(0, "keterangan"))
         f.ALTERNATE_REFERENCE.Text = "MAIN"
         Assert.Equal(1, f.D1View.DataRowCount)
@@ -411,7 +331,7 @@ Public Class EquipmentTests
         Assert.Equal("Colloquial: main pump", f.D1View.GetRowCellValue(r, "alt_reff"))
         Assert.Equal("", f.D1View.Columns("warranty_date").DisplayFormat.GetDisplayText(f.D1View.GetRowCellValue(r, "warranty_date")))
         Assert.True(f.D1View.Columns("isi_t11").Visible)
-        Expand(f.D1View, r)
+        Expand(f.D1, r)
         Assert.Equal("main pump", CType(f.D1View.GetDetailView(r, 0), GridView).GetRowCellValue(0, "description"))
         Assert.Equal("SN-1", CType(f.D1View.GetDetailView(r, 1), GridView).GetRowCellValue(0, "reff_code"))
         Using d As New Dialogs(DialogResult.Yes)
@@ -442,7 +362,7 @@ Public Class EquipmentTests
         End Using
         p.Close()
         Dim f = Ui.Open(Of PlantNumber)()
-        ClickCell(f.D1View, 0, f.tombol_view)
+        ClickCell(f.D1, 0, f.tombol_view)
         Using d As New Dialogs()
             f.D2View.SetRowCellValue(1, "plan_name", "Unit") : f.D2View.SetRowCellValue(1, "size1", 2)
             f.tombol_simpan.PerformClick()
@@ -510,8 +430,8 @@ Public Class EquipmentTests
         Using d As New Dialogs()
             p.KODE.Text = "UN" : p.KETERANGAN.Text = "Unit"
             p.tombol_simpan_rev.PerformClick()
-            ClickCell(p.D1View, 0, p.tombol_edit_d1r)
-            ClickCell(p.D1View, 0, p.tombol_hapus_d1r)
+            ClickCell(p.D1, 0, p.tombol_edit_d1r)
+            ClickCell(p.D1, 0, p.tombol_hapus_d1r)
             Assert.Equal({"Access Locked", "Access Locked", "Access Locked"}, d.Shown)
         End Using
         Assert.Equal("AR", Db.Value("select string_agg(kode, ',') from plant_code"))

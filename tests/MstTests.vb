@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DevExpress.XtraEditors
 
 ' Maintenance schedule tasks (MST, MSTCari, MSTCariEQ), upcoming jobs (Jobs) and operating statistics
@@ -15,66 +14,6 @@ Public Class MstTests
     Private Const Schedule = Profile & ";
         insert into operating_statistic values ('o1','EQ1','HM',current_date,'1',100,1000,1000,'Statistic');
         insert into mst values ('EQ10010HM','EQ1',10,'Oil change','WG','SJ','JD',null,'2.  Last Sched Stat','HM',250,1000)"
-
-    ' Opens a lookup's list (its QueryPopUp fills it) and picks the row with this value.
-    Private Shared Sub Pick(ed As TextEdit, value As Object)
-        ed.ShowPopup()
-        Dialogs.Pump(100)
-        ed.EditValue = value
-        ed.ClosePopup()
-    End Sub
-
-    Private Shared Sub Press(ed As TextEdit, key As Keys)
-        Dim box = ed.Controls.OfType(Of TextBox)().First()
-        box.Focus()
-        Raise(box, "OnKeyDown", New KeyEventArgs(key))
-    End Sub
-
-    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
-        c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
-    Private Shared Function Table(grid As Control) As DataGridView
-        Dim t = TryCast(grid, DataGridView)
-        Return If(t, grid.Controls.Cast(Of Control).Select(Function(c) Table(c)).FirstOrDefault(Function(c) c IsNot Nothing))
-    End Function
-
-    ' Right-clicks a row of the grid, then clicks the item of the context menu that shows.
-    Private Shared Sub MenuOnRow(grid As Control, row As Integer, menu As ContextMenuStrip, caption As String)
-        Dialogs.Pump(100)
-        Dim g = Table(grid), r = g.GetCellDisplayRectangle(0, row, False)
-        Dim m As New MouseEventArgs(MouseButtons.Right, 1, r.X + 3, r.Y + 3, 0)
-        Raise(g, "OnCellMouseDown", New DataGridViewCellMouseEventArgs(0, row, 3, 3, m))
-        Raise(g, "OnMouseUp", m)
-        menu.Items.OfType(Of ToolStripMenuItem)().First(Function(i) i.Text = caption).PerformClick()
-        menu.Close()
-    End Sub
-
-    ' Clicks the in-grid button whose repository item is edit, on a row.
-    Private Shared Sub ClickButtonCell(grid As Control, row As Integer, edit As Object)
-        Dialogs.Pump(100)
-        Dim g = Table(grid)
-        Dim col = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).ColumnEdit Is edit)
-        Raise(g, "OnCellContentClick", New DataGridViewCellEventArgs(col.Index, row))
-    End Sub
-
-    ' Opens the modal dialog T, then does there what the user does once it shows (ShowDialog holds open until it closes).
-    Private Shared Sub InDialog(Of T As Form)(open As Action, act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 300}, err As Exception = Nothing
-        AddHandler tm.Tick, Sub()
-                                Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                If d Is Nothing Then Return
-                                tm.Dispose()
-                                Try
-                                    act(d)
-                                Catch ex As Exception
-                                    err = ex : d.Close()
-                                End Try
-                            End Sub
-        tm.Start()
-        open()
-        If err IsNot Nothing Then Throw err
-    End Sub
 
     Private Shared Function Scalar(sql As String) As String
         Return Convert.ToString(Db.Value(sql))
@@ -132,7 +71,7 @@ Public Class MstTests
                 Pick(s.EQ_CLASS1, "CL")
                 s.tombol_cari.PerformClick()
                 Dialogs.Pump(300)
-                Raise(Table(s.D1), "OnRowHeaderMouseClick", New DataGridViewCellMouseEventArgs(-1, 0, 3, 3, New MouseEventArgs(MouseButtons.Left, 1, 3, 3, 0)))
+                Expand(s.D1, 0)
                 For i = 0 To 1
                     Dim v = CType(s.D1View.GetDetailView(0, i), DevExpress.XtraGrid.Views.Grid.GridView)
                     details.Add(v.GetRowCellValue(0, v.Columns(1).FieldName).ToString())
@@ -476,10 +415,10 @@ Public Class MstTests
             Assert.Equal("EGHM I 7 30 0", Scalar("select concat_ws(' ', id, di, days_for_average, max_days, max_statistic) from egi_statistic where statistic_type = 'HM'"))
             Assert.Equal(2, f.D1View.RowCount)
             Dim hm = If(f.D1View.GetRowCellValue(0, "id").ToString() = "EGHM", 0, 1)
-            ClickButtonCell(f.D1, hm, f.tombol_primary)
+            ClickCell(f.D1, hm, f.tombol_primary)
             Assert.Equal("EGHM", Scalar("select string_agg(id, ' ') from egi_statistic where primary_statistic"))
             Dim km = If(f.D1View.GetRowCellValue(0, "id").ToString() = "EGKM", 0, 1)
-            ClickButtonCell(f.D1, km, f.tombol_hapus)
+            ClickCell(f.D1, km, f.tombol_hapus)
             Assert.Equal("EGHM", Scalar("select string_agg(id, ' ') from egi_statistic"))
             Assert.Equal({"Success", "Set to Primary Statistic ?", "Success", "Erase Data ?", "Erase Data Successfully"}, d.Shown)
         End Using
@@ -520,8 +459,8 @@ Public Class MstTests
             Assert.Equal(1, f.D1View.RowCount)
             Pick(f.STATISTIC_TYPE, "HM")
             f.tombol_simpan.PerformClick()
-            ClickButtonCell(f.D1, 0, f.tombol_hapus)
-            ClickButtonCell(f.D1, 0, f.tombol_primary)
+            ClickCell(f.D1, 0, f.tombol_hapus)
+            ClickCell(f.D1, 0, f.tombol_primary)
             Assert.Equal({"Access Locked", "Access Locked", "Access Locked"}, d.Shown)
         End Using
         Assert.Equal("EGKM f", Scalar("select concat(string_agg(id, ' '), ' ', bool_or(primary_statistic)) from egi_statistic"))

@@ -1,50 +1,10 @@
-Imports System.Reflection
-Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 
 Public Class PurchasingTests
-    Private Shared Function All(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
-    End Function
-
-    ' Right-clicks row `row` of the grid's table, as a user does, then clicks the item `caption` of the menu that opens.
-    Private Shared Sub RightClick(grid As GridControl, row As Integer, menu As PopupMenu, caption As String)
-        Dialogs.Pump(100)
-        Dim t = All(grid).OfType(Of DataGridView).First()
-        Dim r = t.GetCellDisplayRectangle(0, row, False)
-        Dim args As New MouseEventArgs(MouseButtons.Right, 1, r.X + 3, r.Y + 3, 0)
-        Dim raise = Sub(name As String, e As EventArgs) GetType(DataGridView).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(t, {e})
-        raise("OnCellMouseDown", New DataGridViewCellMouseEventArgs(0, row, 3, 3, args))
-        raise("OnMouseUp", args)
-        Dim item = menu.Items.OfType(Of ToolStripMenuItem).First(Function(i) i.Text = caption)
-        menu.Close()
-        item.PerformClick()
-    End Sub
-
-    ' Clicks the row header of row `row`, which opens (or closes) its details.
-    Private Shared Sub Expand(grid As GridControl, row As Integer)
-        Dim t = All(grid).OfType(Of DataGridView).First()
-        GetType(DataGridView).GetMethod("OnRowHeaderMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, {New DataGridViewCellMouseEventArgs(-1, row, 3, 3, New MouseEventArgs(MouseButtons.Left, 1, 3, 3, 0))})
-    End Sub
-
     ' Types into the find box over the grid's table.
     Private Shared Sub Search(grid As GridControl, text As String)
         All(grid).OfType(Of TextBox).First().Text = text
-    End Sub
-
-    ' Does what a user does in the dialog T that a job opens, once it shows and Dialogs has let it be (answer DialogResult.None).
-    Private Shared Sub OnShown(Of T As Form)(act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 50}, seen = 0
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                If f Is Nothing Then Return
-                                seen += 1
-                                If seen < 6 Then Return
-                                tm.Dispose()
-                                act(f)
-                            End Sub
-        tm.Start()
     End Sub
 
     ' An approved requisition line of this month (10 x Bolt), a vendor, a destination and the default currency.
@@ -61,12 +21,12 @@ Public Class PurchasingTests
 
     ' Adds requisition line `row` to the purchase order: qty, and the price with VAT in PurchaseOrderInput.
     Private Shared Sub AddLine(f As PurchaseOrder, row As Integer, qty As String, gross As String)
-        OnShown(Of PurchaseOrderInput)(Sub(i)
-                                           i.JML_ORDER.Text = qty : i.HARGA_SAT_INC_PPn.EditValue = gross
-                                           i.tombol_copy.PerformClick()
-                                           i.tombol_input_grid.PerformClick()
-                                       End Sub)
-        RightClick(f.D1, row, f.PUP, "Process this Item")
+        InDialog(Of PurchaseOrderInput)(Sub() MenuOnRow(f.D1, row, f.PUP, "Process this Item"),
+            Sub(i)
+                i.JML_ORDER.Text = qty : i.HARGA_SAT_INC_PPn.EditValue = gross
+                i.tombol_copy.PerformClick()
+                i.tombol_input_grid.PerformClick()
+            End Sub)
     End Sub
 
     ' Purchase order P1 of today (its line for requisition line 101, and its history) and P0 of last month.
@@ -100,18 +60,18 @@ Public Class PurchasingTests
             Assert.Equal(30, Db.Value("SELECT top FROM supplier WHERE kodesup = 'V01' AND t_kontrak IS NULL AND aktif"))
             Dialogs.Pump()
             Search(f.D1, "other")
-            RightClick(f.D1, 0, f.PU_Option, "Edit")
+            MenuOnRow(f.D1, 0, f.PU_Option, "Edit")
             Assert.NotEqual("", f.TGL_KONTRAK.Text)
             Search(f.D1, "acme")
             Assert.Equal(1, f.D1View.RowCount)
-            RightClick(f.D1, 0, f.PU_Option, "Edit")
+            MenuOnRow(f.D1, 0, f.PU_Option, "Edit")
             Assert.Equal("Acme", f.NAMA_SUPPLIER.Text)
             Assert.Equal("", f.TGL_KONTRAK.Text)
             f.NAMA_SUPPLIER.Text = "Acme Ltd"
             f.tombol_simpan_rev.PerformClick()
             Assert.Equal("Acme Ltd", Db.Value("SELECT nama FROM supplier WHERE kodesup = 'V01' AND t_kontrak IS NULL"))
             Dialogs.Pump()
-            RightClick(f.D1, 0, f.PU_Option, "Hapus")
+            MenuOnRow(f.D1, 0, f.PU_Option, "Hapus")
             Assert.Equal(0L, Db.Value("SELECT count(*) FROM supplier WHERE kodesup = 'V01'"))
             f.KODE.Text = "X" : f.tombol_new_rev.PerformClick()
             Assert.Equal("", f.KODE.Text)
@@ -161,14 +121,14 @@ Public Class PurchasingTests
             Dialogs.Pump()
             Search(f.D1, "filter")
             Assert.Equal(1, f.D1View.RowCount)
-            RightClick(f.D1, 0, f.PU_Option, "Edit")
+            MenuOnRow(f.D1, 0, f.PU_Option, "Edit")
             Assert.Equal("000000000042/Filter/Spare parts/PCS/1,250", String.Join("/", f.KODE_BARANG.Text, f.NAMA_BARANG.Text, f.TJenis.Text, f.TSatuan.Text, f.STOK_MIN.Text))
             f.NAMA_BARANG.Text = "Oil filter"
             f.TSIMPAN.PerformClick()
             Assert.Equal("Oil filter", Db.Value("SELECT nama_barang FROM master_barang WHERE kode_barang = '000000000042'"))
             Dialogs.Pump()
             Search(f.D1, "oil")
-            RightClick(f.D1, 0, f.PU_Option, "Delete")
+            MenuOnRow(f.D1, 0, f.PU_Option, "Delete")
             Assert.Equal(0L, Db.Value("SELECT count(*) FROM master_barang WHERE kode_barang = '000000000042'"))
             Db.Run("INSERT INTO master_barang_jenis (kode0, jenis) VALUES ('J2', 'Tools'); INSERT INTO master_barang (kode_barang, nama_barang) VALUES ('000000000050', 'Hammer')")
             f.SimpleButton1.PerformClick()
@@ -218,7 +178,7 @@ Public Class PurchasingTests
             AddLine(f, 0, "4", "111")
             Dialogs.Pump(500)
             Assert.False(f.G1.Enabled)
-            RightClick(f.D2, 0, f.PUP, "Delete Item")
+            MenuOnRow(f.D2, 0, f.PUP, "Delete Item")
             Dialogs.Pump(500)
             Assert.True(IsDBNull(f.D2View.GetRowCellValue(0, "kode")) AndAlso f.G1.Enabled)
             f.tombol_baru.PerformClick()
@@ -247,26 +207,26 @@ Public Class PurchasingTests
             Dim f = Ui.Open(Of PurchaseOrder)()
             f.tombol_view_bon.PerformClick()
             Dim summary = "", details = -1
-            OnShown(Of PurchaseOrderInfo)(Sub(i)
-                                              i.tombol_cari_data.PerformClick()
-                                              Dialogs.Pump()
-                                              Dim rows = Enumerable.Range(0, i.D1View.RowCount).Select(Function(r) String.Join(" ", {"mu", "min", "max"}.Select(Function(c) i.D1View.GetRowCellValue(r, c)))).ToList()
-                                              summary = i.KODE_BARANG.Text & ": " & String.Join(", ", rows.OrderBy(Function(x) x))
-                                              Dim idr = rows.FindIndex(Function(x) x.StartsWith("Rupiah"))
-                                              Expand(i.D1, idr)
-                                              details = CType(i.D1View.GetDetailView(idr, 0), GridView).RowCount
-                                              i.Close()
-                                          End Sub)
-            RightClick(f.D1, 0, f.PUP, "Price History Information")
+            InDialog(Of PurchaseOrderInfo)(Sub() MenuOnRow(f.D1, 0, f.PUP, "Price History Information"),
+                Sub(i)
+                    i.tombol_cari_data.PerformClick()
+                    Dialogs.Pump()
+                    Dim rows = Enumerable.Range(0, i.D1View.RowCount).Select(Function(r) String.Join(" ", {"mu", "min", "max"}.Select(Function(c) i.D1View.GetRowCellValue(r, c)))).ToList()
+                    summary = i.KODE_BARANG.Text & ": " & String.Join(", ", rows.OrderBy(Function(x) x))
+                    Dim idr = rows.FindIndex(Function(x) x.StartsWith("Rupiah"))
+                    Expand(i.D1, idr)
+                    details = CType(i.D1View.GetDetailView(idr, 0), GridView).RowCount
+                    i.Close()
+                End Sub)
             Assert.Equal("000000000001: Dollar 7 7, Rupiah 90 110", summary)
             Assert.Equal(2, details)
             PurchaseHeader(f)
             Dim history = ""
-            OnShown(Of PurchaseOrderInput)(Sub(i)
-                                               history = String.Join("/", i.D1View.RowCount, i.D1View.GetRowCellValue(0, "nama_barang1"))
-                                               i.Close()
-                                           End Sub)
-            RightClick(f.D1, 0, f.PUP, "Process this Item")
+            InDialog(Of PurchaseOrderInput)(Sub() MenuOnRow(f.D1, 0, f.PUP, "Process this Item"),
+                Sub(i)
+                    history = String.Join("/", i.D1View.RowCount, i.D1View.GetRowCellValue(0, "nama_barang1"))
+                    i.Close()
+                End Sub)
             Assert.Equal("3/Bolt M8", history)
             f.Close()
         End Using
@@ -284,7 +244,7 @@ Public Class PurchasingTests
             Expand(f.D1, 0)
             Assert.Equal("Bolt M8", f.D2View.GetRowCellValue(0, "nama_barang1"))
             Assert.Equal("Create Purchase Order", f.D3View.GetRowCellValue(0, "keterangan"))
-            RightClick(f.D1, 0, f.PUP, "Delete Purchase Order")
+            MenuOnRow(f.D1, 0, f.PUP, "Delete Purchase Order")
             Assert.Equal(0L, Db.Value("SELECT count(*) FROM detail_po WHERE no_po = 'P1'"))
             Dialogs.Pump()
             Assert.Equal(0, f.D1View.RowCount)
@@ -301,10 +261,10 @@ Public Class PurchasingTests
             Dim f = Ui.Open(Of VerifyPO)()
             f.tombol_view_data.PerformClick()
             Assert.Equal("1 P1 Bolt", String.Join(" ", f.D1View.RowCount, f.D1View.GetRowCellValue(0, "no_po"), f.D1View.GetRowCellValue(0, "nama_barang")))
-            RightClick(f.D1, 0, f.PUP, "Verify PO")
+            MenuOnRow(f.D1, 0, f.PUP, "Verify PO")
             Assert.Equal(True, Db.Value("SELECT ver_po AND tgl_verify = current_date AND nk_verify = current_user FROM po_pembelian WHERE no_po = 'P1'"))
             Assert.Equal(True, f.D1View.GetRowCellValue(0, "ver_po"))
-            RightClick(f.D1, 0, f.PUP, "Cancel Verify PO")
+            MenuOnRow(f.D1, 0, f.PUP, "Cancel Verify PO")
             Assert.Equal(True, Db.Value("SELECT NOT ver_po AND tgl_verify IS NULL FROM po_pembelian WHERE no_po = 'P1'"))
             Assert.Equal("Verify Purchase Order,Unverify Purchase Order", Db.Value("SELECT string_agg(keterangan, ',' ORDER BY keterangan DESC) FROM po_pembelian_hist WHERE no_po = 'P1' AND keterangan LIKE '%erify%'"))
             f.Close()
@@ -319,10 +279,10 @@ Public Class PurchasingTests
             Dim f = Ui.Open(Of ClosePurchaseOrder)()
             f.tombol_view_data.PerformClick()
             Assert.Equal("1 P1001 400", String.Join(" ", f.D1View.RowCount, f.D1View.GetRowCellValue(0, "id_po"), f.D1View.GetRowCellValue(0, "t_cur")))
-            RightClick(f.D1, 0, f.PUP, "Close Purchase Order")
+            MenuOnRow(f.D1, 0, f.PUP, "Close Purchase Order")
             Assert.Equal(True, Db.Value("SELECT close_po AND tgl_close = current_date FROM detail_po WHERE id = 'P1001'"))
             Assert.Equal(True, f.D1View.GetRowCellValue(0, "close_po"))
-            RightClick(f.D1, 0, f.PUP, "Reopen  Purchase Order")
+            MenuOnRow(f.D1, 0, f.PUP, "Reopen  Purchase Order")
             Assert.Equal(False, Db.Value("SELECT close_po FROM detail_po WHERE id = 'P1001'"))
             Assert.Equal("Close Purchase Order Vendor stopped 4 P1001;Reopen Purchase Order Needed again 4 P1001", String.Join(";", Db.Query("SELECT keterangan, alasan, jumlah, id_po FROM po_pembelian_hist WHERE id_po IS NOT NULL ORDER BY keterangan").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
             f.Close()
@@ -406,21 +366,21 @@ Public Class PurchasingTests
             Dialogs.Pump()
             f.NILAI_TUKAR.Text = "0"
             For Each s In steps
-                RightClick(f.D1, 0, f.PUP, "Process this Item")
+                MenuOnRow(f.D1, 0, f.PUP, "Process this Item")
                 s()
                 If s Is steps(1) Then f.TOP1.Text = ""
             Next
-            OnShown(Of PurchaseOrderInput)(Sub(i)
-                                               For Each s As Action In {Sub() i.JML_ORDER.Text = "11", Sub() i.HARGA_SAT.Text = "100", Sub() i.JML_ORDER.Text = "10", Sub() i.tombol_copy.PerformClick()}
-                                                   i.tombol_input_grid.PerformClick()
-                                                   s()
-                                               Next
-                                               i.tombol_input_grid.PerformClick()
-                                           End Sub)
-            RightClick(f.D1, 0, f.PUP, "Process this Item")
-            RightClick(f.D1, 0, f.PUP, "Process this Item")
+            InDialog(Of PurchaseOrderInput)(Sub() MenuOnRow(f.D1, 0, f.PUP, "Process this Item"),
+                Sub(i)
+                    For Each s As Action In {Sub() i.JML_ORDER.Text = "11", Sub() i.HARGA_SAT.Text = "100", Sub() i.JML_ORDER.Text = "10", Sub() i.tombol_copy.PerformClick()}
+                        i.tombol_input_grid.PerformClick()
+                        s()
+                    Next
+                    i.tombol_input_grid.PerformClick()
+                End Sub)
+            MenuOnRow(f.D1, 0, f.PUP, "Process this Item")
             f.D1View.ClearColumnsFilter()
-            RightClick(f.D1, If(f.D1View.GetRowCellValue(0, "status_bon") = "Close", 0, 1), f.PUP, "Process this Item")
+            MenuOnRow(f.D1, If(f.D1View.GetRowCellValue(0, "status_bon") = "Close", 0, 1), f.PUP, "Process this Item")
             f.Close()
             Assert.Equal({"Chosee Purchase Requisition Period", "Empty Data", "Vendor name has not been entered", "Delivery destination has not been entered",
                 "Payment term (TOP) has not been entered", "Payment terms has not been entered", "Estimated Shipping Date has not been filled in",
@@ -439,9 +399,9 @@ Public Class PurchasingTests
             Dim f = Ui.Open(Of ClosePurchaseOrder)()
             f.Dt1.EditValue = Date.Today.AddDays(-40)
             f.tombol_view_data.PerformClick()
-            RightClick(f.D1, 1, f.PUP, "Close Purchase Order")
-            RightClick(f.D1, 1, f.PUP, "Reopen  Purchase Order")
-            RightClick(f.D1, 0, f.PUP, "Close Purchase Order")
+            MenuOnRow(f.D1, 1, f.PUP, "Close Purchase Order")
+            MenuOnRow(f.D1, 1, f.PUP, "Reopen  Purchase Order")
+            MenuOnRow(f.D1, 0, f.PUP, "Close Purchase Order")
             f.Close()
             Dim r = Ui.Open(Of PurchaseReceipt)()
             r.tombol_view.PerformClick()
@@ -468,10 +428,10 @@ Public Class PurchasingTests
             v = Ui.Open(Of VendorMaster)() : i = Ui.Open(Of ItemMaster)()
             Dialogs.Pump()
             Assert.Equal({1, 1}, {v.D1View.RowCount, i.D1View.RowCount})
-            RightClick(v.D1, 0, v.PU_Option, "Edit")
-            RightClick(v.D1, 0, v.PU_Option, "Hapus")
-            RightClick(i.D1, 0, i.PU_Option, "Edit")
-            RightClick(i.D1, 0, i.PU_Option, "Delete")
+            MenuOnRow(v.D1, 0, v.PU_Option, "Edit")
+            MenuOnRow(v.D1, 0, v.PU_Option, "Hapus")
+            MenuOnRow(i.D1, 0, i.PU_Option, "Edit")
+            MenuOnRow(i.D1, 0, i.PU_Option, "Delete")
             Assert.Equal("", v.KODE.Text & i.NAMA_BARANG.Text)
             v.Close() : i.Close()
             Assert.Equal(Enumerable.Repeat("Access Locked", 6), d.Shown)
@@ -488,22 +448,22 @@ Public Class PurchasingTests
         Using d As New Dialogs()
             Dim f = Ui.Open(Of PurchaseOrder)()
             f.tombol_view_bon.PerformClick()
-            RightClick(f.D1, 0, f.PUP, "Process this Item")
+            MenuOnRow(f.D1, 0, f.PUP, "Process this Item")
             f.tombol_proses.PerformClick()
             f.Close()
             Dim v = Ui.Open(Of PurchaseOrderView)()
             v.tombol_view_data.PerformClick()
-            RightClick(v.D1, 0, v.PUP, "Delete Purchase Order")
+            MenuOnRow(v.D1, 0, v.PUP, "Delete Purchase Order")
             v.Close()
             Dim vp = Ui.Open(Of VerifyPO)()
             vp.tombol_view_data.PerformClick()
-            RightClick(vp.D1, 0, vp.PUP, "Verify PO")
-            RightClick(vp.D1, 0, vp.PUP, "Cancel Verify PO")
+            MenuOnRow(vp.D1, 0, vp.PUP, "Verify PO")
+            MenuOnRow(vp.D1, 0, vp.PUP, "Cancel Verify PO")
             vp.Close()
             Dim c = Ui.Open(Of ClosePurchaseOrder)()
             c.tombol_view_data.PerformClick()
-            RightClick(c.D1, 0, c.PUP, "Close Purchase Order")
-            RightClick(c.D1, 0, c.PUP, "Reopen  Purchase Order")
+            MenuOnRow(c.D1, 0, c.PUP, "Close Purchase Order")
+            MenuOnRow(c.D1, 0, c.PUP, "Reopen  Purchase Order")
             c.Close()
             Dim r = Ui.Open(Of PurchaseReceipt)()
             r.WAREHOUSE.ShowPopup()

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DevExpress.XtraEditors
 
 Public Class StandartJobTests
@@ -29,20 +28,6 @@ Public Class StandartJobTests
         Db.Run("insert into standart_job_job_code values ('SJ11','SJ1','J1','J1A'); insert into standart_job_reff_code (standart_job, t3, isi_text) values ('SJ1','R1','keep')")
     End Sub
 
-    Private Shared Function All(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
-    End Function
-
-    Private Shared Sub Invoke(target As Object, type As Type, method As String, e As EventArgs)
-        type.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
-        Dialogs.Pump(100)
-    End Sub
-
-    ' Presses a key in an editor.
-    Private Shared Sub Press(c As Control, key As Keys)
-        Invoke(c.Controls.OfType(Of TextBox).First(), GetType(Control), "OnKeyDown", New KeyEventArgs(key))
-    End Sub
-
     ' Opens the form from the main menu; with a code, types it and presses Enter.
     Private Shared Function Open(Optional code As String = Nothing) As StandartJob
         Dim f = Ui.Open(Of StandartJob)()
@@ -51,36 +36,6 @@ Public Class StandartJobTests
             Press(f.STANDART_JOB_CODE, Keys.Enter)
         End If
         Return f
-    End Function
-
-    ' Opens the pick list, then picks the row with this value.
-    Private Shared Sub Pick(e As SearchLookUpEdit, value As Object)
-        e.ShowPopup() : Dialogs.Pump(100) : e.ClosePopup()
-        e.EditValue = value
-    End Sub
-
-    Private Shared Function Grid(g As DevExpress.XtraGrid.GridControl) As DataGridView
-        Dialogs.Pump(100)
-        Return All(g).OfType(Of DataGridView).First()
-    End Function
-
-    ' Presses the in-grid button (first column) of a row.
-    Private Shared Sub GridButton(g As DevExpress.XtraGrid.GridControl, row As Integer)
-        Invoke(Grid(g), GetType(DataGridView), "OnCellContentClick", New DataGridViewCellEventArgs(0, row))
-    End Sub
-
-    ' Runs the user's steps on the modal form T once it shows.
-    Private Shared Function OnModal(Of T As Form)(steps As Action(Of T)) As Timer
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim m = Application.OpenForms.OfType(Of T).FirstOrDefault()
-                                If m Is Nothing OrElse Not m.Visible Then Return
-                                tm.Stop()
-                                Dialogs.Pump(300)
-                                steps(m)
-                            End Sub
-        tm.Start()
-        Return tm
     End Function
 
     Private Shared Function Num(ParamArray boxes As TextEdit()) As String
@@ -128,22 +83,16 @@ Public Class StandartJobTests
         f.XTC1.SelectedTabPageIndex = 3
         Assert.Equal(0, f.DEquipmentView.RowCount)
         Dim details As New List(Of Integer), modified As String = Nothing
-        Using OnModal(Of StandartJobView)(Sub(v)
-                                              Dim row = Enumerable.Range(0, v.D1View.RowCount).First(Function(i) v.D1View.GetRowCellValue(i, "standart_job_code") = "SJ1")
-                                              modified = String.Concat({"modified_date", "modified_time"}.Select(Function(c) v.D1View.Columns(c).DisplayFormat.GetDisplayText(v.D1View.GetRowCellValue(row, c))))
-                                              Invoke(Grid(v.D1), GetType(DataGridView), "OnRowHeaderMouseClick", New DataGridViewCellMouseEventArgs(-1, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)))
-                                              For i = 0 To 6
-                                                  details.Add(CType(v.D1View.GetDetailView(row, i), DevExpress.XtraGrid.Views.Grid.GridView).RowCount)
-                                              Next
-                                              Dim r = Grid(v.D1).GetCellDisplayRectangle(0, row, False)
-                                              Dim e As New MouseEventArgs(MouseButtons.Right, 1, r.X + 5, r.Y + 5, 0)
-                                              Invoke(Grid(v.D1), GetType(DataGridView), "OnMouseDown", e)
-                                              Invoke(Grid(v.D1), GetType(DataGridView), "OnMouseUp", e)
-                                              v.PU_Option.Items.OfType(Of ToolStripMenuItem).First(Function(i) i.Text = "View Standart Job").PerformClick()
-                                              v.PU_Option.Close()
-                                          End Sub)
-            f.tombol_new_search.PerformClick()
-        End Using
+        InDialog(Of StandartJobView)(AddressOf f.tombol_new_search.PerformClick,
+            Sub(v)
+                Dim row = Enumerable.Range(0, v.D1View.RowCount).First(Function(i) v.D1View.GetRowCellValue(i, "standart_job_code") = "SJ1")
+                modified = String.Concat({"modified_date", "modified_time"}.Select(Function(c) v.D1View.Columns(c).DisplayFormat.GetDisplayText(v.D1View.GetRowCellValue(row, c))))
+                Expand(v.D1, row)
+                For i = 0 To 6
+                    details.Add(CType(v.D1View.GetDetailView(row, i), DevExpress.XtraGrid.Views.Grid.GridView).RowCount)
+                Next
+                MenuOnRow(v.D1, row, v.PU_Option, "View Standart Job")
+            End Sub)
         Assert.Equal({1, 1, 1, 1, 1, 1, 1}, details)
         Assert.Equal("", modified)
         Assert.Equal("SJ1", f.STANDART_JOB_CODE.Text)
@@ -256,7 +205,7 @@ Public Class StandartJobTests
             f.tombol_add_grid_equip.PerformClick()
             Assert.Equal("EQ1 E1", Db.Value("select string_agg(coalesce(eq_register, egi_level1), ' ' order by eq_register) from standart_job_equipment"))
             Assert.Equal(2, f.DEquipmentView.RowCount)
-            GridButton(f.DEquipment, 0)
+            ClickCell(f.DEquipment, 0, f.tombol_hapus_eq_sj1)
             Assert.Equal("Erase Data Successfully", d.Shown(1))
         End Using
         Assert.Equal(1L, Count("standart_job_equipment"))
@@ -280,7 +229,7 @@ Public Class StandartJobTests
             Dim list = All(f.GC).OfType(Of ListView).First()
             Assert.Equal("sj_manual.txt", list.Items(0).Text)
             Dim r = list.Items(0).Bounds
-            Invoke(list, GetType(Control), "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0))
+            Raise(list, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0))
             Try
                 f.tombol_view_gc.PerformClick()
             Catch ex As ComponentModel.Win32Exception ' no desktop program here to open it with
@@ -340,27 +289,25 @@ Public Class StandartJobTests
         f.D1.FocusedNode = f.D1.Nodes(0).Nodes(0)
         f.XTC2.SelectedTabPageIndex = 3
         Using d As New Dialogs(DialogResult.None, DialogResult.OK, DialogResult.None, DialogResult.OK, DialogResult.Yes, DialogResult.OK)
-            Using OnModal(Of SJCariMaterial)(Sub(m)
-                                                 GridButton(m.D1, Enumerable.Range(0, m.D1View.RowCount).First(Function(i) m.D1View.GetRowCellValue(i, "kode") = "B2"))
-                                                 Assert.Equal("Nut", m.NAMA_BARANG.Text)
-                                                 m.QTY.Text = "5"
-                                                 m.tombol_submit.PerformClick()
-                                                 m.Close()
-                                             End Sub)
-                f.tombol_add_material.PerformClick()
-            End Using
+            InDialog(Of SJCariMaterial)(AddressOf f.tombol_add_material.PerformClick,
+                Sub(m)
+                    ClickCell(m.D1, Enumerable.Range(0, m.D1View.RowCount).First(Function(i) m.D1View.GetRowCellValue(i, "kode") = "B2"), m.tombol_tambah)
+                    Assert.Equal("Nut", m.NAMA_BARANG.Text)
+                    m.QTY.Text = "5"
+                    m.tombol_submit.PerformClick()
+                    m.Close()
+                End Sub)
             Assert.Equal("SJ1001B2=5", Db.Value("select string_agg(id||'='||qty, ',') from standart_job1_material"))
-            Using OnModal(Of SJCariAPL)(Sub(m)
-                                            GridButton(m.D1, 0)
-                                            Dim row = Enumerable.Range(0, m.D2View.RowCount).First(Function(i) m.D2View.GetRowCellValue(i, "kode") = "B1")
-                                            Grid(m.D2)(0, row).Value = True
-                                            m.tombol_submit.PerformClick()
-                                        End Sub)
-                f.tombol_add_apl.PerformClick()
-            End Using
+            InDialog(Of SJCariAPL)(AddressOf f.tombol_add_apl.PerformClick,
+                Sub(m)
+                    ClickCell(m.D1, 0, m.tombol_tambah)
+                    Dim row = Enumerable.Range(0, m.D2View.RowCount).First(Function(i) m.D2View.GetRowCellValue(i, "kode") = "B1")
+                    Grid(m.D2)(0, row).Value = True
+                    m.tombol_submit.PerformClick()
+                End Sub)
             Assert.Equal("SJ1001B1=4,SJ1001B2=5", Db.Value("select string_agg(id||'='||qty, ',' order by id) from standart_job1_material"))
             Assert.Equal(2, f.DMaterialView.RowCount)
-            GridButton(f.DMaterial, 0)
+            ClickCell(f.DMaterial, 0, f.TOMBOL_HAPUS_DMATERIAL)
         End Using
         Assert.Equal(1L, Count("standart_job1_material"))
         Assert.Equal(1, f.DMaterialView.RowCount)
@@ -385,10 +332,10 @@ Public Class StandartJobTests
             f.tombol_simpan_equipment.PerformClick()
             Assert.Equal("K1 HR 2 100", Db.Value("select concat_ws(' ', eq_type, satuan, qty::int, rate::int) from standart_job1_eq where standart_job1 = 'SJ1001'"))
             Assert.Equal(1, f.DEQView.RowCount)
-            GridButton(f.DEQ, 0)
+            ClickCell(f.DEQ, 0, f.tombol_hapus_eq_sj2)
             f.XTC2.SelectedTabPageIndex = 4
             Assert.Equal(1, f.DResourceView.RowCount)
-            GridButton(f.DResource, 0)
+            ClickCell(f.DResource, 0, f.tombol_hapus_resource)
             Assert.Equal(6, d.Shown.Count)
         End Using
         Assert.Equal(0L, Count("standart_job1_resource") + Count("standart_job1_eq"))
@@ -448,19 +395,17 @@ Public Class StandartJobTests
             f.XTC2.SelectedTabPageIndex = 5
             f.tombol_simpan_equipment.PerformClick()
             f.XTC2.SelectedTabPageIndex = 3
-            Using OnModal(Of SJCariMaterial)(Sub(m)
-                                                 m.tombol_submit.PerformClick()
-                                                 m.Close()
-                                             End Sub)
-                f.tombol_add_material.PerformClick()
-            End Using
-            Using OnModal(Of SJCariAPL)(Sub(m)
-                                            m.XTC.SelectedTabPageIndex = 1
-                                            m.tombol_submit.PerformClick()
-                                            m.Close()
-                                        End Sub)
-                f.tombol_add_apl.PerformClick()
-            End Using
+            InDialog(Of SJCariMaterial)(AddressOf f.tombol_add_material.PerformClick,
+                Sub(m)
+                    m.tombol_submit.PerformClick()
+                    m.Close()
+                End Sub)
+            InDialog(Of SJCariAPL)(AddressOf f.tombol_add_apl.PerformClick,
+                Sub(m)
+                    m.XTC.SelectedTabPageIndex = 1
+                    m.tombol_submit.PerformClick()
+                    m.Close()
+                End Sub)
             Assert.Equal({"Please Fill task Description", "Choose Resource Class", "Choose Equipment Type", "Choose Material", "Please select at least one item (checklist)."},
                          {d.Shown(0), d.Shown(1), d.Shown(2), d.Shown(4), d.Shown(6)})
         End Using
@@ -484,11 +429,11 @@ Public Class StandartJobTests
         Assert.Equal(0, Offered(f.JOB_DESC_CODE))
         Using d As New Dialogs()
             f.XTC2.SelectedTabPageIndex = 3
-            GridButton(f.DMaterial, 0)
+            ClickCell(f.DMaterial, 0, f.TOMBOL_HAPUS_DMATERIAL)
             f.XTC2.SelectedTabPageIndex = 4
-            GridButton(f.DResource, 0)
+            ClickCell(f.DResource, 0, f.tombol_hapus_resource)
             f.XTC2.SelectedTabPageIndex = 5
-            GridButton(f.DEQ, 0)
+            ClickCell(f.DEQ, 0, f.tombol_hapus_eq_sj2)
             Assert.Equal({"Access Locked", "Access Locked", "Access Locked"}, d.Shown)
         End Using
         Assert.Equal(3L, Count("standart_job1_material") + Count("standart_job1_resource") + Count("standart_job1_eq"))

@@ -72,7 +72,7 @@ Public Module Ui
     End Sub
 
     ' Does in the modal dialog T what the user does there, while open() runs the job that shows it; the dialog is
-    ' closed after work if it is still open. A failure in the dialog is thrown here.
+    ' closed after work if work left it open. A failure in the dialog is thrown here.
     Public Sub InDialog(Of T As Form)(open As Action, work As Action(Of T))
         Dim done = False, failure As Exception = Nothing
         Application.DoEvents() ' the thread's message queue, which runs the timer
@@ -83,12 +83,12 @@ Public Module Ui
                                     done = True
                                     tm.Stop()
                                     Try
-                                        Dialogs.Pump(100)
+                                        Dialogs.Pump(300) ' lets it load, and Dialogs see it first
                                         work(dlg)
                                     Catch ex As Exception
                                         failure = ex
                                     End Try
-                                    If Not dlg.IsDisposed AndAlso dlg.Visible Then dlg.Close()
+                                    If Not dlg.IsDisposed AndAlso dlg.Visible AndAlso dlg.DialogResult = DialogResult.None Then dlg.Close()
                                 End Sub
             tm.Start()
             open()

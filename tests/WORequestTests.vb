@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DevExpress.XtraEditors
 
 ' Work requests: the new-request form (WORequest) and the search (SWORequest) with its row menu.
@@ -20,56 +19,12 @@ Public Class WORequestTests
             values (@p0,'Leak','WC','EQ1','RG',current_date,'08:15','P1',@p1,'R1'); insert into work_request_reff_code (work_request_id, t3, isi_text) values (@p0,'WT','old')", id, sj)
     End Sub
 
-    Private Shared Sub Pick(ed As SearchLookUpEdit, value As String)
-        ed.ShowPopup() : Dialogs.Pump(100) : ed.ClosePopup()
-        ed.EditValue = value
-    End Sub
-
-    Private Shared Function Find(Of T As Control)(c As Control, Optional pick As Func(Of T, Boolean) = Nothing) As T
-        For Each x As Control In c.Controls
-            Dim d = TryCast(x, T)
-            If d IsNot Nothing AndAlso (pick Is Nothing OrElse pick(d)) Then Return d
-            d = Find(x, pick)
-            If d IsNot Nothing Then Return d
-        Next
-        Return Nothing
-    End Function
-
-    ' Runs the action on the form of type T once it is shown (ShowDialog blocks the caller meanwhile). Dialogs counts that modal
-    ' form too: its answer DialogResult.None leaves it open.
-    Private Shared Sub WhenOpen(Of T As Form)(action As Action(Of T))
-        Dim tm As New Timer With {.Interval = 100}
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Modal)
-                                If f Is Nothing Then Return
-                                tm.Dispose()
-                                action(f)
-                            End Sub
-        tm.Start()
-    End Sub
-
-    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
-        GetType(DataGridView).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
     ' Searches by the given date kind between two days.
     Private Shared Sub Search(f As SWORequest, kind As Integer, from As Date, upto As Date)
         f.JENIS.SelectedIndex = kind
         f.DT1.EditValue = from : f.DT2.EditValue = upto
         f.tombol_cari.PerformClick()
         Dialogs.Pump(100)
-    End Sub
-
-    ' Right-clicks the first row of the search grid and clicks an item of its menu.
-    Private Shared Sub MenuOnRow(f As SWORequest, item As String)
-        Dim g = Find(Of DataGridView)(f.D1)
-        Dim r = g.GetCellDisplayRectangle(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index, 0, False)
-        Dim e As New MouseEventArgs(MouseButtons.Right, 1, r.X + 3, r.Y + 3, 0)
-        Raise(g, "OnMouseDown", e)
-        Raise(g, "OnMouseUp", e)
-        f.PU_Option.Items.OfType(Of ToolStripMenuItem).First(Function(i) i.Text = item).PerformClick()
-        f.PU_Option.Close()
-        Dialogs.Pump(50)
     End Sub
 
     Private Shared Function Image() As String
@@ -146,7 +101,7 @@ Public Class WORequestTests
         Next
         Search(f, 0, New Date(2020, 1, 1), New Date(2020, 1, 1))
         Assert.Equal("old", f.D1View.GetRowCellValue(0, "Note"))
-        Dim g = Find(Of DataGridView)(f.D1)
+        Dim g = Grid(f.D1)
         Dim cell = g.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) g.Columns(c.ColumnIndex).HeaderText = "REQUIRED BY TIME")
         Assert.Equal("14:30:00", cell.FormattedValue)
         f.Close()
@@ -161,14 +116,14 @@ Public Class WORequestTests
         Search(f, 0, Date.Today, Date.Today)
         Dim shown As String = Nothing
         Using d As New Dialogs(DialogResult.None, DialogResult.OK)
-            WhenOpen(Of WORequest)(Sub(w)
-                                       shown = String.Join("|", w.WORK_REQUEST_ID.Text, w.DESC1.Text, w.CLASSIFICATION.Text, w.EQUIPMENT_REFERENCE.Text, w.REGION.Text,
-                                                           w.PRIORITY1.Text, w.S1.Text, w.PC1.Controls("WT").Text, w.REQUIRED_BY_TIME.Text, w.RAISED_TIME.Text = "")
-                                       w.DESC1.Text = "Leak fixed"
-                                       w.PC1.Controls("WT").Text = "new"
-                                       w.tombol_update.PerformClick()
-                                   End Sub)
-            MenuOnRow(f, "Edit")
+            InDialog(Of WORequest)(Sub() MenuOnRow(f.D1, 0, f.PU_Option, "Edit"),
+                Sub(w)
+                    shown = String.Join("|", w.WORK_REQUEST_ID.Text, w.DESC1.Text, w.CLASSIFICATION.Text, w.EQUIPMENT_REFERENCE.Text, w.REGION.Text,
+                                        w.PRIORITY1.Text, w.S1.Text, w.PC1.Controls("WT").Text, w.REQUIRED_BY_TIME.Text, w.RAISED_TIME.Text = "")
+                    w.DESC1.Text = "Leak fixed"
+                    w.PC1.Controls("WT").Text = "new"
+                    w.tombol_update.PerformClick()
+                End Sub)
             Assert.Equal("Success", d.Shown.Last())
         End Using
         Assert.Equal("2020000001|Leak|Urgent|PL1 - Pump|North|High|Low|old|08:15:00|False", shown)
@@ -185,14 +140,12 @@ Public Class WORequestTests
         Dim f = Ui.Open(Of SWORequest)()
         Search(f, 0, Date.Today, Date.Today)
         Using d As New Dialogs(DialogResult.None, DialogResult.Yes, DialogResult.OK)
-            WhenOpen(Of WORequest)(Sub(w) w.tombol_close.PerformClick())
-            MenuOnRow(f, "Edit")
+            InDialog(Of WORequest)(Sub() MenuOnRow(f.D1, 0, f.PU_Option, "Edit"), Sub(w) w.tombol_close.PerformClick())
         End Using
         Assert.Equal("postgrestrue", Db.Value("select closed_by || (closed_date = current_date) from work_request"))
         Search(f, 3, Date.Today, Date.Today)
         Using d As New Dialogs(DialogResult.None, DialogResult.Yes, DialogResult.OK)
-            WhenOpen(Of WORequest)(Sub(w) w.tombol_cancel.PerformClick())
-            MenuOnRow(f, "Edit")
+            InDialog(Of WORequest)(Sub() MenuOnRow(f.D1, 0, f.PU_Option, "Edit"), Sub(w) w.tombol_cancel.PerformClick())
         End Using
         Assert.Equal(0L, Db.Value("select count(*) from work_request where closed_by is not null or closed_date is not null or closed_time is not null"))
         f.Close()
@@ -209,17 +162,17 @@ Public Class WORequestTests
         Search(f, 0, Date.Today, Date.Today)
         Dim tiles As Integer
         Using d As New Dialogs(DialogResult.None, DialogResult.OK, Image(), DialogResult.OK, DialogResult.Yes, DialogResult.OK)
-            WhenOpen(Of WORequest)(Sub(w)
-                                       w.XTC.SelectedTabPageIndex = 4
-                                       w.tombol_upload_before.PerformClick()
-                                       w.KETERANGAN_IMAGE.Text = "Before"
-                                       w.tombol_upload_before.PerformClick()
-                                       Dialogs.Pump(100)
-                                       tiles = w.TileView1.RowCount
-                                       Find(Of Button)(w.DGambarBefore, Function(b) b.Text = "X").PerformClick()
-                                       w.Close()
-                                   End Sub)
-            MenuOnRow(f, "Edit")
+            InDialog(Of WORequest)(Sub() MenuOnRow(f.D1, 0, f.PU_Option, "Edit"),
+                Sub(w)
+                    w.XTC.SelectedTabPageIndex = 4
+                    w.tombol_upload_before.PerformClick()
+                    w.KETERANGAN_IMAGE.Text = "Before"
+                    w.tombol_upload_before.PerformClick()
+                    Dialogs.Pump(100)
+                    tiles = w.TileView1.RowCount
+                    All(w.DGambarBefore).OfType(Of Button).First(Function(b) b.Text = "X").PerformClick()
+                    w.Close()
+                End Sub)
             Assert.Equal({"Description Has Not Been Filled In Yet", "Success", "Erase Data ?", "Erase Data Successfully"}, d.Shown.Where(Function(s) s <> "Files of type:").Skip(1))
         End Using
         Assert.Equal(1, tiles)
@@ -236,7 +189,7 @@ Public Class WORequestTests
         Dim f = Ui.Open(Of SWORequest)()
         Search(f, 0, Date.Today, Date.Today)
         Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
-            MenuOnRow(f, "Delete")
+            MenuOnRow(f.D1, 0, f.PU_Option, "Delete")
             Assert.Equal({"Erase Data ?", "Erase Data Successfully"}, d.Shown)
         End Using
         Assert.Equal(0L, Db.Value("select (select count(*) from work_request) + (select count(*) from work_request_reff_code) + (select count(*) from work_request_file)"))
@@ -253,11 +206,11 @@ Public Class WORequestTests
         Search(f, 0, Date.Today, Date.Today)
         Dim opened As New List(Of String)
         For i = 1 To 2
-            WhenOpen(Of WorkOrder)(Sub(w)
-                                       opened.Add(w.WORK_ORDER_NO.Text & " " & w.WORK_REQUEST_NO.Text)
-                                       w.Close()
-                                   End Sub)
-            MenuOnRow(f, "Create Work Order")
+            InDialog(Of WorkOrder)(Sub() MenuOnRow(f.D1, 0, f.PU_Option, "Create Work Order"),
+                Sub(w)
+                    opened.Add(w.WORK_ORDER_NO.Text & " " & w.WORK_REQUEST_NO.Text)
+                    w.Close()
+                End Sub)
         Next
         Assert.Equal({"00000001 2020000001", "00000001 2020000001"}, opened)
         Assert.Equal("00000001|EQ1|P1", Db.Value("select string_agg(concat_ws('|', kode, equipment_number, originator_priority), ',') from wo where work_request_id = '2020000001'"))
@@ -279,11 +232,11 @@ Public Class WORequestTests
         Dim f = Ui.Open(Of SWORequest)()
         Search(f, 0, Date.Today, Date.Today)
         Dim opened As String = Nothing
-        WhenOpen(Of WorkOrder)(Sub(w)
-                                   opened = w.WORK_ORDER_NO.Text & " " & w.WORK_ORDER_DESC.Text
-                                   w.Close()
-                               End Sub)
-        MenuOnRow(f, "Create Work Order")
+        InDialog(Of WorkOrder)(Sub() MenuOnRow(f.D1, 0, f.PU_Option, "Create Work Order"),
+            Sub(w)
+                opened = w.WORK_ORDER_NO.Text & " " & w.WORK_ORDER_DESC.Text
+                w.Close()
+            End Sub)
         Assert.Equal("00000001 Overhaul", opened)
         Assert.Equal("Overhaul|WG|P1|2020000001|EQ1|SJ1", Db.Value("select concat_ws('|', keterangan, work_group, originator_priority, work_request_id, equipment_number, standart_job) from wo"))
         Assert.Equal("00000001001|Open|00000001001000|Crane|2.5|B1|Fitter|1.5|JC|copied",
@@ -345,17 +298,17 @@ Public Class WORequestTests
         Dim f = Ui.Open(Of SWORequest)()
         Search(f, 0, Date.Today, Date.Today)
         Using d As New Dialogs(DialogResult.OK, DialogResult.None, DialogResult.OK, DialogResult.OK)
-            MenuOnRow(f, "Delete")
-            WhenOpen(Of WORequest)(Sub(w)
-                                       w.DESC1.Text = "changed"
-                                       w.tombol_update.PerformClick()
-                                       w.XTC.SelectedTabPageIndex = 4
-                                       Dialogs.Pump(100)
-                                       Find(Of Button)(w.DGambarBefore, Function(b) b.Text = "X").PerformClick()
-                                       w.Close()
-                                   End Sub)
+            MenuOnRow(f.D1, 0, f.PU_Option, "Delete")
             Db.Run("insert into work_request_file (work_request_id, desc1, jenis) values ('2020000001','p','Gambar')")
-            MenuOnRow(f, "Edit")
+            InDialog(Of WORequest)(Sub() MenuOnRow(f.D1, 0, f.PU_Option, "Edit"),
+                Sub(w)
+                    w.DESC1.Text = "changed"
+                    w.tombol_update.PerformClick()
+                    w.XTC.SelectedTabPageIndex = 4
+                    Dialogs.Pump(100)
+                    All(w.DGambarBefore).OfType(Of Button).First(Function(b) b.Text = "X").PerformClick()
+                    w.Close()
+                End Sub)
             Assert.Equal({"Access Locked", "Akses Edit Dikunci", "Access Locked"}, d.Shown.Where(Function(s, i) i <> 1))
         End Using
         Assert.Equal("Leak|1", Db.Value("select desc1 || '|' || (select count(*) from work_request_file) from work_request"))

@@ -1,8 +1,4 @@
-Imports System.Reflection
 Imports DevExpress.XtraEditors
-Imports DevExpress.XtraEditors.Repository
-Imports DevExpress.XtraGrid
-Imports DevExpress.XtraGrid.Columns
 
 ' Work orders: WorkOrderCari (from the main menu), WorkOrder as its callers open it, WOCariMaterial and WOCariAPL from a task.
 Public Class WorkOrderTests
@@ -24,44 +20,6 @@ Public Class WorkOrderTests
             VALUES ('WO1', 'Fix pump', 'EQ1', 'SJ1', 'WG1', 'WR1', 'P1', 'Long text');
         INSERT INTO wo1 (id, wo, seq, keterangan) VALUES ('WO1001', 'WO1', '001', 'Check seal');"
 
-    Private Shared failure As Exception
-
-    Private Shared Function Find(Of T As Control)(c As Control) As T
-        For Each x As Control In c.Controls
-            Dim y = If(TypeOf x Is T, CType(x, T), Find(Of T)(x))
-            If y IsNot Nothing Then Return y
-        Next
-        Return Nothing
-    End Function
-
-    ' Raises a control's own event as the mouse would (its protected On... method).
-    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
-        c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
-    ' The table that shows a grid, once its rows are shown.
-    Private Shared Function Table(g As GridControl) As DataGridView
-        Dim dgv = Find(Of DataGridView)(g), until = Date.Now.AddSeconds(3)
-        Do
-            Dialogs.Pump(50)
-        Loop While dgv.RowCount = 0 AndAlso Date.Now < until
-        Return dgv
-    End Function
-
-    ' Clicks, on a row of a grid, the button cell of the column that uses the given button editor.
-    Private Shared Sub ClickCell(g As GridControl, row As Integer, edit As RepositoryItem)
-        Dim dgv = Table(g)
-        Dim col = dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) CType(c.Tag, GridColumn).ColumnEdit Is edit)
-        Raise(dgv, "OnCellContentClick", New DataGridViewCellEventArgs(col.Index, row))
-    End Sub
-
-    ' Opens a lookup's list (which the job fills as it opens) and picks the row shown as text.
-    Private Shared Sub Pick(ed As TextEdit, text As String)
-        ed.ShowPopup()
-        ed.Text = text
-        ed.ClosePopup()
-    End Sub
-
     ' Opens a work order as WorkOrderCari and SWORequest do (number set, then shown).
     Private Shared Function OpenWO(Optional kode As String = "WO1") As WorkOrder
         Dim f As New WorkOrder
@@ -70,28 +28,6 @@ Public Class WorkOrderTests
         Dialogs.Pump(100)
         Return f
     End Function
-
-    ' Runs act on the modal form of type T that the job opens, then closes it; a failure is thrown by Check.
-    Private Shared Sub WhenShown(Of T As Form)(act As Action(Of T))
-        failure = Nothing
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible AndAlso x.Modal)
-                                If f Is Nothing Then Return
-                                tm.Dispose()
-                                Try
-                                    act(f)
-                                Catch ex As Exception
-                                    failure = ex
-                                End Try
-                                f.Close()
-                            End Sub
-        tm.Start()
-    End Sub
-
-    Private Shared Sub Check()
-        If failure IsNot Nothing Then Throw New Exception("In the dialog: " & failure.Message, failure)
-    End Sub
 
     Private Shared Function FileOf(name As String, data As Byte()) As String
         Dim p = IO.Path.Combine(IO.Path.GetTempPath(), name)
@@ -129,13 +65,13 @@ Public Class WorkOrderTests
         Next
         f.JENIS.SelectedIndex = 1
         f.tombol_cari.PerformClick()
-        Dim dgv = Table(f.D1)
+        Dim dgv = Grid(f.D1)
         Assert.Equal("14:05:00", dgv(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "RAISED TIME").Index, 0).FormattedValue)
         f.JENIS.SelectedIndex = 0
         f.tombol_cari.PerformClick()
         Assert.Equal("Red", f.D1View.GetRowCellValue(0, "Color"))
         Assert.Equal("oily", f.D1View.GetRowCellValue(0, "Note"))
-        dgv = Table(f.D1)
+        dgv = Grid(f.D1)
         Assert.Equal("14:30:00", dgv(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "START TIME").Index, 0).FormattedValue)
         f.Close()
     End Sub
@@ -148,17 +84,12 @@ Public Class WorkOrderTests
         f.DT1.EditValue = #2024-03-10#
         f.DT2.EditValue = #2024-03-10#
         f.tombol_cari.PerformClick()
-        Dim dgv = Table(f.D1)
-        Dim r = dgv.GetCellDisplayRectangle(0, 0, False)
-        Raise(dgv, "OnCellMouseDown", New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Right, 1, r.X + 1, r.Y + 1, 0)))
-        Raise(dgv, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, r.X + 1, r.Y + 1, 0))
         Dim shown As String = Nothing, tasks = 0
-        WhenShown(Of WorkOrder)(Sub(w)
-                                    shown = String.Join(" ", w.WORK_ORDER_NO.Text, w.EQUIPMENT_NUMBER.Text, w.WORK_GROUP.Text, w.tombol_rebuild.Enabled)
-                                    tasks = w.D1.Nodes(0).Nodes.Count
-                                End Sub)
-        f.PU_Option.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = "View Work Order").PerformClick()
-        Check()
+        InDialog(Of WorkOrder)(Sub() MenuOnRow(f.D1, 0, f.PU_Option, "View Work Order"),
+            Sub(w)
+                shown = String.Join(" ", w.WORK_ORDER_NO.Text, w.EQUIPMENT_NUMBER.Text, w.WORK_GROUP.Text, w.tombol_rebuild.Enabled)
+                tasks = w.D1.Nodes(0).Nodes.Count
+            End Sub)
         Assert.Equal("WO1 EQ1 Mechanics False", shown)
         Assert.Equal(1, tasks)
         f.Close()
@@ -199,7 +130,7 @@ Public Class WorkOrderTests
         f.XTC1.SelectedTabPageIndex = 10
         Assert.Equal("01 - Red", f.PC2.Controls("R1").Text)
         f.XTC1.SelectedTabPageIndex = 11
-        Assert.Equal("a.pdf", Find(Of ListView)(f.GC).Items(0).Text)
+        Assert.Equal("a.pdf", All(f.GC).OfType(Of ListView).First().Items(0).Text)
         f.XTC1.SelectedTabPageIndex = 12
         Assert.Equal("Before", f.TileView1.GetRowCellValue(0, "desc1"))
         f.Close()
@@ -210,13 +141,13 @@ Public Class WorkOrderTests
         Db.Fresh()
         Db.Run(Seed & "UPDATE wo SET standart_job = NULL, work_group = NULL, planner_priority = NULL;")
         Dim f = OpenWO()
-        Pick(f.STANDART_JOB, "Pump service")
-        Pick(f.WORK_GROUP, "Mechanics")
-        Pick(f.WORK_ORDER_TYPE, "Repair")
+        Pick(f.STANDART_JOB, "SJ1")
+        Pick(f.WORK_GROUP, "WG1")
+        Pick(f.WORK_ORDER_TYPE, "RQ1")
         f.WORK_ORDER_DESC.Text = "Fix pump now"
         f.tombol_submit.PerformClick()
         f.XTC1.SelectedTabPageIndex = 1
-        Pick(f.PLANNER_PRIORITY, "Urgent")
+        Pick(f.PLANNER_PRIORITY, "P1")
         f.REQUIRED_BY_DATE.EditValue = #2024-05-01#
         f.REQUIRED_BY_TIME.EditValue = "14:30:00"
         f.tombol_submit.PerformClick()
@@ -251,14 +182,14 @@ Public Class WorkOrderTests
         Db.Run(Seed)
         Dim f = OpenWO()
         f.XTC1.SelectedTabPageIndex = 7
-        Pick(f.COMPLETION_CODE, "Done")
+        Pick(f.COMPLETION_CODE, "CC1")
         f.tombol_complete.PerformClick()
         Assert.Equal("CC1|postgres|Close", String.Join("|", Db.Query("SELECT completion_code, close_by, CASE WHEN close_date IS NULL THEN 'Open' ELSE 'Close' END FROM wo").Rows(0).ItemArray))
         Assert.Equal("Uncomplete", f.tombol_complete.Text)
         f.tombol_complete.PerformClick()
         Assert.Equal(0L, Db.Value("SELECT count(*) FROM wo WHERE completion_code IS NOT NULL OR close_date IS NOT NULL OR completed_by IS NOT NULL"))
         Assert.Equal("Complete", f.tombol_complete.Text)
-        Pick(f.DURATION_CODE, "Repair")
+        Pick(f.DURATION_CODE, "DC1")
         f.START_DURATION_DATE.EditValue = #2024-01-01#
         f.START_DURATION_TIME.EditValue = "22:00:00"
         f.FINISH_DURATION_DATE.EditValue = #2024-01-02#
@@ -284,7 +215,7 @@ Public Class WorkOrderTests
             f.tombol_upload_dokumen.PerformClick()
             Assert.Equal("Success", d.Shown.Last())
         End Using
-        Dim list = Find(Of ListView)(f.GC)
+        Dim list = All(f.GC).OfType(Of ListView).First()
         Dim r = list.Items(0).Bounds
         Raise(list, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0))
         IO.File.Delete(IO.Path.Combine(IO.Path.GetTempPath(), "report.txt"))
@@ -305,7 +236,7 @@ Public Class WorkOrderTests
         Assert.Equal("Before repair|Gambar|postgres", String.Join("|", Db.Query("SELECT desc1, jenis, nama_user FROM wo_file").Rows(0).ItemArray))
         Dialogs.Pump(100)
         Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
-            Find(Of Button)(f.DGambarBefore).PerformClick()
+            All(f.DGambarBefore).OfType(Of Button).First().PerformClick()
         End Using
         Assert.Equal(0L, Db.Value("SELECT count(*) FROM wo_file"))
         f.Close()
@@ -367,9 +298,9 @@ Public Class WorkOrderTests
         f.D1.FocusedNode = f.D1.Nodes(0).Nodes(0)
         Assert.Equal("WO1001|Check seal|Fix pump|Open", String.Join("|", f.WO_TASK_NO.Text, f.WO_TASK_DESC.Text, f.WORK_ORDER_DESC_TASK.Text, f.STATUS_TASK.Text))
         f.WO_TASK_DESC.Text = "Replace seal"
-        Pick(f.WORK_GROUP_TASK, "Mechanics")
-        Pick(f.ASIGN_TO_INDIVIDUAL, "Budi")
-        Pick(f.JOB_DESC_CODE, "Inspect")
+        Pick(f.WORK_GROUP_TASK, "WG1")
+        Pick(f.ASIGN_TO_INDIVIDUAL, "EC1")
+        Pick(f.JOB_DESC_CODE, "JD1")
         f.tombol_submit.PerformClick()
         Assert.Equal("001 - Replace seal", f.D1.Nodes(0).Nodes(0).GetValue("keterangan"))
         f.XTC2.SelectedTabPageIndex = 1
@@ -377,7 +308,7 @@ Public Class WorkOrderTests
         f.JOB_INSTRUCTION.Text = "Open it slowly"
         f.tombol_submit.PerformClick()
         f.XTC2.SelectedTabPageIndex = 2
-        Pick(f.COMPLETION_INSTRUCTION, "Clean up")
+        Pick(f.COMPLETION_INSTRUCTION, "CI1")
         f.tombol_submit.PerformClick()
         f.XTC2.SelectedTabPageIndex = 3
         Assert.Equal("2|20|3", String.Join("|", CDbl(f.LAB_HOURS.Text), CDbl(f.LAB_COST.Text), CDbl(f.ESTIMATED_DURATION_HOUR.Text)))
@@ -393,7 +324,7 @@ Public Class WorkOrderTests
         Assert.Equal("Replace seal|WG1|EC1|JD1|Open it slowly|CI1|1.5|n2|ok", String.Join("|", Db.Query("SELECT keterangan, work_group, assign_to_individual,
             job_desc_code, job_instruction, completion_instruction, estimated_duration_hour, task_notes, completion_comments FROM wo1").Rows(0).ItemArray))
         f.XTC2.SelectedTabPageIndex = 8
-        Pick(f.COMPLETION_CODE_TASK, "Done")
+        Pick(f.COMPLETION_CODE_TASK, "CC1")
         f.tombol_complete_task.PerformClick()
         Assert.Equal("CC1 postgres", Db.Value("SELECT completion_code || ' ' || completed_by FROM wo1 WHERE completed_date IS NOT NULL"))
         Assert.Equal("Uncomplete", f.tombol_complete_task.Text)
@@ -411,27 +342,25 @@ Public Class WorkOrderTests
         f.D1.FocusedNode = f.D1.Nodes(0).Nodes(0)
         f.XTC2.SelectedTabPageIndex = 4
         Using d As New Dialogs(DialogResult.None, DialogResult.OK)
-            WhenShown(Of WOCariMaterial)(Sub(m)
-                                             Dialogs.Pump(200)
-                                             Dim row = Enumerable.Range(0, m.D1View.RowCount).First(Function(i) m.D1View.GetRowCellValue(i, "kode") = "M1")
-                                             ClickCell(m.D1, row, m.tombol_tambah)
-                                             m.QTY.Text = "3"
-                                             m.tombol_submit.PerformClick()
-                                         End Sub)
-            f.tombol_add_material.PerformClick()
-            Check()
+            InDialog(Of WOCariMaterial)(AddressOf f.tombol_add_material.PerformClick,
+                Sub(m)
+                    Dialogs.Pump(200)
+                    Dim row = Enumerable.Range(0, m.D1View.RowCount).First(Function(i) m.D1View.GetRowCellValue(i, "kode") = "M1")
+                    ClickCell(m.D1, row, m.tombol_tambah)
+                    m.QTY.Text = "3"
+                    m.tombol_submit.PerformClick()
+                End Sub)
             Assert.Equal("Save successful.", d.Shown.Last())
         End Using
         Using d As New Dialogs(DialogResult.None, DialogResult.OK)
-            WhenShown(Of WOCariAPL)(Sub(a)
-                                        Dialogs.Pump(200)
-                                        ClickCell(a.D1, 0, a.tombol_tambah)
-                                        Dialogs.Pump(100)
-                                        Table(a.D2)(0, 0).Value = True
-                                        a.tombol_submit.PerformClick()
-                                    End Sub)
-            f.tombol_add_apl.PerformClick()
-            Check()
+            InDialog(Of WOCariAPL)(AddressOf f.tombol_add_apl.PerformClick,
+                Sub(a)
+                    Dialogs.Pump(200)
+                    ClickCell(a.D1, 0, a.tombol_tambah)
+                    Dialogs.Pump(100)
+                    Grid(a.D2)(0, 0).Value = True
+                    a.tombol_submit.PerformClick()
+                End Sub)
             Assert.Equal("Save successful.", d.Shown.Last())
         End Using
         Assert.Equal("M1 3,M2 4", Db.Value("SELECT string_agg(kode_barang || ' ' || qty, ',' ORDER BY kode_barang) FROM wo1_material WHERE wo1 = 'WO1001'"))
@@ -452,19 +381,19 @@ Public Class WorkOrderTests
         f.D1.FocusedNode = f.D1.Nodes(0).Nodes(0)
         Using d As New Dialogs()
             f.XTC2.SelectedTabPageIndex = 5
-            Pick(f.RESOURCE_CLASS, "Fitter")
-            Pick(f.RESOURCE_TYPE, "Senior")
+            Pick(f.RESOURCE_CLASS, "RC1")
+            Pick(f.RESOURCE_TYPE, "RT1")
             f.HOURS_REQUIRED.Text = "2"
             f.RATE_AMMOUNT.Text = "10"
             f.tombol_simpan_resource.PerformClick()
             f.XTC2.SelectedTabPageIndex = 6
-            Pick(f.EQUIPMENT_TYPE, "Crane")
+            Pick(f.EQUIPMENT_TYPE, "ET1")
             Pick(f.UOM, "HR")
             f.UNIT_QTY.Text = "3"
             f.RATE_EQUIPMENT.Text = "50"
             f.tombol_simpan_equipment.PerformClick()
             f.XTC2.SelectedTabPageIndex = 10
-            Pick(f.ASSIGN_PERSON, "Budi")
+            Pick(f.ASSIGN_PERSON, "EC1")
             For Each de In {f.PLAN_START_DATE, f.PLAN_FINISH_DATE, f.ACT_START_DATE, f.ACT_FINISH_DATE}
                 de.EditValue = #2024-02-01#
             Next
@@ -525,7 +454,7 @@ Public Class WorkOrderTests
             f.XTC1.SelectedTabPageIndex = 7
             f.tombol_complete.PerformClick()
             f.tombol_save_durations.PerformClick()
-            Pick(f.DURATION_CODE, "Repair")
+            Pick(f.DURATION_CODE, "DC1")
             f.tombol_save_durations.PerformClick()
             f.START_DURATION_DATE.EditValue = #2024-01-01#
             f.tombol_save_durations.PerformClick()
@@ -541,17 +470,17 @@ Public Class WorkOrderTests
         Using d As New Dialogs()
             f.XTC2.SelectedTabPageIndex = 5
             f.tombol_simpan_resource.PerformClick()
-            Pick(f.RESOURCE_CLASS, "Fitter")
+            Pick(f.RESOURCE_CLASS, "RC1")
             f.tombol_simpan_resource.PerformClick()
             f.XTC2.SelectedTabPageIndex = 6
             f.tombol_simpan_equipment.PerformClick()
-            Pick(f.EQUIPMENT_TYPE, "Crane")
+            Pick(f.EQUIPMENT_TYPE, "ET1")
             f.tombol_simpan_equipment.PerformClick()
             f.XTC2.SelectedTabPageIndex = 8
             f.tombol_complete_task.PerformClick()
             f.XTC2.SelectedTabPageIndex = 10
             f.tombol_save_dispatch.PerformClick()
-            Pick(f.ASSIGN_PERSON, "Budi")
+            Pick(f.ASSIGN_PERSON, "EC1")
             f.tombol_save_dispatch.PerformClick()
             Assert.Equal({"Choose Resource Class", "Choose Resource Type", "Choose Equipment Type", "Choose Unit Of Measure", "Chosee Completion Code",
                 "Chosee Assign Person", "Chosee Plan Start Date"}, d.Shown)
@@ -569,16 +498,13 @@ Public Class WorkOrderTests
         f.D1.FocusedNode = f.D1.Nodes(0).Nodes(0)
         f.XTC2.SelectedTabPageIndex = 4
         Using d As New Dialogs(DialogResult.None, DialogResult.OK, DialogResult.None, DialogResult.OK)
-            WhenShown(Of WOCariMaterial)(Sub(m) m.tombol_submit.PerformClick())
-            f.tombol_add_material.PerformClick()
-            Check()
-            WhenShown(Of WOCariAPL)(Sub(a)
-                                        Dialogs.Pump(200)
-                                        ClickCell(a.D1, 0, a.tombol_tambah)
-                                        a.tombol_submit.PerformClick()
-                                    End Sub)
-            f.tombol_add_apl.PerformClick()
-            Check()
+            InDialog(Of WOCariMaterial)(AddressOf f.tombol_add_material.PerformClick, Sub(m) m.tombol_submit.PerformClick())
+            InDialog(Of WOCariAPL)(AddressOf f.tombol_add_apl.PerformClick,
+                Sub(a)
+                    Dialogs.Pump(200)
+                    ClickCell(a.D1, 0, a.tombol_tambah)
+                    a.tombol_submit.PerformClick()
+                End Sub)
             Assert.Contains("Choose Material", d.Shown)
             Assert.Contains("Please select at least one item (checklist).", d.Shown)
         End Using
