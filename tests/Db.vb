@@ -1,7 +1,10 @@
 Imports Npgsql
 
+' The tests run one at a time, all on the single thread of xunit's own synchronization context (xunit.runner.json: the
+' aggressive algorithm on one thread), which so owns every form, every answering timer and their message queue.
+<Assembly: CollectionBehavior(MaxParallelThreads:=1)>
+
 ' A fresh database from src/schema.sql for each test, with the program's settings pointed at it.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 Public Module Db
     Public ReadOnly Server As String = If(Environment.GetEnvironmentVariable("MM_TEST_SERVER"), "Host=127.0.0.1;Port=5432;Username=postgres;Password=postgres")
     Private ReadOnly Name As String = If(Environment.GetEnvironmentVariable("MM_TEST_DB"), "mm_test")
