@@ -238,7 +238,7 @@ Public Class BonTests
         f.tombol_refresh.PerformClick()
         Assert.Equal(1, CType(f.NamaLaporan.Properties.DataSource, DataTable).Rows.Count)
         Db.Run("insert into custom_laporan (reff_table, keterangan) values ('Purchase Requisition','Narrow')")
-        Press(f, Keys.F5)
+        Press(f.QTY, Keys.F5)
         Assert.Equal(2, CType(f.NamaLaporan.Properties.DataSource, DataTable).Rows.Count)
         f.Close()
     End Sub
