@@ -792,37 +792,14 @@ Namespace DevExpress.Data.Mask.Internal
     End Class
 End Namespace
 Namespace DevExpress.XtraEditors.Controls
-    ' A collection that tells its owner when it changes.
-    Public Class EditorItemCollection(Of T)
-        Inherits Collection(Of T)
-        Friend Owner As RepositoryItem
-        Public Sub AddRange(values As T())
-            For Each v In values
-                Items.Add(v)
-            Next
-            Owner?.OnPropertiesChanged()
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As T)
-            MyBase.InsertItem(index, item) : Owner?.OnPropertiesChanged()
-        End Sub
-        Protected Overrides Sub SetItem(index As Integer, item As T)
-            MyBase.SetItem(index, item) : Owner?.OnPropertiesChanged()
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index) : Owner?.OnPropertiesChanged()
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems() : Owner?.OnPropertiesChanged()
-        End Sub
-    End Class
     Public Class EditorButtonCollection
-        Inherits EditorItemCollection(Of EditorButton)
+        Inherits ObservedCollection(Of EditorButton)
     End Class
     Public Class ComboBoxItemCollection
-        Inherits EditorItemCollection(Of Object)
+        Inherits ObservedCollection(Of Object)
     End Class
     Public Class RadioGroupItemCollection
-        Inherits EditorItemCollection(Of RadioGroupItem)
+        Inherits ObservedCollection(Of RadioGroupItem)
     End Class
     Public Class EditorButton
         Public Sub New()
@@ -1042,7 +1019,7 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemTextEdit
         Private _style As TextEditStyles
         Public Sub New()
-            Buttons.Owner = Me
+            Buttons.Changed = AddressOf OnPropertiesChanged
         End Sub
         Public ReadOnly Property Buttons As New EditorButtonCollection()
         Public Property TextEditStyle As TextEditStyles
@@ -1137,7 +1114,7 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
         Private _columns As Integer
         Public Sub New()
-            Items.Owner = Me
+            Items.Changed = AddressOf OnPropertiesChanged
         End Sub
         Public ReadOnly Property Items As New RadioGroupItemCollection()
         Public Property Columns As Integer
