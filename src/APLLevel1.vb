@@ -75,7 +75,8 @@ Public Class APLLevel1
                     l.kode AS id,
                     NULL::VARCHAR AS parent_id,
                     l.keterangan::text,
-                    0 AS level
+                    0 AS level,
+                    ARRAY[l.kode::text] AS path
             FROM apl_level l
             WHERE l.kode = @kode
 
@@ -86,14 +87,16 @@ Public Class APLLevel1
                     c.apl_level AS parent_id,
                     case when ec.nama_barang is not null then ec.nama_barang 
                             else el.keterangan end AS keterangan,
-                    et.level + 1
+                    et.level + 1,
+                    et.path || COALESCE(c.prefered_value, c.kode)::text
             FROM apl_level1 c
                     JOIN egi_tree et ON c.apl_level = et.id
                     LEFT JOIN apl_level el ON c.prefered_value = el.kode
                     LEFT JOIN master_barang ec ON c.kode_barang = ec.kode_barang
+            WHERE c.prefered_value IS NULL OR NOT (c.prefered_value::text = ANY(et.path))
             )
 
-            SELECT * FROM egi_tree ORDER BY level, id;", myConnection)
+            SELECT id, parent_id, keterangan, level FROM egi_tree ORDER BY level, id;", myConnection)
             da.SelectCommand.Parameters.AddWithValue("@kode", Convert.ToString(EGI.EditValue))
 
             Dim dt As New DataTable
@@ -266,6 +269,7 @@ Public Class APLLevel1
         da.Fill(ds, "jenis_kertas")
         D1.DataSource = ds.Tables("jenis_kertas")
         D1View.BestFitColumns()
+        myConnection.Close()
     End Sub
     Private Sub EGI_EditValueChanged(sender As Object, e As EventArgs) Handles EGI.EditValueChanged
         If mulai = 1 Then
