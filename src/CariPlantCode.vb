@@ -334,6 +334,7 @@ Public Class CariPlantCode
                 where plant_number ilike '%' || @plan || '%' order by plant_number desc limit 50", myConnection)
             da.SelectCommand.Parameters.AddWithValue("@plan", plan)
             da.Fill(ds, "Master")
+            myConnection.Close()
             D1.DataSource = ds.Tables("Master")
             For Each column As DevExpress.XtraGrid.Columns.GridColumn In D1View.Columns
                 ' Periksa apakah FieldName tersedia
@@ -366,6 +367,7 @@ Public Class CariPlantCode
                 where plant_number ilike '%' || @plan || '%' order by plant_number desc limit 50", myConnection)
             da.SelectCommand.Parameters.AddWithValue("@plan", plan)
             da.Fill(ds, "Master")
+            myConnection.Close()
             D1.DataSource = ds.Tables("Master")
             For Each column As DevExpress.XtraGrid.Columns.GridColumn In D1View.Columns
                 ' Periksa apakah FieldName tersedia
