@@ -20,7 +20,6 @@ Public Class ClosePurchaseOrder
     ''' This always closes and reopens, which also ends any reader left open by an earlier command.
     ''' </summary>
     Private Sub BukaKoneksi()
-        On Error Resume Next
         If (myConnection.State = ConnectionState.Open) Then
             myConnection.Close()
         End If
@@ -168,13 +167,14 @@ Public Class ClosePurchaseOrder
         Dim strNoPO As String = D1View.GetFocusedRowCellValue("no_po").ToString
 
         BukaKoneksi()
-        ' Only lines with outstanding quantity can be closed. The os_po read here is what the
+        ' Only open lines with outstanding quantity can be closed. The os_po read here is what the
         ' history row stores as jumlah.
         CMD = New NpgsqlCommand("select detail_po.id as id_po,
                                     detail_po.os_po as qty
                              from detail_po
                              where detail_po.id = @id_po 
-                               and detail_po.os_po > 0", myConnection)
+                               and detail_po.os_po > 0
+                               and detail_po.close_po is not true", myConnection)
         CMD.Parameters.AddWithValue("@id_po", strIDPO)
         Dim R_PO_Pembelian As NpgsqlDataReader = CMD.ExecuteReader
         If R_PO_Pembelian.Read Then
