@@ -10,7 +10,9 @@ Partial Public Class CreateOperatingStatistic
     Private Sub EQUIP_QueryPopUp(sender As Object, e As System.ComponentModel.CancelEventArgs) _
         Handles EQUIP.QueryPopUp
         ' Cleared first so a refused permission check leaves an empty list rather than stale data.
+        Dim oldIfs = TryCast(EQUIP.Properties.DataSource, LinqInstantFeedbackSource)
         EQUIP.Properties.DataSource = Nothing
+        If oldIfs IsNot Nothing Then oldIfs.Dispose()
         ' A user named "postgres" skips the s_ja check. For everyone else, a missing s_ja row for
         ' this form or a false view1 leaves the list without a data source.
         If GlobalConfig.nama_user = "postgres" Then
@@ -38,7 +40,12 @@ Partial Public Class CreateOperatingStatistic
                                              ' asks for its query.
                                              Dim dataContext = New PgDbStandartJob(lokasi_data)
                                              eargs.QueryableSource = dataContext.eq_register_sederhanas
+                                             eargs.Tag = dataContext
                                          End Sub
+            AddHandler ifs.DismissQueryable, Sub(s, eargs)
+                                                 Dim ctx = TryCast(eargs.Tag, IDisposable)
+                                                 If ctx IsNot Nothing Then ctx.Dispose()
+                                             End Sub
             EQUIP.Properties.DataSource = ifs
             EQUIP.Properties.DisplayMember = "equipment_number"
             EQUIP.Properties.ValueMember = "equipment_number"
@@ -51,7 +58,9 @@ Partial Public Class CreateOperatingStatistic
 
     Private Sub EQUIP1_QueryPopUp(sender As Object, e As System.ComponentModel.CancelEventArgs) _
         Handles EQUIP1.QueryPopUp
+        Dim oldIfs = TryCast(EQUIP1.Properties.DataSource, LinqInstantFeedbackSource)
         EQUIP1.Properties.DataSource = Nothing
+        If oldIfs IsNot Nothing Then oldIfs.Dispose()
         If GlobalConfig.nama_user = "postgres" Then
 
         Else
@@ -73,7 +82,12 @@ Partial Public Class CreateOperatingStatistic
             AddHandler ifs.GetQueryable, Sub(s, eargs)
                                              Dim dataContext = New PgDbStandartJob(lokasi_data)
                                              eargs.QueryableSource = dataContext.eq_register_sederhanas
+                                             eargs.Tag = dataContext
                                          End Sub
+            AddHandler ifs.DismissQueryable, Sub(s, eargs)
+                                                 Dim ctx = TryCast(eargs.Tag, IDisposable)
+                                                 If ctx IsNot Nothing Then ctx.Dispose()
+                                             End Sub
             EQUIP1.Properties.DataSource = ifs
             EQUIP1.Properties.DisplayMember = "equipment_number"
             EQUIP1.Properties.ValueMember = "equipment_number"

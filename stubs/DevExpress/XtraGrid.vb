@@ -45,6 +45,7 @@ Namespace DevExpress.Data.Linq
         Private _pending As Boolean
         Public Property KeyExpression As String = ""
         Public Event GetQueryable As EventHandler(Of GetQueryableEventArgs)
+        Public Event DismissQueryable As EventHandler(Of GetQueryableEventArgs)
         Friend Event Loaded As EventHandler
         Friend Property Rows As IList
         Public Sub Refresh()
@@ -56,7 +57,7 @@ Namespace DevExpress.Data.Linq
                                               RaiseEvent Loaded(Me, EventArgs.Empty)
                                           End Sub)
         End Sub
-        ' Enumerates the query into a list, then disposes what DismissQueryable would: the query's data context and the Tag.
+        ' Enumerates the query into a list, then raises DismissQueryable and disposes what it would: the query's data context and the Tag.
         Private Sub Load()
             Dim e As New GetQueryableEventArgs()
             RaiseEvent GetQueryable(Me, e)
@@ -68,6 +69,7 @@ Namespace DevExpress.Data.Linq
                     list.Add(o)
                 Next
             Finally
+                RaiseEvent DismissQueryable(Me, e)
                 Dim p = q.GetType().GetProperty("DataContext")
                 If p Is Nothing Then p = q.GetType().GetInterfaces().Select(Function(i) i.GetProperty("DataContext")).FirstOrDefault(Function(x) x IsNot Nothing)
                 TryCast(p?.GetValue(q), IDisposable)?.Dispose()
