@@ -171,11 +171,12 @@ Public Class CustomReport
             designer.OpenReport(report)
             designer.WindowState = FormWindowState.Maximized
             AddHandler designer.FormClosing, AddressOf Designer_FormClosing
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             designer.ShowDialog()
         Catch ex As Exception
             XtraMessageBox.Show(Err.Description)
         Finally
-            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm()
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
 
@@ -324,6 +325,22 @@ kesalahan:
     End Sub
 
     Private Sub tombol_simpan_query_Click(sender As Object, e As EventArgs) Handles tombol_simpan_query.Click
+        If MyApp.Shared.GlobalConfig.nama_user <> "postgres" Then
+            Call BukaKoneksi()
+            CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @kode2", myConnection)
+            CMD.Parameters.AddWithValue("@kode2", frm)
+            Dim dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            If dr.Read Then
+                If dr.Item("edit") = False Then
+                    XtraMessageBox.Show("Access Locked")
+                    Exit Sub
+                Else
+                End If
+            Else
+                XtraMessageBox.Show("Access Locked")
+                Exit Sub
+            End If
+        End If
         Using conn As New NpgsqlConnection(lokasi_data)
             conn.Open()
             Dim insertQuery As String = "update custom_laporan set q = @q where id = @id"

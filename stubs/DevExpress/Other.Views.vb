@@ -141,6 +141,9 @@ Namespace DevExpress.XtraSplashScreen
             current.Show(parentForm)
             current.Refresh()
         End Sub
+        Public Shared Sub CloseForm(throwExceptionIfAlreadyClosed As Boolean)
+            CloseForm()
+        End Sub
         Public Shared Sub CloseForm()
             If current Is Nothing Then Return
             If Not current.IsDisposed Then current.Close() : current.Dispose()
