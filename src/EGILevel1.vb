@@ -79,7 +79,8 @@ Public Class EGILevel1
                     l.kode AS id,
                     NULL::VARCHAR AS parent_id,
                     l.keterangan::text,
-                    0 AS level
+                    0 AS level,
+                    ARRAY[l.kode::text] AS path
             FROM egi_level l
             WHERE l.kode = @kode
 
@@ -96,15 +97,17 @@ Public Class EGILevel1
                     -- Nama (keterangan) dari anak: ambil dari egi_level atau gabungan component-modifier
                     COALESCE(el.keterangan, CONCAT(ec.keterangan, ' - ', em.keterangan)) AS keterangan,
 
-                    et.level + 1
+                    et.level + 1,
+                    et.path || COALESCE(c.prefered_value, c.kode)::text
             FROM egi_level1 c
                     JOIN egi_tree et ON c.egi_level = et.id
                     LEFT JOIN egi_level el ON c.prefered_value = el.kode
                     LEFT JOIN egi_component ec ON c.egi_component = ec.kode
                     LEFT JOIN egi_modifier em ON c.egi_modifier = em.kode
+            WHERE NOT (COALESCE(c.prefered_value, c.kode)::text = ANY(et.path))
             )
 
-            SELECT * FROM egi_tree ORDER BY level, id;", myConnection)
+            SELECT id, parent_id, keterangan, level FROM egi_tree ORDER BY level, id;", myConnection)
             adapter.SelectCommand.Parameters.AddWithValue("@kode", Convert.ToString(EGI.EditValue))
             Dim dt As New DataTable
             adapter.Fill(dt)
