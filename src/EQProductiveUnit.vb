@@ -96,9 +96,11 @@ Public Class EQProductiveUnit
             DR = CMD.ExecuteReader(CommandBehavior.Default)
             If DR.Read Then
                 If DR.Item("view1") = False Then
+                    Me.myConnection.Close()
                     Exit Sub
                 End If
             Else
+                Me.myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -400,7 +402,7 @@ Public Class EQProductiveUnit
             ' The plant_number column of the selected eq_class row decides whether a plant number
             ' is required; only the exact text "Mandatory" makes it required. A non-empty class
             ' text means the class was chosen from the loaded popup list, so the row exists.
-            If EQ_CLASS1.GetSelectedDataRow()("plant_number") = "Mandatory" Then
+            If EQ_CLASS1.GetSelectedDataRow()("plant_number").ToString() = "Mandatory" Then
                 If PLANT_NUMBER.Text = "" Then
                     XtraMessageBox.Show("Plant Number Is Mandatory, Plant Number Has Not Been Filled In Yet")
                     Exit Sub
@@ -826,6 +828,7 @@ Public Class EQProductiveUnit
             frmCari.PLAN_CODE26.Properties.DataSource = ds26.Tables("sales")
             frmCari.PLAN_CODE26.Properties.DisplayMember = "desc1"
             frmCari.PLAN_CODE26.Properties.ValueMember = "plan_code"
+            Me.myConnection.Close()
 
             ' Earlier selections are passed back in so that reopening the picker shows them.
             frmCari.PLAN_CODE21.EditValue = kode_pl1
