@@ -16,6 +16,7 @@ Public Class ItemMaster
         If myConnection.State = ConnectionState.Closed Then myConnection.Open()
     End Sub
     Private Sub mb_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If ifs IsNot Nothing Then ifs.Dispose()
         If myConnection.State = ConnectionState.Open Then myConnection.Close()
     End Sub
     Dim frm As String = ""
@@ -99,6 +100,7 @@ Public Class ItemMaster
         End If
 
         ' KeyExpression must name the key column of the rows PgDb returns.
+        Dim ifsLama As LinqInstantFeedbackSource = ifs
         ifs = New LinqInstantFeedbackSource With {
             .KeyExpression = "kode"
         }
@@ -108,9 +110,16 @@ Public Class ItemMaster
                                          ' asks for a query.
                                          Dim db As New PgDb(lokasi_data)
                                          eargs.QueryableSource = db.Customers
+                                         eargs.Tag = db
                                      End Sub
 
+        AddHandler ifs.DismissQueryable, Sub(s, eargs)
+                                             Dim d As IDisposable = TryCast(eargs.Tag, IDisposable)
+                                             If d IsNot Nothing Then d.Dispose()
+                                         End Sub
+
         D1.DataSource = ifs
+        If ifsLama IsNot Nothing Then ifsLama.Dispose()
         D1View.BestFitColumns()
     End Sub
 
