@@ -178,10 +178,12 @@ Partial Public Class MST
             Dim DR As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
             If DR.Read Then
                 If DR.Item("view1") = False Then
+                    myConnection.Close()
                     Exit Sub
                 Else
                 End If
             Else
+                myConnection.Close()
                 Exit Sub
             End If
         End If
