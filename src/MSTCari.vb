@@ -45,7 +45,12 @@ Public Class MSTCari
                                           ' the feedback source.
                                           Dim _serverMode = New PgDbMST(lokasi_data)
                                           eargs.QueryableSource = _serverMode.mstxs
+                                          eargs.Tag = _serverMode
                                       End Sub
+        AddHandler ifs.DismissQueryable, Sub(s, eargs)
+                                             Dim ctx = TryCast(eargs.Tag, IDisposable)
+                                             If ctx IsNot Nothing Then ctx.Dispose()
+                                         End Sub
         D1.DataSource = ifs
         D1View.OptionsView.ColumnAutoWidth = False
         D1View.OptionsView.ShowAutoFilterRow = True
