@@ -9,6 +9,8 @@ Public Class MSTCariEQ
     Dim lokasi_data As String
     Public EQ_NUMBER As String
     Dim ifs As DevExpress.Data.Linq.LinqInstantFeedbackSource
+    Dim detailDiatur As Boolean
+    Dim initialized As Boolean
 
     ''' <summary>
     ''' Any open connection is closed and reopened, which ends a reader still open on it. It always
@@ -38,6 +40,7 @@ Public Class MSTCariEQ
 
     Private Sub aturD1()
         'Mengatur interactive feedback
+        Dim ifsLama = ifs
         ifs = New DevExpress.Data.Linq.LinqInstantFeedbackSource
         ' This must name a unique column of eq_registers. The detail lookups also read
         ' equipment_number from each row.
@@ -48,18 +51,25 @@ Public Class MSTCariEQ
                                          ' This is read each time the source asks for data, so the
                                          ' filter uses the class selected at query time, not at
                                          ' the moment Search was clicked.
-                                         pilihan = EQ_CLASS1.EditValue.ToString
+                                         pilihan = Convert.ToString(EQ_CLASS1.EditValue)
                                          eargs.QueryableSource = From x In db.eq_registers
                                                                  Where x.kode_eq_class = pilihan
                                                                  Select x
+                                         eargs.Tag = db
                                      End Sub
+        AddHandler ifs.DismissQueryable, Sub(s, eargs)
+                                             Dim dbLama As IDisposable = TryCast(eargs.Tag, IDisposable)
+                                             If dbLama IsNot Nothing Then dbLama.Dispose()
+                                         End Sub
         D1.DataSource = ifs
+        If ifsLama IsNot Nothing Then ifsLama.Dispose()
 
         D1View.OptionsView.ColumnAutoWidth = False
         D1View.OptionsView.ShowAutoFilterRow = True
 
 
         'Desain detail
+        If Not detailDiatur Then
         Dim levelAlternate = New DevExpress.XtraGrid.Views.Grid.GridView(D1)
         levelAlternate.OptionsView.ShowGroupPanel = False
         levelAlternate.PopulateColumns()
@@ -141,9 +151,11 @@ Public Class MSTCariEQ
                                                  End Sub
 
 
-        ' This flag is local to one aturD1 call, so the column setup runs once per search, on the
+        End If
+        ' This flag is reset by each aturD1 call, so the column setup runs once per search, on the
         ' first async load. Later loads only best-fit, at 592.
-        Dim initialized As Boolean = False
+        initialized = False
+        If Not detailDiatur Then
         AddHandler D1View.AsyncCompleted, Sub()
 
                                               If Not initialized Then
@@ -219,6 +231,8 @@ Public Class MSTCariEQ
                                                      Next
                                                  End If
                                              End Sub
+        detailDiatur = True
+        End If
 
     End Sub
 
@@ -233,7 +247,7 @@ Public Class MSTCariEQ
 
         BukaKoneksi()
         Dim cmd As New NpgsqlCommand("SELECT * FROM t1 WHERE kode_eq_class = @eq_class", myConnection)
-        cmd.Parameters.AddWithValue("@eq_class", EQ_CLASS1.EditValue)
+        cmd.Parameters.AddWithValue("@eq_class", If(EQ_CLASS1.EditValue, DBNull.Value))
         Dim reader As NpgsqlDataReader = cmd.ExecuteReader(CommandBehavior.Default)
         If reader.Read() Then
             ' T1(x) dari 1 sampai 20 (jika ada lebih dari 20, sesuaikan)
