@@ -5,7 +5,7 @@ Imports MyApp.Shared
 
 <Table("supplier")>
 Public Class Supplier
-    <Column("kodesup"), PrimaryKey, Identity>
+    <Column("kodesup"), PrimaryKey>
     Public Property kodesup As String
     <Column("nama")>
     Public Property nama As String
