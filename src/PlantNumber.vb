@@ -186,7 +186,8 @@ Public Class PlantNumber
     Private Sub aturD3()
         ' The lookup uses the plant code of the focused D2 row. A row with no code shows an empty
         ' detail grid.
-        Dim plantCode As String = D2View.GetFocusedDataRow("plant_code").ToString
+        Dim focusedPlan As DataRow = D2View.GetFocusedDataRow()
+        Dim plantCode As String = If(focusedPlan Is Nothing, "", focusedPlan("plant_code").ToString)
         Dim sst As String = "select * from plant_code1 " & "
             where plant_code = @plant_code;"
 
@@ -220,6 +221,11 @@ Public Class PlantNumber
                 XtraMessageBox.Show("Access Locked")
                 Exit Sub
             End If
+        End If
+
+        If kode_eq_class = "" Then
+            XtraMessageBox.Show("Unable To Process, No Class Selected")
+            Exit Sub
         End If
 
         If D2View.DataRowCount = "0" Then
@@ -495,7 +501,9 @@ hell:
 
     Private Sub tombol_view_Click(sender As Object, e As EventArgs) Handles tombol_view.Click
         ' kode_eq_class must be set before aturD2, because aturD2 and Simpan both use it.
-        kode_eq_class = D1View.GetFocusedDataRow("kode").ToString
+        Dim focusedClass As DataRow = D1View.GetFocusedDataRow()
+        If focusedClass Is Nothing Then Exit Sub
+        kode_eq_class = focusedClass("kode").ToString
 
         aturD2()
 
