@@ -280,7 +280,9 @@ tr:
         form2.KEKURANGAN.Text = D1View.GetFocusedDataRow().Item("os_bon").ToString()
 
         ' Menampilkan form kedua sebagai dialog
-        form2.ShowDialog()
+        If form2.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
 
         For x1 = 0 To D2View.DataRowCount - 1
             If D2View.GetRowCellValue(x1, "kode").ToString() = "" Then

@@ -75,7 +75,7 @@ Public Class PurchaseOrderInput
             Exit Sub
         End If
 
-        Me.Close()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub tombol_input_grid_Click(sender As Object, e As EventArgs) Handles tombol_input_grid.Click
