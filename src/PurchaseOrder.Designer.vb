@@ -791,7 +791,7 @@ Partial Class PurchaseOrder
         Me.TUJUAN_KIRIM.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TUJUAN_KIRIM.Properties.AppearanceDropDown.Options.UseFont = True
         Me.TUJUAN_KIRIM.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.TUJUAN_KIRIM.Properties.Items.AddRange(New Object() {"CAD", "CBD", "COD", "Cash", "Credit", "SKBDN"})
+        Me.TUJUAN_KIRIM.Properties.Items.AddRange(New Object() {})
         Me.TUJUAN_KIRIM.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         Me.TUJUAN_KIRIM.Properties.UseAdvancedMode = DevExpress.Utils.DefaultBoolean.[True]
         Me.TUJUAN_KIRIM.Size = New System.Drawing.Size(274, 34)
