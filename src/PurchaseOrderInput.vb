@@ -31,6 +31,7 @@ Public Class PurchaseOrderInput
         If DR.Read Then
             set_ppn1 = DR.Item("set_ppn")
         End If
+        DR.Close()
 
     End Sub
 
