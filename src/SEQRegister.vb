@@ -81,9 +81,10 @@ Public Class SEQRegister
                     e.Value = (v IsNot Nothing AndAlso (v.ToString.Trim.ToUpper = "TRUE" Or v.ToString.Trim = "1"))
 
                 Case "NUMERIC", "INTEGER"
-                    If v IsNot Nothing AndAlso IsNumeric(v) Then
+                    Dim dec As Decimal
+                    If v IsNot Nothing AndAlso Decimal.TryParse(v.ToString, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, dec) Then
                         ' INTEGER attributes also receive a Decimal here.
-                        e.Value = CDec(v)
+                        e.Value = dec
                     Else
                         e.Value = Nothing
                     End If
@@ -135,10 +136,13 @@ Public Class SEQRegister
             CMD.Parameters.AddWithValue("@frm", frm)
             Dim dr_default As NpgsqlDataReader
             dr_default = CMD.ExecuteReader(CommandBehavior.Default)
+            Dim view1 As Boolean = False
             If dr_default.Read Then
-                Dim view1 As Boolean = dr_default.Item("view1")
-                If view1 = False Then Exit Sub
-            Else
+                view1 = dr_default.Item("view1")
+            End If
+            dr_default.Close()
+            If view1 = False Then
+                myConnection.Close()
                 Exit Sub
             End If
             '-----End Cek User Access
@@ -318,8 +322,9 @@ Public Class SEQRegister
                                          e.Value = (v IsNot Nothing AndAlso (v.ToString.Trim.ToUpper = "TRUE" Or v.ToString.Trim = "1"))
 
                                      Case "NUMERIC", "INTEGER"
-                                         If v IsNot Nothing AndAlso IsNumeric(v) Then
-                                             e.Value = CDec(v)
+                                         Dim dec As Decimal
+                                         If v IsNot Nothing AndAlso Decimal.TryParse(v.ToString, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, dec) Then
+                                             e.Value = dec
                                          Else
                                              e.Value = Nothing
                                          End If
@@ -411,6 +416,7 @@ Public Class SEQRegister
         End If
 
         dr.Close()
+        myConnection.Close()
 
         ' Each isi_tN column (N from 11 to 120) is shown only if the t1 row for this class has a
         ' non-blank column tN, and that text becomes its caption. For example, isi_t15 is
@@ -459,9 +465,13 @@ Public Class SEQRegister
             CMD.Parameters.AddWithValue("@frm", frm)
             Dim dr_default As NpgsqlDataReader
             dr_default = CMD.ExecuteReader(CommandBehavior.Default)
+            Dim view1 As Boolean = False
             If dr_default.Read Then
-                If dr_default.Item("view1") = False Then Exit Sub
-            Else
+                view1 = dr_default.Item("view1")
+            End If
+            dr_default.Close()
+            If view1 = False Then
+                myConnection.Close()
                 Exit Sub
             End If
             '-----End Cek User Access
@@ -495,13 +505,16 @@ Public Class SEQRegister
             End If
         Next
 
-        ' RowFilter narrows the alternate references shown under each item. Hiding the items
-        ' themselves happens in CustomRowFilter, which RefreshData triggers.
+        ' The detail view filter narrows the alternate references shown under each item. Hiding
+        ' the items themselves happens in CustomRowFilter, which RefreshData triggers.
         If searchText = "" Then
             ds.Tables("Detail").DefaultView.RowFilter = ""
         Else
             ds.Tables("Detail").DefaultView.RowFilter =
-            String.Format("keterangan LIKE '%{0}%'", escapedText)
+            String.Format("keterangan LIKE '%{0}%'", String.Concat(escapedText.Select(Function(c) If("[]*%".IndexOf(c) >= 0, "[" & c & "]", c.ToString()))))
+        End If
+        If detailView IsNot Nothing Then
+            detailView.ActiveFilterString = If(searchText = "", "", String.Format("Contains([keterangan], '{0}')", escapedText))
         End If
 
         D1View.RefreshData()
@@ -512,7 +525,7 @@ Public Class SEQRegister
 
         Dim eq As String = ""
         Try
-            eq = view.GetRowCellValue(e.ListSourceRow, "equipment_number").ToString.Trim
+            eq = view.GetListSourceRowCellValue(e.ListSourceRow, "equipment_number").ToString.Trim
         Catch ex As Exception
             Exit Sub
         End Try

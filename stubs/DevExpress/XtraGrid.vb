@@ -357,9 +357,9 @@ Namespace DevExpress.XtraGrid.Columns
             MyBase.ClearItems() : _view.LayoutChanged()
         End Sub
     End Class
-    ' A filter of the form "[field] op 'value'" (op: = <> > < >= <= like).
+    ' A filter of the form "[field] op 'value'" (op: = <> > < >= <= like) or "Contains([field], 'value')".
     Public Class ColumnFilterInfo
-        Private Shared ReadOnly Pattern As New Regex("^\s*\[(?<f>[^\]]+)\]\s*(?<op><>|>=|<=|=|>|<|like)\s*'(?<v>(?:[^']|'')*)'\s*$", RegexOptions.IgnoreCase)
+        Private Shared ReadOnly Pattern As New Regex("^\s*(\[(?<f>[^\]]+)\]\s*(?<op><>|>=|<=|=|>|<|like)|(?<op>contains)\(\[(?<f>[^\]]+)\],)\s*'(?<v>(?:[^']|'')*)'\)?\s*$", RegexOptions.IgnoreCase)
         Public ReadOnly Property FilterString As String
         Public Sub New()
             Me.New("")
@@ -373,6 +373,7 @@ Namespace DevExpress.XtraGrid.Columns
             Dim v = view.ValueOf(row, m.Groups("f").Value), s = m.Groups("v").Value.Replace("''", "'")
             Dim op = m.Groups("op").Value.ToLowerInvariant()
             If op = "like" Then Return Convert.ToString(v) Like s.Replace("%", "*").Replace("_", "?")
+            If op = "contains" Then Return Convert.ToString(v).IndexOf(s, StringComparison.OrdinalIgnoreCase) >= 0
             Dim c As Integer, d As Decimal, t As Date
             If v Is Nothing OrElse IsDBNull(v) Then
                 Return op = "<>"
@@ -421,6 +422,15 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _source As Object, _linq As LinqInstantFeedbackSource, _list As IList = New ArrayList()
         Private _rows As New List(Of Object), _focus As Integer = XtraGrid.GridControl.InvalidRowHandle, _dirty, _refreshQueued As Boolean, _update As Integer
         Friend FindText As String = ""
+        Private _filter As String = ""
+        Public Property ActiveFilterString As String
+            Get
+                Return _filter
+            End Get
+            Set(value As String)
+                _filter = If(value, "") : RefreshData()
+            End Set
+        End Property
         Public Event AsyncCompleted As EventHandler
         Public Event ShowingEditor As CancelEventHandler
         Public Event CustomRowFilter As RowFilterEventHandler
@@ -530,7 +540,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim shown = Columns.Where(Function(c) c.Visible).ToList()
             For i = 0 To all.Count - 1
                 Dim r = all(i)
-                Dim vis = filters.All(Function(c) c.FilterInfo.Fits(Me, r))
+                Dim vis = filters.All(Function(c) c.FilterInfo.Fits(Me, r)) AndAlso New ColumnFilterInfo(_filter).Fits(Me, r)
                 If vis AndAlso FindText <> "" Then vis = shown.Any(Function(c) CellText(r, c).IndexOf(FindText, StringComparison.OrdinalIgnoreCase) >= 0)
                 Dim e As New RowFilterEventArgs(i, vis)
                 RaiseEvent CustomRowFilter(Me, e)
@@ -629,6 +639,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
         Public Function GetRowCellValue(rowHandle As Integer, fieldName As String) As Object
             Return ValueOf(GetRow(rowHandle), fieldName)
+        End Function
+        Public Function GetListSourceRowCellValue(listSourceRowIndex As Integer, fieldName As String) As Object
+            Return ValueOf(_list(listSourceRowIndex), fieldName)
         End Function
         Public Function GetFocusedRowCellValue(fieldName As String) As Object
             Return GetRowCellValue(FocusedRowHandle, fieldName)
