@@ -62,6 +62,7 @@ Public Class SJCariAPL
     End Sub
 
     Private Sub tombol_tambah_Click(sender As Object, e As EventArgs) Handles tombol_tambah.Click
+        If D1View.GetFocusedRowCellValue("apl_level") Is Nothing Then Exit Sub
         BukaKoneksi()
         Dim dataAdapter1 As New NpgsqlDataAdapter("select v_master_barang.*, false:: boolean as cek, apl_level1.qty_installted as qty
             from apl_level1
@@ -107,6 +108,7 @@ Public Class SJCariAPL
             End If
 
             ' 2. Proses insert untuk semua baris yang cek-nya true
+            Dim tx As NpgsqlTransaction = myConnection.BeginTransaction()
             For i As Integer = 0 To D2View.RowCount - 1
 
                 Dim isChecked As Boolean = False
@@ -121,10 +123,9 @@ Public Class SJCariAPL
 
                     Dim qty_m As Decimal = 1D
                     If Not IsDBNull(D2View.GetRowCellValue(i, "qty")) Then
-                        ' Commas are stripped before parsing, e.g. "1,250.5" becomes 1250.5. A
-                        ' null qty keeps the default of 1, but text that fails to parse leaves
-                        ' qty_m at 0.
-                        Decimal.TryParse(D2View.GetRowCellValue(i, "qty").ToString().Replace(",", ""), qty_m)
+                        ' The cell value is converted directly. A null qty keeps the default of 1,
+                        ' and a value that cannot be converted raises an error.
+                        qty_m = Convert.ToDecimal(D2View.GetRowCellValue(i, "qty"))
                     End If
 
 
@@ -134,7 +135,7 @@ Public Class SJCariAPL
                         (standart_job1, id, kode_barang, qty)
                         VALUES
                         (@standart_job1, @id, @kode_barang, @qty)"
-                    Using CMD As New NpgsqlCommand(QueryX, myConnection)
+                    Using CMD As New NpgsqlCommand(QueryX, myConnection, tx)
                         CMD.Parameters.AddWithValue("@standart_job1", TASK_ID)
                         ' The id is the task id followed by the item code, e.g. task "SJ01" with
                         ' item "B100" gives "SJ01B100", so saving the same item twice for one task
@@ -147,20 +148,20 @@ Public Class SJCariAPL
                 End If
             Next
 
+            tx.Commit()
+
             ' 3. Kasih notif sukses
             XtraMessageBox.Show("Save successful.", "Info",
                         MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Me.Close()
         Catch ex As Exception
             XtraMessageBox.Show("Unexpected error: " & ex.Message, "Error",
                         MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            ' Apapun yang terjadi (sukses / error / warning), koneksi ditutup dan form ditutup
+            ' Apapun yang terjadi (sukses / error / warning), koneksi ditutup
             If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then
                 myConnection.Close()
             End If
-            ' This runs on every path, including the early exit when nothing is ticked, so the
-            ' window always closes after Submit.
-            Me.Close()
         End Try
     End Sub
 
