@@ -132,8 +132,8 @@ Public Class SJCariMaterial
 
     Private Sub tombol_tambah_Click(sender As Object, e As EventArgs) Handles tombol_tambah.Click
 
-        KODE_BARANG.Text = D1View.GetFocusedRowCellValue("kode").ToString()
-        NAMA_BARANG.Text = D1View.GetFocusedRowCellValue("mb").ToString()
+        KODE_BARANG.Text = Convert.ToString(D1View.GetFocusedRowCellValue("kode"))
+        NAMA_BARANG.Text = Convert.ToString(D1View.GetFocusedRowCellValue("mb"))
         PART_NUMBER.Text = If(D1View.GetFocusedRowCellValue("part_number") IsNot Nothing AndAlso D1View.GetFocusedRowCellValue("part_number") IsNot DBNull.Value, D1View.GetFocusedRowCellValue("part_number").ToString(), "")
 
     End Sub
