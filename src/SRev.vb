@@ -18,6 +18,8 @@ Public Class SRev
     Public status As String = "-"
     Public aksi As Boolean = False
     Dim ifs As DevExpress.Data.Linq.LinqInstantFeedbackSource
+    Dim isLoading As Boolean = False
+    Dim sudahDiatur As Boolean = False
 
     ''' <summary>
     ''' Any open connection is closed and reopened, so on return the connection is always open.
@@ -51,11 +53,14 @@ Public Class SRev
         Sub(s, eargs)
             ' This runs whenever the source asks for data, so it reads the class selected at that
             ' moment, not the one selected when Search was clicked.
-            Dim inputName As String = EQ_CLASS1.EditValue.ToString
+            Dim inputName As String = Convert.ToString(EQ_CLASS1.EditValue)
             Dim db As New PgDbEQRegister(lokasi_data)
             eargs.QueryableSource = From x In db.eq_registers Where x.kode_eq_class = inputName
         End Sub
+        isLoading = False
         D1.DataSource = ifs
+        If sudahDiatur Then Exit Sub
+        sudahDiatur = True
 
         D1View.OptionsView.ColumnAutoWidth = False
         D1View.OptionsView.ShowAutoFilterRow = True
@@ -127,9 +132,9 @@ Public Class SRev
             End Select
         End Sub
 
-        ' The lambda below captures this flag, so its column setup runs only on the first
-        ' completed load. Later loads from filtering or sorting keep the layout.
-        Dim isLoading As Boolean = False
+        ' The lambda below reads the isLoading flag, which aturD1 resets on every call, so its
+        ' column setup runs only on the first completed load after each search. Later loads from
+        ' filtering or sorting keep the layout.
         AddHandler D1View.AsyncCompleted,
         Sub(sender, e)
             If Not isLoading Then
@@ -215,18 +220,22 @@ Public Class SRev
         ' Ambil semua nama t1 yang aktif (bukan null/kosong) untuk eq_class yang dipilih
         Dim activeT1s As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
         BukaKoneksi()
-        Dim cmdLoad As New NpgsqlCommand("SELECT * FROM t1 WHERE kode_eq_class = @eq_class", myConnection)
-        cmdLoad.Parameters.AddWithValue("@eq_class", EQ_CLASS1.EditValue)
-        Dim readerload As NpgsqlDataReader = cmdLoad.ExecuteReader(CommandBehavior.Default)
-        If readerload.Read Then
-            For i = 1 To 20
-                Dim kode = "t1" & CStr(i)
-                ' DBNull.ToString gives "", so null fields count as inactive.
-                Dim val = readerload(kode).ToString().Trim()
-                If val <> "" Then activeT1s(kode) = val
-            Next
-        End If
-        readerload.Close()
+        Try
+            Dim cmdLoad As New NpgsqlCommand("SELECT * FROM t1 WHERE kode_eq_class = @eq_class", myConnection)
+            cmdLoad.Parameters.AddWithValue("@eq_class", Convert.ToString(EQ_CLASS1.EditValue))
+            Dim readerload As NpgsqlDataReader = cmdLoad.ExecuteReader(CommandBehavior.Default)
+            If readerload.Read Then
+                For i = 1 To 20
+                    Dim kode = "t1" & CStr(i)
+                    ' DBNull.ToString gives "", so null fields count as inactive.
+                    Dim val = readerload(kode).ToString().Trim()
+                    If val <> "" Then activeT1s(kode) = val
+                Next
+            End If
+            readerload.Close()
+        Finally
+            If myConnection.State = ConnectionState.Open Then myConnection.Close()
+        End Try
 
         For Each col As GridColumn In D1View.Columns
             Dim name = col.FieldName.ToLower()
