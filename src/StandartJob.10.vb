@@ -25,11 +25,16 @@ Partial Public Class StandartJob
 
             If BACA.Read = True Then
                 If BACA.Item("view1") = False Then
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         Try
@@ -176,13 +181,18 @@ Partial Public Class StandartJob
             If BACA.Read = True Then
                 If BACA.Item("hapus") = False Then
                     XtraMessageBox.Show("Access Locked")
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 Else
                 End If
             Else
                 XtraMessageBox.Show("Access Locked")
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         ' The error handler starts only after the permission check, so failures inside that check
@@ -203,10 +213,12 @@ Partial Public Class StandartJob
             MsgBox("Erase Data Successfully")
             aturDResource()
         End If
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         Exit Sub
 
 kesalahan:
 
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         MsgBox(Err.Description)
     End Sub
     ''' <summary>
@@ -226,11 +238,16 @@ kesalahan:
 
             If BACA.Read = True Then
                 If BACA.Item("view1") = False Then
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         Try
@@ -267,11 +284,16 @@ kesalahan:
 
             If BACA.Read = True Then
                 If BACA.Item("view1") = False Then
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         Try
@@ -397,13 +419,18 @@ kesalahan:
             If BACA.Read = True Then
                 If BACA.Item("hapus") = False Then
                     XtraMessageBox.Show("Access Locked")
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 Else
                 End If
             Else
                 XtraMessageBox.Show("Access Locked")
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         On Error GoTo kesalahan
@@ -420,10 +447,12 @@ kesalahan:
             MsgBox("Erase Data Successfully")
             aturDEquipment()
         End If
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         Exit Sub
 
 kesalahan:
 
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         MsgBox(Err.Description)
     End Sub
 
@@ -446,13 +475,18 @@ kesalahan:
             If BACA.Read = True Then
                 If BACA.Item("hapus") = False Then
                     XtraMessageBox.Show("Access Locked")
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 Else
                 End If
             Else
                 XtraMessageBox.Show("Access Locked")
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         On Error GoTo kesalahan
@@ -469,10 +503,12 @@ kesalahan:
             MsgBox("Erase Data Successfully")
             aturDEquipment1()
         End If
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         Exit Sub
 
 kesalahan:
 
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         MsgBox(Err.Description)
     End Sub
     ''' <summary>
