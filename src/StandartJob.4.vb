@@ -30,7 +30,7 @@ Partial Public Class StandartJob
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @kode2", myConnection)
             ' A Nothing frm is sent as an empty string rather than DBNull.
             CMD.Parameters.AddWithValue("@kode2", If(frm, ""))
-            Dim drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If drX.Read Then
                 If drX!view1 = False Then
                     Exit Sub
@@ -38,6 +38,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
@@ -71,7 +72,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @kode2", myConnection)
             CMD.Parameters.AddWithValue("@kode2", If(frm, ""))
-            Dim drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If drX.Read Then
                 If drX!view1 = False Then
                     Exit Sub
@@ -79,6 +80,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
@@ -108,7 +110,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @kode2", myConnection)
             CMD.Parameters.AddWithValue("@kode2", If(frm, ""))
-            Dim drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If drX.Read Then
                 If drX!view1 = False Then
                     Exit Sub
@@ -116,6 +118,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
@@ -145,7 +148,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @kode2", myConnection)
             CMD.Parameters.AddWithValue("@kode2", If(frm, ""))
-            Dim drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If drX.Read Then
                 If drX!view1 = False Then
                     Exit Sub
@@ -153,6 +156,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
@@ -184,7 +188,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @kode2", myConnection)
             CMD.Parameters.AddWithValue("@kode2", If(frm, ""))
-            Dim drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If drX.Read Then
                 If drX!view1 = False Then
                     Exit Sub
@@ -192,6 +196,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
@@ -221,7 +226,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @kode2", myConnection)
             CMD.Parameters.AddWithValue("@kode2", If(frm, ""))
-            Dim drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If drX.Read Then
                 If drX!view1 = False Then
                     Exit Sub
@@ -229,6 +234,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
@@ -258,7 +264,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @kode2", myConnection)
             CMD.Parameters.AddWithValue("@kode2", If(frm, ""))
-            Dim drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If drX.Read Then
                 If drX!view1 = False Then
                     Exit Sub
@@ -266,6 +272,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
@@ -295,7 +302,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @kode2", myConnection)
             CMD.Parameters.AddWithValue("@kode2", If(frm, ""))
-            Dim drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If drX.Read Then
                 If drX!view1 = False Then
                     Exit Sub
@@ -303,6 +310,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
@@ -333,7 +341,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @kode2", myConnection)
             CMD.Parameters.AddWithValue("@kode2", If(frm, ""))
-            Dim drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If drX.Read Then
                 If drX!view1 = False Then
                     Exit Sub
@@ -341,6 +349,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
@@ -382,7 +391,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @kode2", myConnection)
             CMD.Parameters.AddWithValue("@kode2", If(frm, ""))
-            Dim drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using drX As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If drX.Read Then
                 If drX!view1 = False Then
                     Exit Sub
@@ -390,11 +399,13 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
             ' EQUIP loads through an instant feedback source, so the grid queries the equipment
             ' rows on demand instead of filling a DataSet. A new source is created on every popup.
+            If ifs IsNot Nothing Then ifs.Dispose()
             ifs = New DevExpress.Data.Linq.LinqInstantFeedbackSource
 
             ' KeyExpression must name a column with unique values. It is also used as ValueMember,
@@ -407,6 +418,11 @@ Partial Public Class StandartJob
                     ' built from lokasi_data.
                     Dim db As New PgDbStandartJob(lokasi_data)
                     eargs.QueryableSource = db.eq_register_sederhanas
+                    eargs.Tag = db
+                End Sub
+            AddHandler ifs.DismissQueryable,
+                Sub(s, eargs)
+                    TryCast(eargs.Tag, IDisposable)?.Dispose()
                 End Sub
             EQUIP.Properties.DataSource = ifs
             EQUIP.Properties.DisplayMember = "desc1"
@@ -429,6 +445,9 @@ Partial Public Class StandartJob
     Private Sub lihatJobCard()
         ' Clearing first stops repeated calls from stacking a second set of selectors under the
         ' first.
+        Do While PC1.Controls.Count > 0
+            PC1.Controls(0).Dispose()
+        Loop
         PC1.Controls.Clear()
 
         ' === [1] Load pertanyaan-pertanyaan form ===
@@ -541,6 +560,10 @@ Partial Public Class StandartJob
             ' this line throw.
             CType(ctrl, DevExpress.XtraEditors.SearchLookUpEdit).EditValue = valueToSet
         Next
+
+        If myConnection.State = ConnectionState.Open Then
+            myConnection.Close()
+        End If
     End Sub
 
 End Class
