@@ -6,9 +6,10 @@ Partial Public Class StandartJob
 
     Private Sub simpan1()
         ' Any runtime error in this method, including a failed cast or a database error, jumps to
-        ' the handler at the end and shows only the error text. Statements that already ran are
-        ' not undone by this handler.
+        ' the handler at the end and shows only the error text. Database statements that already
+        ' ran in the open transaction are rolled back by this handler.
         On Error GoTo jump
+        Dim trx As NpgsqlTransaction = Nothing
         ' Only an exactly empty string is rejected. A code made only of spaces passes this check.
         If STANDART_JOB_CODE.Text = "" Then
             XtraMessageBox.Show("Please Fill Standart Job Code")
@@ -30,6 +31,7 @@ Partial Public Class StandartJob
                 @kode, @keterangan, @work_order_type, @maintenance_type, @work_group, @assigned_to, 
                 @originator_id, @priority, @egi_component, @egi_modifier, @extend_desc, @eq_district);"
 
+            trx = myConnection.BeginTransaction()
             Using insertCommand As New NpgsqlCommand(insertQuery, myConnection)
                 insertCommand.Parameters.AddWithValue("@kode", STANDART_JOB_CODE.Text)
                 insertCommand.Parameters.AddWithValue("@keterangan", KETERANGAN.Text)
@@ -125,6 +127,8 @@ Partial Public Class StandartJob
                     insertCommand.ExecuteNonQuery()
                 End Using
             Next
+            trx.Commit()
+            trx = Nothing
             ' Locking the code box sends the next save for this code down the update path.
             STANDART_JOB_CODE.Enabled = False
             STATUS.Text = "INACTIVE"
@@ -134,6 +138,7 @@ Partial Public Class StandartJob
             ' Only this path calls BukaKoneksi. The insert path uses myConnection as it is, so the
             ' connection must already be open there.
             BukaKoneksi()
+            trx = myConnection.BeginTransaction()
             ' The UPDATE and both DELETEs run as one command text. The deletes clear the linked
             ' rows so that the loops below can re-insert them from the current controls.
             Dim updateQuery As String = "
@@ -237,10 +242,23 @@ Partial Public Class StandartJob
                     insertCommand.ExecuteNonQuery()
                 End Using
             Next
+            trx.Commit()
+            trx = Nothing
         End If
         ' This exit keeps a successful save from falling into the error handler.
         Exit Sub
 jump:
-        XtraMessageBox.Show(Err.Description)
+        Dim pesan As String = Err.Description
+        batalSimpan(trx)
+        XtraMessageBox.Show(pesan)
+    End Sub
+
+    Private Sub batalSimpan(trx As NpgsqlTransaction)
+        If trx Is Nothing Then Exit Sub
+        Try
+            trx.Rollback()
+        Catch
+        End Try
+        trx.Dispose()
     End Sub
 End Class
