@@ -74,6 +74,7 @@ Partial Public Class StandartJob
         Next
 
 
+        RemoveHandler GC.Gallery.ItemClick, AddressOf Gallery_ItemClick
         AddHandler GC.Gallery.ItemClick, AddressOf Gallery_ItemClick
 
     End Sub
@@ -203,7 +204,12 @@ hell:
                             ' The temp copy keeps the stored name and extension so the shell can
                             ' open it with the associated program.
                             Dim tempPath As String = Path.Combine(Path.GetTempPath(), fileName)
-                            File.WriteAllBytes(tempPath, fileBytes)
+                            Try
+                                File.WriteAllBytes(tempPath, fileBytes)
+                            Catch ex As IOException
+                                XtraMessageBox.Show(ex.Message)
+                                Exit Sub
+                            End Try
                             Process.Start(New ProcessStartInfo(tempPath) With {.UseShellExecute = True})
                         End If
                     End Using
