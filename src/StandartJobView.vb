@@ -38,6 +38,9 @@ Public Class StandartJobView
         If myConnection.State = ConnectionState.Open Then
             myConnection.Close()
         End If
+        If ifs IsNot Nothing Then
+            ifs.Dispose()
+        End If
     End Sub
 
     ''' <summary>
@@ -66,7 +69,14 @@ Public Class StandartJobView
         AddHandler ifs.GetQueryable, Sub(ByVal s As Object, ByVal eargs As GetQueryableEventArgs)
                                          Dim context As New PgDbESTDjob(lokasi_data)
                                          eargs.QueryableSource = context.std_jobs
+                                         eargs.Tag = context
                                      End Sub
+
+        ' The context built for a request is released when the source dismisses that request.
+        AddHandler ifs.DismissQueryable, Sub(ByVal s As Object, ByVal eargs As GetQueryableEventArgs)
+                                             Dim context As IDisposable = TryCast(eargs.Tag, IDisposable)
+                                             If context IsNot Nothing Then context.Dispose()
+                                         End Sub
 
         D1.DataSource = ifs
         D1View.OptionsView.ColumnAutoWidth = False
@@ -318,6 +328,7 @@ Public Class StandartJobView
 
                     Next
                     asyncInitialVerticalPositionSet = True
+                    D1View.BestFitColumns()
                 End If
             End Sub
 
