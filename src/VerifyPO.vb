@@ -16,14 +16,17 @@ Public Class VerifyPO
         myConnection = New Npgsql.NpgsqlConnection(lokasi_data)
     End Sub
     Private Sub BukaKoneksi()
-        On Error Resume Next
         ' An open connection is closed before reopening. This way the reader left by the
         ' permission check no longer holds the connection when the update runs.
         If myConnection.State = ConnectionState.Open Then
             myConnection.Close()
         End If
         If myConnection.State = ConnectionState.Closed Then
-            myConnection.Open()
+            Try
+                myConnection.Open()
+            Catch ex As Exception
+                DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
+            End Try
         End If
     End Sub
     Private Sub po_pembelian_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -42,6 +45,7 @@ Public Class VerifyPO
     End Sub
     Private Sub aturD3()
         Call BukaKoneksi()
+        If myConnection.State <> ConnectionState.Open Then Exit Sub
         ' Disc is an amount, not a percent. With jumlah 2, harga 100 and disc 20, t_cur is 180.
         ' When ppn is 'Ya', t_ppn_cur is 18 and gt_cur is 198. With nt 15000, gt_rp is 2,970,000,
         ' and a null nt counts as 1. Only lines whose id_bon without its last 2 digits matches a
@@ -119,6 +123,7 @@ Public Class VerifyPO
         ' current_user and this form, and a missing row means locked.
         If GlobalConfig.nama_user <> "postgres" Then
             Call BukaKoneksi()
+            If myConnection.State <> ConnectionState.Open Then Exit Sub
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", frm)
             cek = CMD.ExecuteReader(CommandBehavior.Default)
@@ -168,6 +173,7 @@ L0:
         Dim cek As NpgsqlDataReader
         If GlobalConfig.nama_user <> "postgres" Then
             Call BukaKoneksi()
+            If myConnection.State <> ConnectionState.Open Then Exit Sub
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", frm)
             cek = CMD.ExecuteReader(CommandBehavior.Default)
