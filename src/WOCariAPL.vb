@@ -82,7 +82,7 @@ Public Class WOCariAPL
                 join v_master_barang ON apl_level1.kode_barang = v_master_barang.kode
         where apl_level1.apl_level = @apl_level", myConnection)
         ' Materials are loaded for the apl_level of the focused list row.
-        DB.SelectCommand.Parameters.AddWithValue("@apl_level", D1View.GetFocusedRowCellValue("apl_level").ToString)
+        DB.SelectCommand.Parameters.AddWithValue("@apl_level", Convert.ToString(D1View.GetFocusedRowCellValue("apl_level")))
         DS = New DataSet
         DB.Fill(DS, "photo1")
         D2.DataSource = DS.Tables("photo1")
@@ -91,6 +91,7 @@ Public Class WOCariAPL
     End Sub
 
     Private Sub tombol_submit_Click(sender As Object, e As EventArgs) Handles tombol_submit.Click
+        Dim trans As NpgsqlTransaction = Nothing
         Try
             Call BukaKoneksi()
             Dim ada_dipilih As Boolean = False
@@ -111,6 +112,7 @@ Public Class WOCariAPL
             If ada_dipilih = False Then
                 XtraMessageBox.Show("Please select at least one item (checklist).", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
+                trans = myConnection.BeginTransaction()
                 ' RowCount counts only rows that pass the auto-filter, so ticked rows hidden by a
                 ' filter are not saved.
                 For i As Integer = 0 To D2View.RowCount - 1
@@ -122,9 +124,8 @@ Public Class WOCariAPL
                         Dim kodeBarang = D2View.GetRowCellValue(i, "kode").ToString()
                         Dim qty1 As Decimal = 1
                         If Not IsDBNull(D2View.GetRowCellValue(i, "qty")) Then
-                            ' A null quantity stays 1. Commas are stripped first, so "1,250" reads
-                            ' as 1250; text that still fails to parse leaves 0.
-                            Decimal.TryParse(D2View.GetRowCellValue(i, "qty").ToString().Replace(",", ""), qty1)
+                            ' A null quantity stays 1. The cell holds a number, which is converted as it is.
+                            qty1 = Convert.ToDecimal(D2View.GetRowCellValue(i, "qty"))
                         End If
 
                         Dim insert As String = "
@@ -132,7 +133,7 @@ Public Class WOCariAPL
                         (wo1, id, kode_barang, qty)
                         VALUES
                         (@wo1, @id, @kode_barang, @qty)"
-                        Using CMD As New NpgsqlCommand(insert, myConnection)
+                        Using CMD As New NpgsqlCommand(insert, myConnection, trans)
                             CMD.Parameters.AddWithValue("@wo1", TASK_ID)
                             ' The id joins task and item code, e.g. task "WO7" and item "B12" give
                             ' "WO7B12", so saving the same item again for this task repeats the
@@ -144,17 +145,21 @@ Public Class WOCariAPL
                         End Using
                     End If
                 Next
+                trans.Commit()
+                trans = Nothing
                 XtraMessageBox.Show("Save successful.", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                ' The dialog closes only after a successful save.
+                Me.Close()
             End If
         Catch ex As Exception
+            If trans IsNot Nothing Then
+                trans.Rollback()
+            End If
             XtraMessageBox.Show("Unexpected error: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then
                 myConnection.Close()
             End If
-            ' This runs in Finally, so the dialog closes after success, after an error and also
-            ' after the no-selection warning.
-            Me.Close()
         End Try
     End Sub
 
