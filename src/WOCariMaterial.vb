@@ -16,6 +16,7 @@ Public Class WOCariMaterial
 
     Private Sub mb_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         If myConnection.State = ConnectionState.Open Then myConnection.Close()
+        If ifs IsNot Nothing Then ifs.Dispose()
     End Sub
 
     Private Sub mb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -38,7 +39,12 @@ Public Class WOCariMaterial
         AddHandler ifs.GetQueryable, Sub(s, eargs)
                                          Dim dc = New PgDb(lokasi_data)
                                          eargs.QueryableSource = dc.Customers
+                                         eargs.Tag = dc
                                      End Sub
+        AddHandler ifs.DismissQueryable, Sub(s, eargs)
+                                             Dim d = TryCast(eargs.Tag, IDisposable)
+                                             If d IsNot Nothing Then d.Dispose()
+                                         End Sub
         D1.DataSource = ifs
     End Sub
 
@@ -111,8 +117,8 @@ Public Class WOCariMaterial
     End Sub
 
     Private Sub tombol_tambah_Click(sender As Object, e As EventArgs) Handles tombol_tambah.Click
-        KODE_BARANG.Text = D1View.GetFocusedRowCellValue("kode").ToString()
-        NAMA_BARANG.Text = D1View.GetFocusedRowCellValue("mb").ToString()
+        KODE_BARANG.Text = Convert.ToString(D1View.GetFocusedRowCellValue("kode"))
+        NAMA_BARANG.Text = Convert.ToString(D1View.GetFocusedRowCellValue("mb"))
         ' A Nothing or DBNull part number is shown as empty text.
         PART_NUMBER.Text = If(D1View.GetFocusedRowCellValue("part_number") IsNot Nothing AndAlso D1View.GetFocusedRowCellValue("part_number") IsNot DBNull.Value,
     D1View.GetFocusedRowCellValue("part_number").ToString(), "")
