@@ -21,8 +21,10 @@ Partial Public Class WORequest
 
             VRD = CMD.ExecuteReader(CommandBehavior.Default)
             If VRD.Read Then
-                If VRD.Item("view1") = False Then Exit Sub
+                If VRD.Item("view1") = False Then VRD.Close() : myConnection.Close() : Exit Sub
             Else
+                VRD.Close()
+                myConnection.Close()
                 Exit Sub
             End If
         End If
