@@ -425,9 +425,14 @@ Pesan:
         da.Fill(ds, "photo1")
         DGambarBefore.DataSource = ds.Tables("photo1")
         Dim v As DevExpress.XtraGrid.Views.Tile.TileView = DGambarBefore.MainView
+        Dim oldPictureEdit As RepositoryItem = v.Columns("file").ColumnEdit
         Dim repositoryItemPictureEdit1 As New RepositoryItemPictureEdit With {.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Zoom, .BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder}
         DGambarBefore.RepositoryItems.Add(repositoryItemPictureEdit1)
         v.Columns("file").ColumnEdit = repositoryItemPictureEdit1
+        If oldPictureEdit IsNot Nothing AndAlso DirectCast(DGambarBefore.RepositoryItems, System.Collections.IList).Contains(oldPictureEdit) Then
+            DGambarBefore.RepositoryItems.Remove(oldPictureEdit)
+            oldPictureEdit.Dispose()
+        End If
         ' Grouping by tampil puts each picture's caption above it as a group header.
         v.Columns("tampil").GroupIndex = 0
         v.OptionsTiles.GroupTextPadding = New Padding(5)
