@@ -73,7 +73,7 @@ Partial Public Class WorkGroup
 			BukaKoneksi()
 			CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
 			CMD.Parameters.AddWithValue("@frm", frm)
-			Dim dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+			Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
 			If dr.Read Then
 				If dr("view1") = False Then
 					Exit Sub
@@ -81,6 +81,7 @@ Partial Public Class WorkGroup
 			Else
 				Exit Sub
 			End If
+			End Using
 		End If
 
 		ifs = New LinqInstantFeedbackSource()
