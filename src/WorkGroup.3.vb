@@ -58,8 +58,8 @@ Partial Public Class WorkGroup
                         command.Parameters.AddWithValue("kode", KODE.Text)
                         command.Parameters.AddWithValue("keterangan", KETERANGAN.Text)
                         command.Parameters.AddWithValue("work_planner_status", WORK_PLANNER_STATUS.Text)
-                        command.Parameters.AddWithValue("work_group_location", LOCATION.EditValue)
-                        command.Parameters.AddWithValue("printer", PRINTER.EditValue)
+                        command.Parameters.AddWithValue("work_group_location", If(LOCATION.EditValue IsNot Nothing AndAlso LOCATION.EditValue.ToString() <> "", LOCATION.EditValue, DBNull.Value))
+                        command.Parameters.AddWithValue("printer", If(PRINTER.EditValue IsNot Nothing AndAlso PRINTER.EditValue.ToString() <> "", PRINTER.EditValue, DBNull.Value))
                         ' Val reads leading digits and never throws. For example "12.5" gives
                         ' 12.5, "12abc" gives 12, and "" or "abc" gives 0.
                         command.Parameters.AddWithValue("breakdown_allowance", Val(BREAKDOWN_ALLOWANCE.Text))
