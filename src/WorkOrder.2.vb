@@ -207,15 +207,19 @@ Partial Public Class WorkOrder
             prm.Add(New NpgsqlParameter("@id" & i, WORK_ORDER_NO.Text & i))
             ' The control's Name is the job code key that is stored.
             prm.Add(New NpgsqlParameter("@job_code" & i, xx.Name))
-            prm.Add(New NpgsqlParameter("@job_code1" & i, "" & If(cx.EditValue Is Nothing, DBNull.Value, cx.EditValue)))
+            prm.Add(New NpgsqlParameter("@job_code1" & i, If(cx.EditValue Is Nothing, DBNull.Value, cx.EditValue)))
         Next
 
         BukaKoneksi()
 
         CMD = New NpgsqlCommand(str, myConnection)
-        CMD.Parameters.AddRange(prm.ToArray())
+        Try
+            CMD.Parameters.AddRange(prm.ToArray())
 
-        CMD.ExecuteNonQuery()
+            CMD.ExecuteNonQuery()
+        Finally
+            CMD.Dispose()
+        End Try
     End Sub
     Private Sub simpan_wo5()
         Dim str = "UPDATE wo SET 
