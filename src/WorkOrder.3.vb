@@ -274,6 +274,9 @@ Partial Public Class WorkOrder
 
         ' Clearing first lets a repeat call rebuild the lookups instead of adding a second set. It
         ' also leaves PC1 holding only the SearchLookUpEdit controls built below.
+        For i As Integer = PC1.Controls.Count - 1 To 0 Step -1
+            PC1.Controls(i).Dispose()
+        Next
         PC1.Controls.Clear()
 
         BukaKoneksi()
@@ -416,6 +419,7 @@ Partial Public Class WorkOrder
             tombol_complete.Text = "Uncomplete"
         Else
             COMPLETION_CODE.EditValue = Nothing
+            COMPLETION_CODE.Properties.NullText = Nothing
             COMPLETED_DATE.Text = ""
             COMPLETED_TIME.Text = ""
             COMPLETED_BY.Text = ""
