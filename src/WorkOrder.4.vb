@@ -99,7 +99,11 @@ Partial Public Class WorkOrder
 
     Private Sub map_code()
         ' Clearing first lets map_code run again without stacking a second copy of every field.
+        Do While PC2.Controls.Count > 0
+            PC2.Controls(0).Dispose()
+        Loop
         PC2.Controls.Clear()
+        Try
         BukaKoneksi()
 
         Dim dt As New DataTable()
@@ -151,7 +155,7 @@ Partial Public Class WorkOrder
                     input.Name = row("kode").ToString()
                     input.Properties.UseAdvancedMode = True
                     input.Properties.AdvancedModeOptions.Label = namaField
-                    input.Properties.Mask.EditMask = "hh:mm:ss"
+                    input.Properties.Mask.EditMask = "HH:mm:ss"
                     input.Properties.Mask.UseMaskAsDisplayFormat = True
                     input.EditValue = DBNull.Value
                     input.EnterMoveNextControl = True
@@ -247,6 +251,11 @@ Partial Public Class WorkOrder
                 PC2.Controls.Add(ctrl)
             End If
         Next
+        Finally
+            If myConnection.State = ConnectionState.Open Then
+                myConnection.Close()
+            End If
+        End Try
     End Sub
 
     Private Sub ClearControlValue(ctrl As Control)
