@@ -267,6 +267,7 @@ Partial Public Class WorkOrder
             tombol_complete_task.Text = "Uncomplete"
         Else
             COMPLETION_CODE_TASK.EditValue = Nothing
+            COMPLETION_CODE_TASK.Properties.NullText = Nothing
             COMPLETED_DATE_TASK.Text = ""
             COMPLETED_TIME_TASK.Text = ""
             COMPLETED_BY_TASK.Text = ""
