@@ -78,6 +78,7 @@ Partial Public Class WorkOrder
             groupGalleryLoad.Items.Add(item)
         Next
 
+        RemoveHandler GC.Gallery.ItemClick, AddressOf Gallery_ItemClick
         AddHandler GC.Gallery.ItemClick, AddressOf Gallery_ItemClick
     End Sub
 
