@@ -169,9 +169,11 @@ Public Class EQProductiveUnit
             DR = CMD.ExecuteReader(CommandBehavior.Default)
             If DR.Read Then
                 If DR.Item("view1") = False Then
+                    Me.myConnection.Close()
                     Exit Sub
                 End If
             Else
+                Me.myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -622,9 +624,11 @@ Public Class EQProductiveUnit
             DR = CMD.ExecuteReader(CommandBehavior.Default)
             If DR.Read Then
                 If DR.Item("view1") = False Then
+                    Me.myConnection.Close()
                     Exit Sub
                 End If
             Else
+                Me.myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -659,9 +663,11 @@ Public Class EQProductiveUnit
             DR = CMD.ExecuteReader(CommandBehavior.Default)
             If DR.Read Then
                 If DR.Item("view1") = False Then
+                    Me.myConnection.Close()
                     Exit Sub
                 End If
             Else
+                Me.myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -728,9 +734,11 @@ Public Class EQProductiveUnit
             DR = CMD.ExecuteReader(CommandBehavior.Default)
             If DR.Read Then
                 If DR.Item("view1") = False Then
+                    Me.myConnection.Close()
                     Exit Sub
                 End If
             Else
+                Me.myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -944,9 +952,11 @@ Public Class EQProductiveUnit
             DR = CMD.ExecuteReader(CommandBehavior.Default)
             If DR.Read Then
                 If DR.Item("view1") = False Then
+                    Me.myConnection.Close()
                     Exit Sub
                 End If
             Else
+                Me.myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -983,9 +993,11 @@ Public Class EQProductiveUnit
             DR = CMD.ExecuteReader(CommandBehavior.Default)
             If DR.Read Then
                 If DR.Item("view1") = False Then
+                    Me.myConnection.Close()
                     Exit Sub
                 End If
             Else
+                Me.myConnection.Close()
                 Exit Sub
             End If
         End If

@@ -412,7 +412,7 @@ Err_:
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", If(frm, ""))
-            Dim dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If dr.Read Then
                 ' A false view1 or a missing row leaves the list empty and opens the popup with no
                 ' data.
@@ -422,6 +422,7 @@ Err_:
             Else
                 Exit Sub
             End If
+            End Using
 
         End If
 

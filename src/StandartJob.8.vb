@@ -142,10 +142,9 @@ Partial Public Class StandartJob
             If MyApp.[Shared].GlobalConfig.nama_user <> "postgres" Then
                 ' validasi menu
                 BukaKoneksi()
-                Dim dr As NpgsqlDataReader
                 CMD = New NpgsqlCommand("Select * from s_ja where kode1 = current_user And kode2 = @frm", myConnection)
                 CMD.Parameters.AddWithValue("@frm", frm)
-                dr = CMD.ExecuteReader()
+                Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
                 If dr.Read() Then
                     If dr.Item("hapus") = False Then
                         XtraMessageBox.Show("Access Locked")
@@ -155,6 +154,7 @@ Partial Public Class StandartJob
                     XtraMessageBox.Show("Access Locked")
                     Exit Sub
                 End If
+                End Using
             End If
 
             ' From here on, a runtime error jumps to hell and its text is shown instead of
@@ -285,10 +285,9 @@ hell:
             If MyApp.[Shared].GlobalConfig.nama_user <> "postgres" Then
                 ' validasi menu
                 BukaKoneksi()
-                Dim dr As NpgsqlDataReader
                 CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
                 CMD.Parameters.AddWithValue("@frm", frm)
-                dr = CMD.ExecuteReader()
+                Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
                 If dr.Read() Then
                     If dr.Item("hapus") = False Then
                         XtraMessageBox.Show("Access Locked")
@@ -298,6 +297,7 @@ hell:
                     XtraMessageBox.Show("Access Locked")
                     Exit Sub
                 End If
+                End Using
             End If
 
 

@@ -69,7 +69,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", frm)
-            Dim DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If DR_1.Read Then
                 If DR_1("view1") = False Then
                     Exit Sub
@@ -77,6 +77,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
         Try
             BukaKoneksi()
@@ -106,7 +107,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", frm)
-            Dim DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If DR_1.Read Then
                 If DR_1("view1") = False Then
                     Exit Sub
@@ -114,6 +115,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
         Try
             BukaKoneksi()
@@ -138,7 +140,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", frm)
-            Dim DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If DR_1.Read Then
                 If DR_1("view1") = False Then
                     Exit Sub
@@ -146,6 +148,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
         Try
             BukaKoneksi()
@@ -170,7 +173,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", frm)
-            Dim DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If DR_1.Read Then
                 If DR_1("view1") = False Then
                     Exit Sub
@@ -178,6 +181,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
         Try
             BukaKoneksi()
@@ -202,7 +206,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", frm)
-            Dim DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If DR_1.Read Then
                 If DR_1("view1") = False Then
                     Exit Sub
@@ -210,6 +214,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
         Try
             BukaKoneksi()
@@ -234,7 +239,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", frm)
-            Dim DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If DR_1.Read Then
                 If DR_1("view1") = False Then
                     Exit Sub
@@ -242,6 +247,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
         Try
             BukaKoneksi()
@@ -266,7 +272,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", frm)
-            Dim DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If DR_1.Read Then
                 If DR_1("view1") = False Then
                     Exit Sub
@@ -274,6 +280,7 @@ Partial Public Class StandartJob
             Else
                 Exit Sub
             End If
+            End Using
         End If
         Try
             BukaKoneksi()
@@ -497,7 +504,7 @@ Partial Public Class StandartJob
             BukaKoneksi()
             CMD = New NpgsqlCommand("Select * from s_ja where kode1 = current_user And kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", frm)
-            Dim DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If DR_1.Read Then
                 If DR_1("hapus") = False Then
                     XtraMessageBox.Show("Access Locked")
@@ -507,6 +514,7 @@ Partial Public Class StandartJob
                 XtraMessageBox.Show("Access Locked")
                 Exit Sub
             End If
+            End Using
         End If
 
         ' The error handler covers the confirmation and the delete. When no row is focused,
@@ -548,7 +556,7 @@ err1:
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("@frm", frm)
-            Dim DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using DR_1 As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
             If DR_1.Read Then
                 If DR_1("view1") = False Then
                     Exit Sub
@@ -556,6 +564,7 @@ err1:
             Else
                 Exit Sub
             End If
+            End Using
         End If
         Try
             BukaKoneksi()

@@ -204,8 +204,10 @@ Partial Public Class WORequest
             Dim baca_ja As NpgsqlDataReader
             baca_ja = CMD.ExecuteReader(CommandBehavior.Default)
             If baca_ja.Read Then
-                If baca_ja("view1") = False Then Exit Sub
+                If baca_ja("view1") = False Then baca_ja.Close() : myConnection.Close() : Exit Sub
             Else
+                baca_ja.Close()
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -245,8 +247,10 @@ Partial Public Class WORequest
             Dim baca_ja As NpgsqlDataReader
             baca_ja = CMD.ExecuteReader(CommandBehavior.Default)
             If baca_ja.Read Then
-                If baca_ja("view1") = False Then Exit Sub
+                If baca_ja("view1") = False Then baca_ja.Close() : myConnection.Close() : Exit Sub
             Else
+                baca_ja.Close()
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -284,8 +288,10 @@ Partial Public Class WORequest
             Dim baca_ja As NpgsqlDataReader
             baca_ja = CMD.ExecuteReader(CommandBehavior.Default)
             If baca_ja.Read Then
-                If baca_ja("view1") = False Then Exit Sub
+                If baca_ja("view1") = False Then baca_ja.Close() : myConnection.Close() : Exit Sub
             Else
+                baca_ja.Close()
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -321,8 +327,10 @@ Partial Public Class WORequest
             Dim baca_ja As NpgsqlDataReader
             baca_ja = CMD.ExecuteReader(CommandBehavior.Default)
             If baca_ja.Read Then
-                If baca_ja("view1") = False Then Exit Sub
+                If baca_ja("view1") = False Then baca_ja.Close() : myConnection.Close() : Exit Sub
             Else
+                baca_ja.Close()
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -360,8 +368,10 @@ Partial Public Class WORequest
             Dim baca_ja As NpgsqlDataReader
             baca_ja = CMD.ExecuteReader(CommandBehavior.Default)
             If baca_ja.Read Then
-                If baca_ja("view1") = False Then Exit Sub
+                If baca_ja("view1") = False Then baca_ja.Close() : myConnection.Close() : Exit Sub
             Else
+                baca_ja.Close()
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -397,8 +407,10 @@ Partial Public Class WORequest
             Dim baca_ja As NpgsqlDataReader
             baca_ja = CMD.ExecuteReader(CommandBehavior.Default)
             If baca_ja.Read Then
-                If baca_ja("view1") = False Then Exit Sub
+                If baca_ja("view1") = False Then baca_ja.Close() : myConnection.Close() : Exit Sub
             Else
+                baca_ja.Close()
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -436,8 +448,10 @@ Partial Public Class WORequest
             Dim baca_ja As NpgsqlDataReader
             baca_ja = CMD.ExecuteReader(CommandBehavior.Default)
             If baca_ja.Read Then
-                If baca_ja("view1") = False Then Exit Sub
+                If baca_ja("view1") = False Then baca_ja.Close() : myConnection.Close() : Exit Sub
             Else
+                baca_ja.Close()
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -473,8 +487,10 @@ Partial Public Class WORequest
             Dim baca_ja As NpgsqlDataReader
             baca_ja = CMD.ExecuteReader(CommandBehavior.Default)
             If baca_ja.Read Then
-                If baca_ja("view1") = False Then Exit Sub
+                If baca_ja("view1") = False Then baca_ja.Close() : myConnection.Close() : Exit Sub
             Else
+                baca_ja.Close()
+                myConnection.Close()
                 Exit Sub
             End If
         End If

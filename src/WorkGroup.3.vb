@@ -18,7 +18,7 @@ Partial Public Class WorkGroup
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("frm", frm)
-            Dim dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
 
             ' The user is refused both when no row exists and when the row's simpan flag is False.
             ' Each action reads its own flag: simpan, edit, hapus or view1.
@@ -31,6 +31,7 @@ Partial Public Class WorkGroup
                 XtraMessageBox.Show("Access Locked")
                 Exit Sub
             End If
+            End Using
         End If
 
         If KODE.Text = "" Then
@@ -147,7 +148,7 @@ jump:
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("frm", frm)
-            Dim dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
 
             If dr.Read = True Then
                 If dr.Item("simpan") = False Then
@@ -158,6 +159,7 @@ jump:
                 XtraMessageBox.Show("Access Locked")
                 Exit Sub
             End If
+            End Using
         End If
 
         ' Only the first missing field is reported, in the order code, effective date, start date,
@@ -222,7 +224,7 @@ jump:
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("frm", frm)
-            Dim dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
 
             If dr.Read = True Then
                 If dr.Item("edit") = False Then
@@ -233,6 +235,7 @@ jump:
                 XtraMessageBox.Show("Access Locked")
                 Exit Sub
             End If
+            End Using
         End If
 
         Kosong()
@@ -277,7 +280,7 @@ jump:
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("frm", frm)
-            Dim dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
 
             If dr.Read = True Then
                 If dr.Item("hapus") = False Then
@@ -288,6 +291,7 @@ jump:
                 XtraMessageBox.Show("Access Locked")
                 Exit Sub
             End If
+            End Using
         End If
 
         ' The handler is set after the access check, so only errors from the confirmation and
@@ -349,7 +353,7 @@ salah:
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("frm", frm)
-            Dim dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
 
             If dr.Read = True Then
                 ' A denied view returns silently with no message, unlike the save, edit and delete
@@ -360,6 +364,7 @@ salah:
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
@@ -394,7 +399,7 @@ salah:
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("frm", frm)
-            Dim dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
 
             If dr.Read = True Then
                 If dr.Item("view1") = False Then
@@ -403,6 +408,7 @@ salah:
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
@@ -434,7 +440,7 @@ salah:
             BukaKoneksi()
             CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
             CMD.Parameters.AddWithValue("frm", frm)
-            Dim dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
+            Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
 
             If dr.Read = True Then
                 If dr.Item("view1") = False Then
@@ -443,6 +449,7 @@ salah:
             Else
                 Exit Sub
             End If
+            End Using
         End If
 
         Try
