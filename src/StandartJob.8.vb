@@ -239,11 +239,16 @@ hell:
         Dim tileView As DevExpress.XtraGrid.Views.Tile.TileView = DGambarBefore.MainView
 
         ' Konfigurasi kolom gambar
+        Dim oldPictureEdit As DevExpress.XtraEditors.Repository.RepositoryItem = tileView.Columns("file").ColumnEdit
         Dim repoItem As New DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit
         repoItem.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Zoom
         repoItem.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
         DGambarBefore.RepositoryItems.Add(repoItem)
         tileView.Columns("file").ColumnEdit = repoItem
+        If oldPictureEdit IsNot Nothing AndAlso DirectCast(DGambarBefore.RepositoryItems, System.Collections.IList).Contains(oldPictureEdit) Then
+            DGambarBefore.RepositoryItems.Remove(oldPictureEdit)
+            oldPictureEdit.Dispose()
+        End If
         ' Grouping on tampil puts each image under its own caption header.
         tileView.Columns("tampil").GroupIndex = 0
 

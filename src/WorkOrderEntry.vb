@@ -105,6 +105,7 @@ Partial Public Class WorkOrder
         ' This assignment fails at run time if the grid's main view is not a TileView.
         view = DGambarBefore.MainView
 
+        Dim oldPictureEdit As RepositoryItem = view.Columns("file").ColumnEdit
         Dim picEdit As New RepositoryItemPictureEdit()
         picEdit.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Zoom
         picEdit.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
@@ -115,6 +116,10 @@ Partial Public Class WorkOrder
         ' The "file" column comes from select * and must exist in wo_file. It holds the picture
         ' data that the zoomed picture editor displays.
         view.Columns("file").ColumnEdit = picEdit
+        If oldPictureEdit IsNot Nothing AndAlso DirectCast(DGambarBefore.RepositoryItems, System.Collections.IList).Contains(oldPictureEdit) Then
+            DGambarBefore.RepositoryItems.Remove(oldPictureEdit)
+            oldPictureEdit.Dispose()
+        End If
         ' Tiles are grouped by tampil, which combines the name, date and time. Each upload
         ' therefore gets its own header unless two rows share the same name and the same second.
         view.Columns("tampil").GroupIndex = 0
