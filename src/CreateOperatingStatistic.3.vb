@@ -24,9 +24,11 @@ Partial Public Class CreateOperatingStatistic
             Dim oDT As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
             If oDT.Read Then
                 If oDT("view1") = False Then
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -70,9 +72,11 @@ Partial Public Class CreateOperatingStatistic
             Dim oDT As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
             If oDT.Read Then
                 If oDT("view1") = False Then
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -170,9 +174,11 @@ Partial Public Class CreateOperatingStatistic
             Dim oDT As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
             If oDT.Read Then
                 If oDT("view1") = False Then
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -473,9 +479,11 @@ Partial Public Class CreateOperatingStatistic
             Dim oDT As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
             If oDT.Read Then
                 If oDT("view1") = False Then
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -484,6 +492,10 @@ Partial Public Class CreateOperatingStatistic
         ' Rows in D3 are keyed by id, which must stay unique.
         ifs.KeyExpression = "id"
         AddHandler ifs.GetQueryable, AddressOf D3_ShowGetQueryable
+        AddHandler ifs.DismissQueryable, Sub(s, eargs)
+                                             Dim ctx = TryCast(eargs.Tag, IDisposable)
+                                             If ctx IsNot Nothing Then ctx.Dispose()
+                                         End Sub
         D3.DataSource = ifs
 
 

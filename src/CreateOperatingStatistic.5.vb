@@ -145,5 +145,6 @@ Partial Public Class CreateOperatingStatistic
         eargs.QueryableSource =
         From x In PgDb.OperationStatistics
         Where x.equipment_number = equipNumber AndAlso x.statistic_type = sttype
+        eargs.Tag = PgDb
     End Sub
 End Class
