@@ -38,6 +38,7 @@ Public Class WOCariAPL
         If myConnection.State = ConnectionState.Open Then
             myConnection.Close()
         End If
+        If ifs IsNot Nothing Then ifs.Dispose()
     End Sub
 
 
@@ -58,6 +59,10 @@ Public Class WOCariAPL
         ifs = New LinqInstantFeedbackSource()
         ifs.KeyExpression = "kode"
         AddHandler ifs.GetQueryable, AddressOf ap
+        AddHandler ifs.DismissQueryable, Sub(s, eargs)
+                                             Dim d = TryCast(eargs.Tag, IDisposable)
+                                             If d IsNot Nothing Then d.Dispose()
+                                         End Sub
         D1.DataSource = ifs
     End Sub
 
@@ -69,6 +74,7 @@ Public Class WOCariAPL
         Dim data = New PgDbAPL(lokasi_data)
 
         eargs.QueryableSource = From a In data.APLs Where a.kode_barang <> Nothing Select a
+        eargs.Tag = data
     End Sub
 
 

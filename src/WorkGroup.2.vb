@@ -26,6 +26,7 @@ Partial Public Class WorkGroup
 		If myConnection.State = ConnectionState.Open Then
 			myConnection.Close()
 		End If
+		If ifs IsNot Nothing Then ifs.Dispose()
 	End Sub
 	Private Sub user1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 		' Must be set before aturD1, because it is matched against s_ja.kode2. For example,
@@ -84,6 +85,7 @@ Partial Public Class WorkGroup
 			End Using
 		End If
 
+		Dim ifsLama = ifs
 		ifs = New LinqInstantFeedbackSource()
 		' Instant feedback identifies rows by this key, so work_group_code must be unique per work
 		' group.
@@ -95,9 +97,16 @@ Partial Public Class WorkGroup
 				' shared myConnection.
 				Dim dc As New PgDbwork_group(lokasi_data)
 				eargs.QueryableSource = dc.work_groups
+				eargs.Tag = dc
+			End Sub
+		AddHandler ifs.DismissQueryable,
+			Sub(s, eargs)
+				Dim d = TryCast(eargs.Tag, IDisposable)
+				If d IsNot Nothing Then d.Dispose()
 			End Sub
 
 		D1.DataSource = ifs
+		If ifsLama IsNot Nothing Then ifsLama.Dispose()
 		D1View.OptionsView.ColumnAutoWidth = False
 		D1View.OptionsView.ShowAutoFilterRow = True
 		Dim asin As Boolean = False
