@@ -123,15 +123,15 @@ Partial Public Class StandartJob
                 ' the value to 0, not 1.
                 Dim hours_required As Decimal = 1
                 If Not String.IsNullOrWhiteSpace(Me.HOURS_REQUIRED.Text) Then
-                    ' Commas are removed as thousands separators before parsing, so "1,250.50"
-                    ' becomes 1250.50. The decimal point still follows the current culture.
-                    Decimal.TryParse(Me.HOURS_REQUIRED.Text.Replace(",", ""), hours_required)
+                    ' The text is read in the current culture, so "1,250.50" becomes 1250.50
+                    ' where comma groups thousands.
+                    Decimal.TryParse(Me.HOURS_REQUIRED.Text, hours_required)
                 End If
                 cmdDetail.Parameters.AddWithValue("@hours", hours_required)
 
                 Dim RATE_AMMOUNTs As Decimal = 1
                 If Not String.IsNullOrWhiteSpace(RATE_AMMOUNT.Text) Then
-                    Decimal.TryParse(RATE_AMMOUNT.Text.Replace(",", ""), RATE_AMMOUNTs)
+                    Decimal.TryParse(RATE_AMMOUNT.Text, RATE_AMMOUNTs)
                 End If
                 cmdDetail.Parameters.AddWithValue("@rate", RATE_AMMOUNTs)
 
@@ -373,13 +373,13 @@ kesalahan:
                 ' A blank box keeps 1. Text that fails to parse makes TryParse set the value to 0.
                 Dim unit_qty As Decimal = 1
                 If Not String.IsNullOrWhiteSpace(Me.UNIT_QTY.Text) Then
-                    Decimal.TryParse(Me.UNIT_QTY.Text.Replace(",", ""), unit_qty)
+                    Decimal.TryParse(Me.UNIT_QTY.Text, unit_qty)
                 End If
                 cmdDetail.Parameters.AddWithValue("@qty", unit_qty)
 
                 Dim rate_equipment As Decimal = 1
                 If Not String.IsNullOrWhiteSpace(Me.RATE_EQUIPMENT.Text) Then
-                    Decimal.TryParse(Me.RATE_EQUIPMENT.Text.Replace(",", ""), rate_equipment)
+                    Decimal.TryParse(Me.RATE_EQUIPMENT.Text, rate_equipment)
                 End If
                 cmdDetail.Parameters.AddWithValue("@rate", rate_equipment)
 

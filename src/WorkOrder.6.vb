@@ -483,15 +483,15 @@ hell:
                 Dim decHours As Decimal = 1D
                 If Not String.IsNullOrWhiteSpace(HOURS_REQUIRED.Text) Then
                     ' TryParse sets decHours to 0 when the text does not parse, so the default of
-                    ' 1 applies only to blank input, and "abc" stores 0 hours. Commas are removed
-                    ' first, so "1,250.5" is read as 1250.5.
-                    Decimal.TryParse(HOURS_REQUIRED.Text.Replace(",", ""), decHours)
+                    ' 1 applies only to blank input, and "abc" stores 0 hours. The text is read in
+                    ' the current culture, so "1,250.5" gives 1250.5 where comma groups thousands.
+                    Decimal.TryParse(HOURS_REQUIRED.Text, decHours)
                 End If
                 Command.Parameters.AddWithValue("@hours", decHours)
 
                 Dim decRate As Decimal = 1D
                 If Not String.IsNullOrWhiteSpace(RATE_AMMOUNT.Text) Then
-                    Decimal.TryParse(RATE_AMMOUNT.Text.Replace(",", ""), decRate)
+                    Decimal.TryParse(RATE_AMMOUNT.Text, decRate)
                 End If
                 Command.Parameters.AddWithValue("@rate", decRate)
 
@@ -570,16 +570,16 @@ hell:
                 Command.Parameters.AddWithValue("@satuan", UOM.EditValue)
 
                 ' Parsing follows the same rules as the hours field: blank gives 1, unparsable
-                ' text gives 0 and commas are dropped. decHours holds the quantity here.
+                ' text gives 0 and the current culture applies. decHours holds the quantity here.
                 Dim decHours As Decimal = 1D
                 If Not String.IsNullOrWhiteSpace(UNIT_QTY.Text) Then
-                    Decimal.TryParse(UNIT_QTY.Text.Replace(",", ""), decHours)
+                    Decimal.TryParse(UNIT_QTY.Text, decHours)
                 End If
                 Command.Parameters.AddWithValue("@qty", decHours)
 
                 Dim decRate As Decimal = 1D
                 If Not String.IsNullOrWhiteSpace(RATE_EQUIPMENT.Text) Then
-                    Decimal.TryParse(RATE_EQUIPMENT.Text.Replace(",", ""), decRate)
+                    Decimal.TryParse(RATE_EQUIPMENT.Text, decRate)
                 End If
                 Command.Parameters.AddWithValue("@rate", decRate)
 
