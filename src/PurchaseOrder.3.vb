@@ -12,9 +12,6 @@ Partial Public Class PurchaseOrder
     End Sub
 
     Private Sub BukaKoneksi()
-        ' Every failure here is swallowed, so a later query can fail on a closed connection
-        ' instead of here.
-        On Error Resume Next
         ' Readers in this class are never closed, so each query first closes and reopens the
         ' connection to drop the previous reader.
         If myConnection.State = ConnectionState.Open Then myConnection.Close()

@@ -28,9 +28,6 @@ Public Class PurchaseOrderView
     End Sub
 
     Private Sub BukaKoneksi()
-        ' Open errors are swallowed here, so a failed open only shows up when the next command
-        ' runs.
-        On Error Resume Next
         ' Closing first also drops any reader still open on this connection, such as the one left
         ' by the permission check, before the next command is issued.
         If myConnection.State = ConnectionState.Open Then
