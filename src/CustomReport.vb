@@ -260,11 +260,12 @@ kesalahan:
             ' instead of inserting a new one.
             REFF_TABLE.Enabled = False
             NAMA_REPORT.Enabled = False
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             designer.ShowDialog()
         Catch ex As Exception
             XtraMessageBox.Show(Err.Description)
         Finally
-            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm()
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
     Private Sub tombol_edit_query_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles tombol_edit_query.ItemClick

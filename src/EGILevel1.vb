@@ -369,6 +369,7 @@ Public Class EGILevel1
         adapter.Fill(ds, "jenis_kertas")
         D1.DataSource = ds.Tables("jenis_kertas")
         D1View.BestFitColumns()
+        myConnection.Close()
     End Sub
 
     Private Sub EGI_EditValueChanged(sender As Object, e As EventArgs) Handles EGI.EditValueChanged
