@@ -531,14 +531,17 @@ Public Class BonTests
         Db.Run("insert into s_ja (kode1, kode2, view1) values ('clerk_bon', 'modulMaintenance.CustomReport', true)")
         Db.LoginAs("clerk_bon")
         Dim f = Ui.Open(Of CustomReport)()
-        Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK)
-            For Each item In {"Delete Custom Report", "Set To Default", "Edit Custom Report"}
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK)
+            For Each item In {"Delete Custom Report", "Set To Default", "Edit Custom Report", "Edit Query"}
                 MenuOnRow(f.D1, Row(f, "2"), f.PU_Option, item)
             Next
-            Assert.Equal({"Access Locked", "Access Locked", "Access Locked"}, d.Shown)
+            f.MMQuery.Text = "select 2"
+            f.tombol_simpan_query.PerformClick()
+            Assert.Equal({"Access Locked", "Access Locked", "Access Locked", "Access Locked"}, d.Shown)
         End Using
         Assert.Equal("1,3", Db.Value("select string_agg(id, ',' order by id) from custom_laporan where utama"))
         Assert.Equal(4L, Db.Value("select count(*) from custom_laporan"))
+        Assert.True(IsDBNull(Db.Value("select q from custom_laporan where id = '2'")))
         f.Close()
         Db.Run("update s_ja set view1 = false")
         f = Ui.Open(Of CustomReport)()

@@ -164,6 +164,10 @@ Public Class EquipmentTests
             MenuOnRow(f.D1, 0, f.PU_Option, "Delete")
         End Using
         Assert.Equal(0L, Db.Value("select count(*) from egi_level1"))
+        ' Groups that name each other as preferred sub-group: the tree stops where a group comes again.
+        Db.Run("insert into egi_level1 (egi_level, prefered_value) values ('E1', 'E2'), ('E2', 'E1')")
+        Pick(f.EGI, "E2")
+        Assert.Empty(f.D3.Nodes.Single().Nodes.Single().Nodes)
         f.Close()
     End Sub
 
@@ -188,6 +192,10 @@ Public Class EquipmentTests
             MenuOnRow(f.D1, 0, f.PU_Option, "Delete")
         End Using
         Assert.Equal(0L, Db.Value("select count(*) from apl_level1"))
+        ' Lists that name each other as preferred list: the tree stops where a list comes again.
+        Db.Run("insert into apl_level values ('A2', 'Seals'); insert into apl_level1 (apl_level, prefered_value) values ('A1', 'A2'), ('A2', 'A1')")
+        Pick(f.EGI, "A2")
+        Assert.Empty(f.D3.Nodes.Single().Nodes.Single().Nodes)
         f.Close()
     End Sub
     <Fact>
@@ -299,6 +307,8 @@ Public Class EquipmentTests
         Assert.Equal("main pump", CType(f.D1View.GetDetailView(r, 0), GridView).GetRowCellValue(0, "keterangan"))
         f.ALTERNATE_REFERENCE.Text = "MAIN"
         Assert.Equal(1, f.D1View.DataRowCount)
+        f.ALTERNATE_REFERENCE.Text = "a*b"
+        Assert.Equal(0, f.D1View.DataRowCount)
         f.ALTERNATE_REFERENCE.Text = ""
         Using d As New Dialogs(DialogResult.Yes)
             MenuOnRow(f.D1, RowOf(f.D1View, "EQ2"), f.PU_Option, "Delete Equipment")
@@ -372,6 +382,15 @@ Public Class EquipmentTests
             f.tombol_simpan.PerformClick()
             Assert.Equal({"Please fill in the Plan Name for Level 1 before entering it for Level 2.", "Maximum Size 10 Characters", "Plant Code Must Be Filled In"},
                          d.Shown.Select(Function(t) Text.RegularExpressions.Regex.Replace(t, "\s+", " ")))
+        End Using
+        Assert.Equal(0L, Db.Value("select count(*) from plant_number"))
+        f.Close()
+        f = Ui.Open(Of PlantNumber)()
+        Using d As New Dialogs()
+            f.tombol_refresh_rev.PerformClick()
+            f.D2View.SetRowCellValue(0, "plan_name", "Area") : f.D2View.SetRowCellValue(0, "size1", 2)
+            f.tombol_simpan.PerformClick()
+            Assert.Equal({"Unable To Process, No Class Selected"}, d.Shown)
         End Using
         Assert.Equal(0L, Db.Value("select count(*) from plant_number"))
         f.Close()

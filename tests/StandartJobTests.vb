@@ -311,6 +311,23 @@ Public Class StandartJobTests
         End Using
         Assert.Equal(1L, Count("standart_job1_material"))
         Assert.Equal(1, f.DMaterialView.RowCount)
+        ' A fractional quantity from the parts list, under a culture whose decimal separator is a comma.
+        Db.Run("update apl_level1 set qty_installted = 1.5")
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("id-ID")
+        Try
+            Using d As New Dialogs(DialogResult.None, DialogResult.OK)
+                InDialog(Of SJCariAPL)(AddressOf f.tombol_add_apl.PerformClick,
+                    Sub(m)
+                        ClickCell(m.D1, 0, m.tombol_tambah)
+                        Grid(m.D2)(0, Enumerable.Range(0, m.D2View.RowCount).First(Function(i) m.D2View.GetRowCellValue(i, "kode") = "B1")).Value = True
+                        m.tombol_submit.PerformClick()
+                    End Sub)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal(1.5D, Db.Value("select qty from standart_job1_material where id = 'SJ1001B1'"))
         f.Close()
     End Sub
 
@@ -404,6 +421,7 @@ Public Class StandartJobTests
                 Sub(m)
                     m.XTC.SelectedTabPageIndex = 1
                     m.tombol_submit.PerformClick()
+                    Assert.True(m.Visible)
                     m.Close()
                 End Sub)
             Assert.Equal({"Please Fill task Description", "Choose Resource Class", "Choose Equipment Type", "Choose Material", "Please select at least one item (checklist)."},

@@ -504,6 +504,7 @@ Public Class WorkOrderTests
                     Dialogs.Pump(200)
                     ClickCell(a.D1, 0, a.tombol_tambah)
                     a.tombol_submit.PerformClick()
+                    Assert.True(a.Visible)
                 End Sub)
             Assert.Contains("Choose Material", d.Shown)
             Assert.Contains("Please select at least one item (checklist).", d.Shown)
