@@ -10,7 +10,9 @@ Partial Public Class CreateOperatingStatistic
     Private Sub EQUIP_QueryPopUp(sender As Object, e As System.ComponentModel.CancelEventArgs) _
         Handles EQUIP.QueryPopUp
         ' Cleared first so a refused permission check leaves an empty list rather than stale data.
+        Dim oldIfs = TryCast(EQUIP.Properties.DataSource, LinqInstantFeedbackSource)
         EQUIP.Properties.DataSource = Nothing
+        If oldIfs IsNot Nothing Then oldIfs.Dispose()
         ' A user named "postgres" skips the s_ja check. For everyone else, a missing s_ja row for
         ' this form or a false view1 leaves the list without a data source.
         If GlobalConfig.nama_user = "postgres" Then
@@ -22,9 +24,11 @@ Partial Public Class CreateOperatingStatistic
             Dim oDT As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
             If oDT.Read Then
                 If oDT("view1") = False Then
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -38,7 +42,12 @@ Partial Public Class CreateOperatingStatistic
                                              ' asks for its query.
                                              Dim dataContext = New PgDbStandartJob(lokasi_data)
                                              eargs.QueryableSource = dataContext.eq_register_sederhanas
+                                             eargs.Tag = dataContext
                                          End Sub
+            AddHandler ifs.DismissQueryable, Sub(s, eargs)
+                                                 Dim ctx = TryCast(eargs.Tag, IDisposable)
+                                                 If ctx IsNot Nothing Then ctx.Dispose()
+                                             End Sub
             EQUIP.Properties.DataSource = ifs
             EQUIP.Properties.DisplayMember = "equipment_number"
             EQUIP.Properties.ValueMember = "equipment_number"
@@ -51,7 +60,9 @@ Partial Public Class CreateOperatingStatistic
 
     Private Sub EQUIP1_QueryPopUp(sender As Object, e As System.ComponentModel.CancelEventArgs) _
         Handles EQUIP1.QueryPopUp
+        Dim oldIfs = TryCast(EQUIP1.Properties.DataSource, LinqInstantFeedbackSource)
         EQUIP1.Properties.DataSource = Nothing
+        If oldIfs IsNot Nothing Then oldIfs.Dispose()
         If GlobalConfig.nama_user = "postgres" Then
 
         Else
@@ -61,9 +72,11 @@ Partial Public Class CreateOperatingStatistic
             Dim oDT As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
             If oDT.Read Then
                 If oDT("view1") = False Then
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -73,7 +86,12 @@ Partial Public Class CreateOperatingStatistic
             AddHandler ifs.GetQueryable, Sub(s, eargs)
                                              Dim dataContext = New PgDbStandartJob(lokasi_data)
                                              eargs.QueryableSource = dataContext.eq_register_sederhanas
+                                             eargs.Tag = dataContext
                                          End Sub
+            AddHandler ifs.DismissQueryable, Sub(s, eargs)
+                                                 Dim ctx = TryCast(eargs.Tag, IDisposable)
+                                                 If ctx IsNot Nothing Then ctx.Dispose()
+                                             End Sub
             EQUIP1.Properties.DataSource = ifs
             EQUIP1.Properties.DisplayMember = "equipment_number"
             EQUIP1.Properties.ValueMember = "equipment_number"
@@ -156,9 +174,11 @@ Partial Public Class CreateOperatingStatistic
             Dim oDT As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
             If oDT.Read Then
                 If oDT("view1") = False Then
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -459,9 +479,11 @@ Partial Public Class CreateOperatingStatistic
             Dim oDT As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.Default)
             If oDT.Read Then
                 If oDT("view1") = False Then
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                myConnection.Close()
                 Exit Sub
             End If
         End If
@@ -470,6 +492,10 @@ Partial Public Class CreateOperatingStatistic
         ' Rows in D3 are keyed by id, which must stay unique.
         ifs.KeyExpression = "id"
         AddHandler ifs.GetQueryable, AddressOf D3_ShowGetQueryable
+        AddHandler ifs.DismissQueryable, Sub(s, eargs)
+                                             Dim ctx = TryCast(eargs.Tag, IDisposable)
+                                             If ctx IsNot Nothing Then ctx.Dispose()
+                                         End Sub
         D3.DataSource = ifs
 
 

@@ -31,6 +31,7 @@ Public Class PurchaseOrderInput
         If DR.Read Then
             set_ppn1 = DR.Item("set_ppn")
         End If
+        DR.Close()
 
     End Sub
 
@@ -75,7 +76,7 @@ Public Class PurchaseOrderInput
             Exit Sub
         End If
 
-        Me.Close()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub tombol_input_grid_Click(sender As Object, e As EventArgs) Handles tombol_input_grid.Click

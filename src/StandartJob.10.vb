@@ -25,11 +25,16 @@ Partial Public Class StandartJob
 
             If BACA.Read = True Then
                 If BACA.Item("view1") = False Then
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         Try
@@ -118,15 +123,15 @@ Partial Public Class StandartJob
                 ' the value to 0, not 1.
                 Dim hours_required As Decimal = 1
                 If Not String.IsNullOrWhiteSpace(Me.HOURS_REQUIRED.Text) Then
-                    ' Commas are removed as thousands separators before parsing, so "1,250.50"
-                    ' becomes 1250.50. The decimal point still follows the current culture.
-                    Decimal.TryParse(Me.HOURS_REQUIRED.Text.Replace(",", ""), hours_required)
+                    ' The text is read in the current culture, so "1,250.50" becomes 1250.50
+                    ' where comma groups thousands.
+                    Decimal.TryParse(Me.HOURS_REQUIRED.Text, hours_required)
                 End If
                 cmdDetail.Parameters.AddWithValue("@hours", hours_required)
 
                 Dim RATE_AMMOUNTs As Decimal = 1
                 If Not String.IsNullOrWhiteSpace(RATE_AMMOUNT.Text) Then
-                    Decimal.TryParse(RATE_AMMOUNT.Text.Replace(",", ""), RATE_AMMOUNTs)
+                    Decimal.TryParse(RATE_AMMOUNT.Text, RATE_AMMOUNTs)
                 End If
                 cmdDetail.Parameters.AddWithValue("@rate", RATE_AMMOUNTs)
 
@@ -176,13 +181,18 @@ Partial Public Class StandartJob
             If BACA.Read = True Then
                 If BACA.Item("hapus") = False Then
                     XtraMessageBox.Show("Access Locked")
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 Else
                 End If
             Else
                 XtraMessageBox.Show("Access Locked")
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         ' The error handler starts only after the permission check, so failures inside that check
@@ -203,10 +213,12 @@ Partial Public Class StandartJob
             MsgBox("Erase Data Successfully")
             aturDResource()
         End If
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         Exit Sub
 
 kesalahan:
 
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         MsgBox(Err.Description)
     End Sub
     ''' <summary>
@@ -226,11 +238,16 @@ kesalahan:
 
             If BACA.Read = True Then
                 If BACA.Item("view1") = False Then
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         Try
@@ -267,11 +284,16 @@ kesalahan:
 
             If BACA.Read = True Then
                 If BACA.Item("view1") = False Then
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 End If
             Else
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         Try
@@ -351,13 +373,13 @@ kesalahan:
                 ' A blank box keeps 1. Text that fails to parse makes TryParse set the value to 0.
                 Dim unit_qty As Decimal = 1
                 If Not String.IsNullOrWhiteSpace(Me.UNIT_QTY.Text) Then
-                    Decimal.TryParse(Me.UNIT_QTY.Text.Replace(",", ""), unit_qty)
+                    Decimal.TryParse(Me.UNIT_QTY.Text, unit_qty)
                 End If
                 cmdDetail.Parameters.AddWithValue("@qty", unit_qty)
 
                 Dim rate_equipment As Decimal = 1
                 If Not String.IsNullOrWhiteSpace(Me.RATE_EQUIPMENT.Text) Then
-                    Decimal.TryParse(Me.RATE_EQUIPMENT.Text.Replace(",", ""), rate_equipment)
+                    Decimal.TryParse(Me.RATE_EQUIPMENT.Text, rate_equipment)
                 End If
                 cmdDetail.Parameters.AddWithValue("@rate", rate_equipment)
 
@@ -397,13 +419,18 @@ kesalahan:
             If BACA.Read = True Then
                 If BACA.Item("hapus") = False Then
                     XtraMessageBox.Show("Access Locked")
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 Else
                 End If
             Else
                 XtraMessageBox.Show("Access Locked")
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         On Error GoTo kesalahan
@@ -420,10 +447,12 @@ kesalahan:
             MsgBox("Erase Data Successfully")
             aturDEquipment()
         End If
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         Exit Sub
 
 kesalahan:
 
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         MsgBox(Err.Description)
     End Sub
 
@@ -446,13 +475,18 @@ kesalahan:
             If BACA.Read = True Then
                 If BACA.Item("hapus") = False Then
                     XtraMessageBox.Show("Access Locked")
+                    BACA.Close()
+                    myConnection.Close()
                     Exit Sub
                 Else
                 End If
             Else
                 XtraMessageBox.Show("Access Locked")
+                BACA.Close()
+                myConnection.Close()
                 Exit Sub
             End If
+            BACA.Close()
         End If
 
         On Error GoTo kesalahan
@@ -469,10 +503,12 @@ kesalahan:
             MsgBox("Erase Data Successfully")
             aturDEquipment1()
         End If
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         Exit Sub
 
 kesalahan:
 
+        If myConnection IsNot Nothing AndAlso myConnection.State = ConnectionState.Open Then myConnection.Close()
         MsgBox(Err.Description)
     End Sub
     ''' <summary>

@@ -74,6 +74,7 @@ Partial Public Class StandartJob
         Next
 
 
+        RemoveHandler GC.Gallery.ItemClick, AddressOf Gallery_ItemClick
         AddHandler GC.Gallery.ItemClick, AddressOf Gallery_ItemClick
 
     End Sub
@@ -141,10 +142,9 @@ Partial Public Class StandartJob
             If MyApp.[Shared].GlobalConfig.nama_user <> "postgres" Then
                 ' validasi menu
                 BukaKoneksi()
-                Dim dr As NpgsqlDataReader
                 CMD = New NpgsqlCommand("Select * from s_ja where kode1 = current_user And kode2 = @frm", myConnection)
                 CMD.Parameters.AddWithValue("@frm", frm)
-                dr = CMD.ExecuteReader()
+                Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
                 If dr.Read() Then
                     If dr.Item("hapus") = False Then
                         XtraMessageBox.Show("Access Locked")
@@ -154,6 +154,7 @@ Partial Public Class StandartJob
                     XtraMessageBox.Show("Access Locked")
                     Exit Sub
                 End If
+                End Using
             End If
 
             ' From here on, a runtime error jumps to hell and its text is shown instead of
@@ -203,7 +204,12 @@ hell:
                             ' The temp copy keeps the stored name and extension so the shell can
                             ' open it with the associated program.
                             Dim tempPath As String = Path.Combine(Path.GetTempPath(), fileName)
-                            File.WriteAllBytes(tempPath, fileBytes)
+                            Try
+                                File.WriteAllBytes(tempPath, fileBytes)
+                            Catch ex As IOException
+                                XtraMessageBox.Show(ex.Message)
+                                Exit Sub
+                            End Try
                             Process.Start(New ProcessStartInfo(tempPath) With {.UseShellExecute = True})
                         End If
                     End Using
@@ -233,11 +239,16 @@ hell:
         Dim tileView As DevExpress.XtraGrid.Views.Tile.TileView = DGambarBefore.MainView
 
         ' Konfigurasi kolom gambar
+        Dim oldPictureEdit As DevExpress.XtraEditors.Repository.RepositoryItem = tileView.Columns("file").ColumnEdit
         Dim repoItem As New DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit
         repoItem.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Zoom
         repoItem.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
         DGambarBefore.RepositoryItems.Add(repoItem)
         tileView.Columns("file").ColumnEdit = repoItem
+        If oldPictureEdit IsNot Nothing AndAlso DirectCast(DGambarBefore.RepositoryItems, System.Collections.IList).Contains(oldPictureEdit) Then
+            DGambarBefore.RepositoryItems.Remove(oldPictureEdit)
+            oldPictureEdit.Dispose()
+        End If
         ' Grouping on tampil puts each image under its own caption header.
         tileView.Columns("tampil").GroupIndex = 0
 
@@ -279,10 +290,9 @@ hell:
             If MyApp.[Shared].GlobalConfig.nama_user <> "postgres" Then
                 ' validasi menu
                 BukaKoneksi()
-                Dim dr As NpgsqlDataReader
                 CMD = New NpgsqlCommand("select * from s_ja where kode1 = current_user and kode2 = @frm", myConnection)
                 CMD.Parameters.AddWithValue("@frm", frm)
-                dr = CMD.ExecuteReader()
+                Using dr As NpgsqlDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
                 If dr.Read() Then
                     If dr.Item("hapus") = False Then
                         XtraMessageBox.Show("Access Locked")
@@ -292,6 +302,7 @@ hell:
                     XtraMessageBox.Show("Access Locked")
                     Exit Sub
                 End If
+                End Using
             End If
 
 
