@@ -35,7 +35,7 @@ Partial Public Class CreateOperatingStatistic
         End If
         ' The id joins equipment, statistic type, date and shift. Resetting the same combination
         ' again always produces the same id.
-        Dim Statistic_Type_One As String = EQUIP.EditValue & STATISTIC_TYPE.EditValue & Format(CDate(ENTRY_DATE.EditValue), "yyyy-MM-dd") & SHIFT.EditValue
+        Dim Statistic_Id As String = EQUIP.EditValue & STATISTIC_TYPE.EditValue & Format(CDate(ENTRY_DATE.EditValue), "yyyy-MM-dd") & SHIFT.EditValue
         Dim str As String = "INSERT INTO operating_statistic 
             (equipment_number, statistic_type, entry_date, shift,
                 statistic_value, cumulative_value, meter_value, entry_format, id) 
@@ -53,15 +53,15 @@ Partial Public Class CreateOperatingStatistic
 
         BukaKoneksi()
 
-        Dim comamnd2 As New NpgsqlCommand(str, myConnection)
-        comamnd2.Parameters.Add(ParameterTeks("@equipment_number", EQUIP.EditValue))
-        comamnd2.Parameters.Add(ParameterTeks("@statistic_type", STATISTIC_TYPE.EditValue))
+        Dim command2 As New NpgsqlCommand(str, myConnection)
+        command2.Parameters.Add(ParameterTeks("@equipment_number", EQUIP.EditValue))
+        command2.Parameters.Add(ParameterTeks("@statistic_type", STATISTIC_TYPE.EditValue))
         ' The date goes as yyyy-MM-dd text so the server parses it the same way whatever the
         ' client locale.
-        comamnd2.Parameters.Add(ParameterTeks("@entry_date", Format(CDate(ENTRY_DATE.EditValue), "yyyy-MM-dd")))
-        comamnd2.Parameters.Add(ParameterTeks("@shift", SHIFT.EditValue))
-        comamnd2.Parameters.Add(ParameterTeks("@id", Statistic_Type_One))
-        comamnd2.ExecuteNonQuery()
+        command2.Parameters.Add(ParameterTeks("@entry_date", Format(CDate(ENTRY_DATE.EditValue), "yyyy-MM-dd")))
+        command2.Parameters.Add(ParameterTeks("@shift", SHIFT.EditValue))
+        command2.Parameters.Add(ParameterTeks("@id", Statistic_Id))
+        command2.ExecuteNonQuery()
         MsgBox("Success")
         aturD1()
     End Sub

@@ -545,11 +545,11 @@ Public Class SWORequest
         Dim lookupControls = {frm1.S1, frm1.S2, frm1.S3, frm1.S4, frm1.S5, frm1.S6, frm1.S7, frm1.S8, frm1.S9, frm1.S10}
         For i = 1 To 10
             Dim ctrl = lookupControls(i - 1)
-            Dim fileld1 As String = "a1" & i
-            Dim fileld2 As String = "isi_a1" & i
+            Dim field1 As String = "a1" & i
+            Dim field2 As String = "isi_a1" & i
 
-            Dim t3Value = D1View.GetFocusedRowCellValue(fileld1)
-            Dim t31Value = D1View.GetFocusedRowCellValue(fileld2)
+            Dim t3Value = D1View.GetFocusedRowCellValue(field1)
+            Dim t31Value = D1View.GetFocusedRowCellValue(field2)
 
             ctrl.EditValue = If(t3Value Is Nothing, "", t3Value.ToString)
             ctrl.Properties.NullText = If(t31Value Is Nothing, "", t31Value.ToString)

@@ -476,8 +476,8 @@ Pesan:
 
         ' Exits when the view returns Nothing for desc2, as when no row is focused. A DBNull value
         ' continues and clears XXX below.
-        Dim selectedID = view.GetFocusedRowCellValue("desc2")
-        If selectedID Is Nothing Then Exit Sub
+        Dim focusedDesc2 = view.GetFocusedRowCellValue("desc2")
+        If focusedDesc2 Is Nothing Then Exit Sub
 
 
         ' Ambil nilai kolom 'desc2'

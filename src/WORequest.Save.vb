@@ -32,7 +32,7 @@ Partial Public Class WORequest
         Try
             BukaKoneksi()
             ' The left join keeps standard jobs that have no district.
-            Dim adapater As New NpgsqlDataAdapter("Select standart_job.kode, standart_job.keterangan,
+            Dim adapter As New NpgsqlDataAdapter("Select standart_job.kode, standart_job.keterangan,
                 eq_district.kode as kode_district,
                 concat(eq_district.kode, ' - ', eq_district.keterangan) as district
             from standart_job 
@@ -40,7 +40,7 @@ Partial Public Class WORequest
             order by standart_job.kode asc", myConnection)
 
             Dim ds As New DataSet()
-            adapater.Fill(ds, "sales")
+            adapter.Fill(ds, "sales")
             STANDART_JOB.Properties.DataSource = ds.Tables("sales")
             STANDART_JOB.Properties.DisplayMember = "keterangan"
             STANDART_JOB.Properties.ValueMember = "kode"
