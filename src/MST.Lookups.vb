@@ -30,7 +30,7 @@ Partial Public Class MST
         Call koneksi()
         ' The mask is set before any value so the date shows as dd-MMM-yyyy; the field ends up
         ' empty.
-        CType(Me.XTC, DevExpress.XtraLayout.TabbedGroup).SelectedTabPageIndex = 0
+        Me.XTC.SelectedTabPageIndex = 0
         Me.EXPIRED_DATE.Properties.Mask.UseMaskAsDisplayFormat = True
         Me.EXPIRED_DATE.Properties.Mask.EditMask = "dd-MMM-yyyy"
         Me.EXPIRED_DATE.EditValue = Date.Now

@@ -107,10 +107,10 @@ Partial Public Class StandartJob
                         insertCommand.Parameters("@isi_boolean").Value = ctrl.Checked
                     ElseIf TypeOf PC2a Is SpinEdit Then
                         Dim ctrl As SpinEdit = CType(PC2a, SpinEdit)
-                        insertCommand.Parameters("@isi_numeric").Value = If(ctrl.EditValue Is Nothing, DBNull.Value, CObj(ctrl.EditValue))
+                        insertCommand.Parameters("@isi_numeric").Value = If(ctrl.EditValue Is Nothing, DBNull.Value, ctrl.EditValue)
                     ElseIf TypeOf PC2a Is DateEdit Then
                         Dim ctrl As DateEdit = CType(PC2a, DateEdit)
-                        insertCommand.Parameters("@isi_date").Value = If(ctrl.EditValue Is Nothing, DBNull.Value, CObj(ctrl.EditValue))
+                        insertCommand.Parameters("@isi_date").Value = If(ctrl.EditValue Is Nothing, DBNull.Value, ctrl.EditValue)
                     ElseIf TypeOf PC2a Is TimeEdit Then
                         Dim ctrl As TimeEdit = CType(PC2a, TimeEdit)
                         insertCommand.Parameters("@isi_time").Value = If(ctrl.EditValue Is Nothing, DBNull.Value, ctrl.EditValue)
@@ -224,10 +224,10 @@ Partial Public Class StandartJob
                         insertCommand.Parameters("@isi_boolean").Value = ctrl.Checked
                     ElseIf TypeOf PC2a Is SpinEdit Then
                         Dim ctrl As SpinEdit = CType(PC2a, SpinEdit)
-                        insertCommand.Parameters("@isi_numeric").Value = If(ctrl.EditValue Is Nothing, DBNull.Value, CObj(ctrl.EditValue))
+                        insertCommand.Parameters("@isi_numeric").Value = If(ctrl.EditValue Is Nothing, DBNull.Value, ctrl.EditValue)
                     ElseIf TypeOf PC2a Is DateEdit Then
                         Dim ctrl As DateEdit = CType(PC2a, DateEdit)
-                        insertCommand.Parameters("@isi_date").Value = If(ctrl.EditValue Is Nothing, DBNull.Value, CObj(ctrl.EditValue))
+                        insertCommand.Parameters("@isi_date").Value = If(ctrl.EditValue Is Nothing, DBNull.Value, ctrl.EditValue)
                     ElseIf TypeOf PC2a Is TimeEdit Then
                         Dim ctrl As TimeEdit = CType(PC2a, TimeEdit)
                         insertCommand.Parameters("@isi_time").Value = If(ctrl.EditValue Is Nothing, DBNull.Value, ctrl.EditValue)
