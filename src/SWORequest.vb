@@ -112,7 +112,7 @@ Public Class SWORequest
                         e.Value = (value IsNot Nothing AndAlso (value.ToString().Trim().ToUpper() = "TRUE" Or value.ToString().Trim() = "1"))
                     Case "NUMERIC", "INTEGER"
                         If value IsNot Nothing AndAlso IsNumeric(value) Then
-                            e.Value = Convert.ToDecimal(value)
+                            e.Value = Convert.ToDecimal(value, Globalization.CultureInfo.InvariantCulture)
                         Else
                             e.Value = Nothing
                         End If
@@ -272,7 +272,7 @@ Public Class SWORequest
                                              e2.Value = (val IsNot Nothing AndAlso (val.ToString().Trim().ToUpper() = "TRUE" Or val.ToString().Trim() = "1"))
                                          Case "NUMERIC", "INTEGER"
                                              If val IsNot Nothing AndAlso IsNumeric(val) Then
-                                                 e2.Value = Convert.ToDecimal(val)
+                                                 e2.Value = Convert.ToDecimal(val, Globalization.CultureInfo.InvariantCulture)
                                              Else
                                                  e2.Value = Nothing
                                              End If

@@ -113,7 +113,7 @@ Public Class WorkOrderCari
                     Case "NUMERIC", "INTEGER"
                         If val IsNot Nothing AndAlso IsNumeric(val) Then
                             ' INTEGER fields are also converted to Decimal here.
-                            e.Value = Convert.ToDecimal(val)
+                            e.Value = Convert.ToDecimal(val, Globalization.CultureInfo.InvariantCulture)
                         Else
                             e.Value = Nothing
                         End If
@@ -289,7 +289,7 @@ Public Class WorkOrderCari
 
                                          Case "NUMERIC", "INTEGER"
                                              If val IsNot Nothing AndAlso IsNumeric(val) Then
-                                                 e.Value = Convert.ToDecimal(val)
+                                                 e.Value = Convert.ToDecimal(val, Globalization.CultureInfo.InvariantCulture)
                                              Else
                                                  e.Value = Nothing
                                              End If

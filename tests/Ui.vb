@@ -71,6 +71,17 @@ Public Module Ui
         Dialogs.Pump(100)
     End Sub
 
+    ' Does work under the regional settings of a culture, such as "id-ID" (day-first dates, a decimal comma).
+    Public Sub InCulture(name As String, work As Action)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            work()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ' Does in the modal dialog T what the user does there, while open() runs the job that shows it; the dialog is
     ' closed after work if work left it open. A failure in the dialog is thrown here.
     Public Sub InDialog(Of T As Form)(open As Action, work As Action(Of T))

@@ -91,7 +91,9 @@ Public Class WORequestTests
         Seed()
         Request("2020000001")
         Db.Run("update work_request set required_by_date = '2020-01-01', raised_date = '2020-01-02', creation_date = '2020-01-03',
-            required_by_time = '14:30', closed_by = 'x', closed_date = '2020-01-04', closed_time = '09:00', last_modified_by = 'y', last_modified_date = '2020-01-05', last_modified_time = '10:00'")
+            required_by_time = '14:30', closed_by = 'x', closed_date = '2020-01-04', closed_time = '09:00', last_modified_by = 'y', last_modified_date = '2020-01-05', last_modified_time = '10:00';
+            insert into t3 (kode, table_reff, nama_field, tipe_data) values ('WN','Work Request','Size','NUMERIC');
+            insert into work_request_reff_code (work_request_id, t3, isi_numeric) values ('2020000001','WN',12.5)")
         Dim f = Ui.Open(Of SWORequest)()
         For kind = 0 To 4
             For Each day In {1, 2, 3, 4, 5}
@@ -104,6 +106,7 @@ Public Class WORequestTests
         Dim g = Grid(f.D1)
         Dim cell = g.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) g.Columns(c.ColumnIndex).HeaderText = "REQUIRED BY TIME")
         Assert.Equal("14:30:00", cell.FormattedValue)
+        InCulture("id-ID", Sub() Assert.Equal(12.5D, f.D1View.GetRowCellValue(0, "Size")))
         f.Close()
     End Sub
 

@@ -53,7 +53,9 @@ Public Class WorkOrderTests
             INSERT INTO wo (kode, modified_date, raised_date, creation_date) VALUES ('A5', '2024-03-10', '2000-01-01', '2000-01-01');
             INSERT INTO wo_reff_code (wo, t3, t31) VALUES ('A1', 'R1', 'R101'); INSERT INTO wo_reff_code (wo, t3, isi_text) VALUES ('A1', 'R2', 'oily');
             INSERT INTO t3 (kode, table_reff, nama_field, tipe_data) VALUES ('R3', 'Work Order / Standart Job', 'Start time', 'TIME');
-            INSERT INTO wo_reff_code (wo, t3, isi_time) VALUES ('A1', 'R3', '14:30');")
+            INSERT INTO wo_reff_code (wo, t3, isi_time) VALUES ('A1', 'R3', '14:30');
+            INSERT INTO t3 (kode, table_reff, nama_field, tipe_data) VALUES ('R4', 'Work Order / Standart Job', 'Size', 'NUMERIC');
+            INSERT INTO wo_reff_code (wo, t3, isi_numeric) VALUES ('A1', 'R4', 12.5);")
         Dim f = Ui.Open(Of WorkOrderCari)()
         f.DT1.EditValue = #2024-03-10#
         f.DT2.EditValue = #2024-03-10#
@@ -73,6 +75,7 @@ Public Class WorkOrderTests
         Assert.Equal("oily", f.D1View.GetRowCellValue(0, "Note"))
         dgv = Grid(f.D1)
         Assert.Equal("14:30:00", dgv(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "START TIME").Index, 0).FormattedValue)
+        InCulture("id-ID", Sub() Assert.Equal(12.5D, f.D1View.GetRowCellValue(0, "Size")))
         f.Close()
     End Sub
 
