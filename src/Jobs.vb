@@ -357,11 +357,11 @@ Public Class Jobs
                         " & AddParam(insCmd, standart_job_code) & ",
                         " & AddParam(insCmd, kunci) & ",
                         " & AddParam(insCmd, statistic_type) & ",
-                        " & AddParam(insCmd, CStr(cumulative_value)) & ",
+                        " & AddParam(insCmd, cumulative_value.ToString(Globalization.CultureInfo.InvariantCulture)) & ",
                         " & AddParam(insCmd, Format(last_entry_date, "yyyy-MM-dd")) & ",
                         " & AddParam(insCmd, kunci_mst) & ",
-                        " & AddParam(insCmd, CStr(tanggal1)) & ",
-                        " & AddParam(insCmd, CStr(freq)) & "
+                        " & AddParam(insCmd, Format(tanggal1, "yyyy-MM-dd")) & ",
+                        " & AddParam(insCmd, freq.ToString(Globalization.CultureInfo.InvariantCulture)) & "
                     from standart_job 
                     where kode = " & AddParam(insCmd, standart_job_code) & ";"
 
@@ -379,7 +379,7 @@ Public Class Jobs
                     ins += vbCrLf & "insert into wo1 (id, wo, seq, keterangan, work_group, assign_to_individual, job_desc_code, 
                         completion_instruction, work_activity_class, safety_instruction, completion_text_code, job_instruction, 
                         estimated_duration_hour)
-                    values(" & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, WO_ID) & "," & AddParam(insCmd, rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("keterangan").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("work_group").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("assign_to_individual").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("job_desc_code").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("completion_instruction").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("work_activity_class").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("safety_instruction").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("completion_text_code").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("job_instruction").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("estimated_duration_hour").ToString) & ");"
+                    values(" & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, WO_ID) & "," & AddParam(insCmd, rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("keterangan").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("work_group").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("assign_to_individual").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("job_desc_code").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("completion_instruction").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("work_activity_class").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("safety_instruction").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("completion_text_code").ToString) & "," & AddParam(insCmd, rowSTD_JOB1("job_instruction").ToString) & "," & AddParam(insCmd, Convert.ToString(rowSTD_JOB1("estimated_duration_hour"), Globalization.CultureInfo.InvariantCulture)) & ");"
                     'eq
                     Dim dtSTD_JOB1_EQ As New DataTable
                     Using da As New NpgsqlDataAdapter("", myConnection)
@@ -395,7 +395,7 @@ Public Class Jobs
                         counter_i += 1
                         Dim numStr03 As String = Strings.Right("000" & counter_i.ToString, 3)
                         ins += vbCrLf & "insert into wo1_eq (id, wo1, eq_type, satuan, qty, rate)
-                        values(" & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString & numStr03) & "," & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_EQ("eq_type").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_EQ("satuan").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_EQ("qty").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_EQ("rate").ToString) & ");"
+                        values(" & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString & numStr03) & "," & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_EQ("eq_type").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_EQ("satuan").ToString) & "," & AddParam(insCmd, Convert.ToString(rowSTD_JOB1_EQ("qty"), Globalization.CultureInfo.InvariantCulture)) & "," & AddParam(insCmd, Convert.ToString(rowSTD_JOB1_EQ("rate"), Globalization.CultureInfo.InvariantCulture)) & ");"
                     Next
 
                     'material
@@ -409,7 +409,7 @@ Public Class Jobs
                         counter_i += 1
                         Dim numStr03 As String = Strings.Right("000" & counter_i.ToString, 3)
                         ins += vbCrLf & "insert into wo1_material (id, wo1, kode_barang, qty)
-                        values(" & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString & numStr03) & "," & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_MT("kode_barang").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_MT("qty").ToString) & ");"
+                        values(" & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString & numStr03) & "," & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_MT("kode_barang").ToString) & "," & AddParam(insCmd, Convert.ToString(rowSTD_JOB1_MT("qty"), Globalization.CultureInfo.InvariantCulture)) & ");"
                     Next
 
                     'resource
@@ -423,7 +423,7 @@ Public Class Jobs
                         counter_i += 1
                         Dim numStr03 As String = Strings.Right("000" & counter_i.ToString, 3)
                         ins += vbCrLf & "insert into wo1_resource (id, wo1, resource_class, resource_type, hours, rate)
-                        values(" & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString & numStr03) & "," & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_RC("resource_class").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_RC("resource_type").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_RC("hours").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_RC("rate").ToString) & ");"
+                        values(" & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString & numStr03) & "," & AddParam(insCmd, WO_ID & rowSTD_JOB1("seq").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_RC("resource_class").ToString) & "," & AddParam(insCmd, rowSTD_JOB1_RC("resource_type").ToString) & "," & AddParam(insCmd, Convert.ToString(rowSTD_JOB1_RC("hours"), Globalization.CultureInfo.InvariantCulture)) & "," & AddParam(insCmd, Convert.ToString(rowSTD_JOB1_RC("rate"), Globalization.CultureInfo.InvariantCulture)) & ");"
                     Next
                 Next
 

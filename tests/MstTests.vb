@@ -205,6 +205,15 @@ Public Class MstTests
             Assert.Equal({"Unable to process: Standard job has Not been configured."}, d.Shown)
         End Using
         Assert.Equal(0L, Db.Value("select count(*) from wo"))
+        ' On a machine with day-first dates and a decimal comma, the order keeps its date and its task's hours.
+        InCulture("id-ID",
+            Sub()
+                Using d As New Dialogs()
+                    MenuOnRow(f.D1, Enumerable.Range(0, 4).First(Function(i) f.D1View.GetRowCellValue(i, "equipment_number") = "EQ1"), f.PU_Option, "Create Work Order")
+                    Assert.Equal({"Successfully created work order."}, d.Shown)
+                End Using
+            End Sub)
+        Assert.Equal("2 1.5", Scalar("select concat(next_sched_date - current_date, ' ', estimated_duration_hour) from wo join wo1 on wo1.wo = wo.kode"))
         f.Close()
     End Sub
 
