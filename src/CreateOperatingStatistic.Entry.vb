@@ -105,7 +105,7 @@ Partial Public Class CreateOperatingStatistic
             ' new reading. Example: new reading 1250, following meter 1300, so the following
             ' statistic becomes 50.
             Dim telusuri As Decimal = D2View.GetRowCellValue(0, "meter_value") - nilaiMeter
-            ubah = "update operating_statistic set statistic_value = '" & telusuri & "' 
+            ubah = "update operating_statistic set statistic_value = '" & telusuri.ToString(Globalization.CultureInfo.InvariantCulture) & "' 
                 where id = '" & Replace(CStr(D2View.GetRowCellValue(0, "id") & ""), "'", "''") & "';"
         End If
 
@@ -299,7 +299,7 @@ Partial Public Class CreateOperatingStatistic
                 ' instead. Example: previous 1200, deleted 1250, following 1300, so the following
                 ' statistic becomes 100.
                 Dim telusuri As Decimal = D2View.GetRowCellValue(0, "meter_value") - lastValue
-                ubah = "update operating_statistic set statistic_value = '" & telusuri & "' 
+                ubah = "update operating_statistic set statistic_value = '" & telusuri.ToString(Globalization.CultureInfo.InvariantCulture) & "' 
                 where id = '" & Replace(CStr(D2View.GetRowCellValue(0, "id") & ""), "'", "''") & "';"
             End If
 

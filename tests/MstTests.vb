@@ -249,6 +249,17 @@ Public Class MstTests
             Assert.Equal({"Success"}, d.Shown)
         End Using
         Assert.Equal("-2 1 0 1000 1000 Meter|0 1 40 1040 1040 Statistic|0 2 60 1100 1100 Meter", Readings())
+        ' A fractional reading under a culture with a decimal comma also corrects the following reading.
+        InCulture("id-ID",
+            Sub()
+                Using d As New Dialogs()
+                    Confirm(f, "1", -1)
+                    f.METER_VALUE.Text = "1020,5"
+                    f.tombol_proses.PerformClick()
+                    Assert.Equal({"Success"}, d.Shown)
+                End Using
+            End Sub)
+        Assert.Equal("-2 1 0 1000 1000 Meter|-1 1 20.5 1020.5 1020.5 Meter|0 1 19.5 1040 1040 Statistic|0 2 60 1100 1100 Meter", Readings())
         f.Close()
     End Sub
 
