@@ -69,9 +69,8 @@ Partial Public Class StandartJob
                 ' saves 2.5 and "abc" saves 0.
                 If ESTIMATED_DURATION_HOUR.EditValue IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(ESTIMATED_DURATION_HOUR.EditValue.ToString()) Then
                     Dim tempDouble As Decimal
-                    ' InvariantCulture makes '.' the decimal point whatever the Windows regional
-                    ' settings are.
-                    If Decimal.TryParse(ESTIMATED_DURATION_HOUR.EditValue.ToString(), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, tempDouble) Then
+                    ' The decimal point is the current culture's, as the editor's mask shows it.
+                    If Decimal.TryParse(ESTIMATED_DURATION_HOUR.EditValue.ToString(), Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, tempDouble) Then
                         convertedValue = tempDouble
                     End If
                 End If

@@ -464,9 +464,9 @@ jika_error:
             ' Konversi string ke Decimal
             Dim parsedValue As Decimal
 
-            ' The invariant culture with NumberStyles.Any reads "1.5" as 1.5, but treats a comma
-            ' as a thousands separator, so "1,5" is saved as 15.
-            If Decimal.TryParse(ESTIMATED_DURATION_HOUR.EditValue.ToString(), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, parsedValue) Then
+            ' The text is read in the current culture, as the editor's n2 mask shows it, so "1,5"
+            ' under a culture with a decimal comma is saved as 1.5.
+            If Decimal.TryParse(ESTIMATED_DURATION_HOUR.EditValue.ToString(), Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, parsedValue) Then
                 decimalHour = parsedValue
             Else
                 ' Tangani kasus jika parsing gagal (misalnya, nilai tidak valid)

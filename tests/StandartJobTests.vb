@@ -269,6 +269,13 @@ Public Class StandartJobTests
         Pick(f.WORK_GROUP_TASK, "K1")
         f.tombol_submit.PerformClick()
         Assert.Equal("Open cover 2.5 K1", Db.Value("select concat_ws(' ', keterangan, estimated_duration_hour, work_group) from standart_job1 where id = 'SJ1001'"))
+        ' Under a culture with a decimal comma the hours are typed with a comma.
+        InCulture("id-ID",
+            Sub()
+                f.ESTIMATED_DURATION_HOUR.Text = "1,5"
+                f.tombol_submit.PerformClick()
+            End Sub)
+        Assert.Equal(1.5D, Db.Value("select estimated_duration_hour from standart_job1 where id = 'SJ1001'"))
         Db.Run("insert into standart_job1_resource (standart_job1, hours, rate) values ('SJ1001',3,50); insert into standart_job1_eq (standart_job1, qty, rate) values ('SJ1001',2,100)")
         Db.Run("insert into standart_job1_material values ('SJ1001B1','SJ1001','B1',5)")
         f.XTC2.SelectedTabPageIndex = 2

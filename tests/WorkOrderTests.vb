@@ -326,6 +326,14 @@ Public Class WorkOrderTests
         f.tombol_submit.PerformClick()
         Assert.Equal("Replace seal|WG1|EC1|JD1|Open it slowly|CI1|1.5|n2|ok", String.Join("|", Db.Query("SELECT keterangan, work_group, assign_to_individual,
             job_desc_code, job_instruction, completion_instruction, estimated_duration_hour, task_notes, completion_comments FROM wo1").Rows(0).ItemArray))
+        ' Under a culture with a decimal comma the hours are typed with a comma.
+        InCulture("id-ID",
+            Sub()
+                f.XTC2.SelectedTabPageIndex = 3
+                f.ESTIMATED_DURATION_HOUR.Text = "2,5"
+                f.tombol_submit.PerformClick()
+            End Sub)
+        Assert.Equal(2.5D, Db.Value("SELECT estimated_duration_hour FROM wo1"))
         f.XTC2.SelectedTabPageIndex = 8
         Pick(f.COMPLETION_CODE_TASK, "CC1")
         f.tombol_complete_task.PerformClick()
