@@ -255,12 +255,12 @@ err:
             End If
         End If
         ' The reset must come first: it sets the caption to "Save", and the next lines switch it
-        ' to "Update".
+        ' to "Update". With no data row focused, such as on an empty grid, nothing changes.
+        If D1View.GetFocusedDataRow() Is Nothing Then Exit Sub
         Call tombol_new_rev_Click(tombol_new_rev, System.EventArgs.Empty)
         ' The code box is locked in update mode, so the user can change only the description.
         KODE.Enabled = False
         tombol_simpan_rev.Text = "Update"
-        ' Requires a focused data row in D1View. This handler has no error trap.
         kode_awal = D1View.GetFocusedDataRow()("kode").ToString()
         KODE.Text = D1View.GetFocusedDataRow()("kode").ToString()
         KETERANGAN.Text = D1View.GetFocusedDataRow()("keterangan").ToString()
@@ -283,6 +283,7 @@ err:
             End If
         End If
 
+        If D2View.GetFocusedDataRow() Is Nothing Then Exit Sub
         Call tombol_new_rev1_Click(tombol_new_rev1, System.EventArgs.Empty)
         KODE3.Enabled = False
         tombol_simpan_rev1.Text = "Update"
@@ -371,6 +372,7 @@ err:
     ''' There is no permission check here. aturD2 applies the view check before loading the details.
     ''' </summary>
     Private Sub tombol_tambah_Click(sender As Object, e As EventArgs) Handles tombol_tambah.Click
+        If D1View.GetFocusedDataRow() Is Nothing Then Exit Sub
         KODE1.Text = D1View.GetFocusedDataRow()("kode").ToString()
         KODE2.Text = D1View.GetFocusedDataRow()("keterangan").ToString()
         Call aturD2()

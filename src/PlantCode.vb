@@ -268,6 +268,7 @@ salah:
 
         ' The New handler resets the caption to "Save", so it has to run before the caption is set
         ' to "Update".
+        If D1View.GetFocusedDataRow Is Nothing Then Exit Sub
         Call tombol_new_rev_Click(tombol_new_rev, System.EventArgs.Empty)
         tombol_simpan_rev.Text = "Update"
         ' The button sits in a grid cell, so the focused row is the one whose Edit was clicked.
@@ -294,6 +295,7 @@ salah:
             End If
         End If
 
+        If D2View.GetFocusedDataRow Is Nothing Then Exit Sub
         Call tombol_new_rev1_Click(tombol_new_rev1, System.EventArgs.Empty)
         tombol_simpan_rev1.Text = "Update"
         Me.kode_awal1 = D2View.GetFocusedDataRow.Item("kode").ToString
@@ -383,7 +385,7 @@ salah:
     ''' Picks the focused plant as parent for the detail panel and loads its details.
     ''' </summary>
     Private Sub tombol_tambah_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tombol_tambah.Click
-
+        If D1View.GetFocusedDataRow Is Nothing Then Exit Sub
         KODE1.Text = D1View.GetFocusedDataRow.Item("kode").ToString
         KODE2.Text = D1View.GetFocusedDataRow.Item("keterangan").ToString
         Call aturD2()
