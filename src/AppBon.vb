@@ -68,6 +68,7 @@ Public Class AppBon
     Private Sub aturD2()
         ' Each View Data click builds a new source. ifs is the approval grid's, which the action
         ' handlers reload through ifs.Refresh; the history grid has a source of its own.
+        Dim firstView As Boolean = ifs Is Nothing
         ifs = New LinqInstantFeedbackSource()
         ' The key must be unique in the query result. The action handlers read the same "id" cell
         ' to find the request.
@@ -120,6 +121,9 @@ Public Class AppBon
         End If
     End Sub
 
+        ' The edit handler is added on the first click only, so one edit writes once; it reloads
+        ' whichever source ifs holds.
+        If firstView Then
         AddHandler D2View.CellValueChanged,
             Sub(sender, e)
                 ' Only edits to app_qty are written to the database. The other named columns were
@@ -179,6 +183,7 @@ Public Class AppBon
                     MessageBox.Show("Error: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End Sub
+        End If
     End Sub
     Private Sub aturD1()
         Dim ifs = New LinqInstantFeedbackSource()
