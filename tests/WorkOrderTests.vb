@@ -53,7 +53,9 @@ Public Class WorkOrderTests
             INSERT INTO wo (kode, modified_date, raised_date, creation_date) VALUES ('A5', '2024-03-10', '2000-01-01', '2000-01-01');
             INSERT INTO wo_reff_code (wo, t3, t31) VALUES ('A1', 'R1', 'R101'); INSERT INTO wo_reff_code (wo, t3, isi_text) VALUES ('A1', 'R2', 'oily');
             INSERT INTO t3 (kode, table_reff, nama_field, tipe_data) VALUES ('R3', 'Work Order / Standart Job', 'Start time', 'TIME');
-            INSERT INTO wo_reff_code (wo, t3, isi_time) VALUES ('A1', 'R3', '14:30');")
+            INSERT INTO wo_reff_code (wo, t3, isi_time) VALUES ('A1', 'R3', '14:30');
+            INSERT INTO t3 (kode, table_reff, nama_field, tipe_data) VALUES ('R4', 'Work Order / Standart Job', 'Size', 'NUMERIC');
+            INSERT INTO wo_reff_code (wo, t3, isi_numeric) VALUES ('A1', 'R4', 12.5);")
         Dim f = Ui.Open(Of WorkOrderCari)()
         f.DT1.EditValue = #2024-03-10#
         f.DT2.EditValue = #2024-03-10#
@@ -73,6 +75,7 @@ Public Class WorkOrderTests
         Assert.Equal("oily", f.D1View.GetRowCellValue(0, "Note"))
         dgv = Grid(f.D1)
         Assert.Equal("14:30:00", dgv(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "START TIME").Index, 0).FormattedValue)
+        InCulture("id-ID", Sub() Assert.Equal(12.5D, f.D1View.GetRowCellValue(0, "Size")))
         f.Close()
     End Sub
 
@@ -323,6 +326,14 @@ Public Class WorkOrderTests
         f.tombol_submit.PerformClick()
         Assert.Equal("Replace seal|WG1|EC1|JD1|Open it slowly|CI1|1.5|n2|ok", String.Join("|", Db.Query("SELECT keterangan, work_group, assign_to_individual,
             job_desc_code, job_instruction, completion_instruction, estimated_duration_hour, task_notes, completion_comments FROM wo1").Rows(0).ItemArray))
+        ' Under a culture with a decimal comma the hours are typed with a comma.
+        InCulture("id-ID",
+            Sub()
+                f.XTC2.SelectedTabPageIndex = 3
+                f.ESTIMATED_DURATION_HOUR.Text = "2,5"
+                f.tombol_submit.PerformClick()
+            End Sub)
+        Assert.Equal(2.5D, Db.Value("SELECT estimated_duration_hour FROM wo1"))
         f.XTC2.SelectedTabPageIndex = 8
         Pick(f.COMPLETION_CODE_TASK, "CC1")
         f.tombol_complete_task.PerformClick()
