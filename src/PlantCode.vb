@@ -266,9 +266,9 @@ salah:
             End If
         End If
 
+        If D1View.GetFocusedDataRow Is Nothing Then Exit Sub
         ' The New handler resets the caption to "Save", so it has to run before the caption is set
         ' to "Update".
-        If D1View.GetFocusedDataRow Is Nothing Then Exit Sub
         Call tombol_new_rev_Click(tombol_new_rev, System.EventArgs.Empty)
         tombol_simpan_rev.Text = "Update"
         ' The button sits in a grid cell, so the focused row is the one whose Edit was clicked.
